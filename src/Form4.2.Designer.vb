@@ -1,0 +1,57 @@
+Partial Class Form4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_ventilation As System.Windows.Forms.Label
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents chk_FU As System.Windows.Forms.CheckBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents chk_ZF As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZR As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_RU As System.Windows.Forms.CheckBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txt_raumtemp As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents check_temperatur As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_temp33 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp34 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp35 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp36 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp23 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp24 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp27 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp25 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp26 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp28 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp29 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp30 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp31 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_temp32 As System.Windows.Forms.TextBox
+End Class

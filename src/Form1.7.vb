@@ -6,6 +6,30 @@ Partial Public Class Form1
 #Region "Komponenten und Methoden"
 
     ''' <summary>
+    ''' Stores the small and big size and place of each section list for the toggles below. Small
+    ''' is the list as the designer places it, showing only its header. Big shows the rows beside
+    ''' which the section's fields lie; an opened list moves up to the place given here.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        pers_size_small = List_pers.Size
+        pers_location_small = List_pers.Location
+        pers_size_big = New Size(List_pers.Width, 246)
+        pers_location_big = List_pers.Location
+        g_size_small = List_Gebaeude.Size
+        g_location_small = List_Gebaeude.Location
+        g_size_big = New Size(List_Gebaeude.Width, 246)
+        g_location_big = New Point(List_Gebaeude.Left, 0)
+        k_size_small = List_Kessel.Size
+        k_location_small = List_Kessel.Location
+        k_size_big = New Size(List_Kessel.Width, 86)
+        k_location_big = New Point(List_Kessel.Left, 48)
+        p_size_small = List_Pumpe.Size
+        p_location_small = List_Pumpe.Location
+        p_size_big = New Size(List_Pumpe.Width, 150)
+        p_location_big = New Point(List_Pumpe.Left, 96)
+    End Sub
+
+    ''' <summary>
     ''' Toggles the pump section. Opening it collapses any other open section, so at most one
     ''' section is expanded at a time. A second call collapses it again.
     ''' </summary>
@@ -309,15 +333,15 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub List_Pumpe_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub List_Pumpe_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles List_Pumpe.ColumnClick
         pumpe_oeffnen()
     End Sub
 
-    Private Sub List_Kessel_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub List_Kessel_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles List_Kessel.ColumnClick
         kessel_oeffnen()
     End Sub
 
-    Private Sub List_Gebaeude_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub List_Gebaeude_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles List_Gebaeude.ColumnClick
         gebaeude_oeffnen()
     End Sub
 
@@ -327,7 +351,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
 
         Application.Exit()
 
@@ -341,7 +365,7 @@ Partial Public Class Form1
     ''' The radiator and floor-heating options exclude each other. Whichever radio changed, the
     ''' options of the other heating type are cleared.
     ''' </summary>
-    Private Sub Radio_heizk_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Radio_heizk_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_heizk.CheckedChanged
 
         If Radio_heizk.Checked = True Then
 
@@ -368,7 +392,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Radio_fussbodenh_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Radio_fussbodenh_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_fussbodenh.CheckedChanged
 
         If Radio_fussbodenh.Checked = True Then
 
@@ -394,7 +418,7 @@ Partial Public Class Form1
     ''' Makes the radiator list act like a single choice and selects the radiator radio when an item
     ''' is ticked.
     ''' </summary>
-    Private Sub List_Heizkoerper_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
+    Private Sub List_Heizkoerper_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_Heizkoerper.ItemCheck
 
         Dim cForm As Integer = e.Index
 
@@ -425,7 +449,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same single-choice rule for the three floor-heating items, tied to the floor-heating radio.
     ''' </summary>
-    Private Sub List_Fussbodenh_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
+    Private Sub List_Fussbodenh_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_Fussbodenh.ItemCheck
 
         Dim cForm As Integer = e.Index
 
@@ -456,7 +480,7 @@ Partial Public Class Form1
     ''' Items 6, 7 and 8 exclude each other. Only changes to items 3, 6, 7 and 8 trigger a
     ''' recalculation. Other items change nothing here.
     ''' </summary>
-    Private Sub List_erzeugung_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
+    Private Sub List_erzeugung_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_erzeugung.ItemCheck
 
         ' This branch runs on both ticking and unticking item 6. Either way the two timer and
         ' controller checkboxes end up cleared and disabled.
@@ -515,7 +539,7 @@ Partial Public Class Form1
     ''' Enforces the dependency rules between the distribution items. Tag serves as a guard so that
     ''' item changes made here do not run the rules or the recalculation again.
     ''' </summary>
-    Private Sub List_verteilung_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
+    Private Sub List_verteilung_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_verteilung.ItemCheck
 
         ' Rule: every Checked change made below is preceded by Tag = 1. The ItemCheck raised by
         ' that change lands in the Else branch and resets Tag to 0. Setting Tag = 1 without a

@@ -3,7 +3,7 @@ Imports System.Data.SQLite
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub check_eigenePkt_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub check_eigenePkt_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles check_eigenePkt.CheckStateChanged
         ' Custom points replace the insulation choice, so the combo is locked while the custom
         ' field is shown.
         If check_eigenePkt.Checked Then
@@ -21,7 +21,7 @@ Partial Public Class Form1
         Auswertung_Punkte()
     End Sub
 
-    Private Sub Radio_geregelt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Radio_geregelt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_geregelt.CheckedChanged
         ' A regulated pump uses the head field instead of the power field and keeps distribution
         ' item 5 checked. Switching back clears item 5 again.
         If Radio_geregelt.Checked = True Then

@@ -31,6 +31,7 @@ Public Class Form3
         sql.CommandText = "SELECT * from Personen where Projekt = @Projekt"
         sql.Parameters.AddWithValue("@Projekt", Form1.Projekt)
         Dim myReader As SQLiteDataReader = sql.ExecuteReader()
+        myReader.Read()
 
         If IsDBNull(myReader.Item("Vent_geschw")) = True Then
             txt_geschw.Text = ""
@@ -85,6 +86,7 @@ Public Class Form3
             cmdsql.CommandText = "SELECT * from Personen where Projekt = @Projekt"
             cmdsql.Parameters.AddWithValue("@Projekt", Form1.Projekt)
             Dim dw As SQLiteDataReader = cmdsql.ExecuteReader
+            dw.Read()
             Dim tcount As Integer = 0
 
             ' Only non-empty fields are placed in the SET list, so an emptied box leaves the

@@ -91,4 +91,48 @@ Partial Public Class Form4
         ' triggers a recalculation when it receives non-empty text.
         daten_lesen()
     End Sub
+
+    Private Sub daten_lesen()
+        Dim cn As SQLiteConnection = New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
+        cn.Open()
+        Dim sql As SQLiteCommand = New SQLiteCommand
+        sql.Connection = cn
+        sql.CommandText = "SELECT * from Personen where Projekt = @Projekt"
+        sql.Parameters.AddWithValue("@Projekt", Form1.Projekt)
+        Dim myReader As SQLiteDataReader = sql.ExecuteReader()
+        myReader.Read()
+
+        ' leistung is set first, because filling txt_raumtemp below already recalculates.
+        If IsDBNull(myReader.Item("Nennwaermeleistung")) OrElse myReader.Item("Nennwaermeleistung").ToString = "" Then
+            leistung = 0
+        Else
+            leistung = CDbl(myReader.Item("Nennwaermeleistung"))
+        End If
+        If IsDBNull(myReader.Item("Temp_Raum")) = True Then
+            txt_raumtemp.Text = ""
+        Else
+            txt_raumtemp.Text = myReader.Item("Temp_Raum").ToString
+        End If
+        myReader.Close()
+        cn.Close()
+    End Sub
+
+    Private Sub daten_speichern()
+        Try
+            ' Like Form3, an empty field leaves the stored value untouched.
+            If txt_raumtemp.Text <> "" Then
+                Dim conn As SQLiteConnection = New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
+                conn.Open()
+                Dim da As New SQLiteDataAdapter
+                Dim ds As New DataSet("update")
+                da.SelectCommand = New SQLiteCommand("UPDATE Personen SET Temp_Raum= @Temp_Raum WHERE Projekt = @Projekt", conn)
+                da.SelectCommand.Parameters.AddWithValue("@Temp_Raum", txt_raumtemp.Text)
+                da.SelectCommand.Parameters.AddWithValue("@Projekt", Form1.Projekt)
+                da.Fill(ds, "update")
+                conn.Close()
+            End If
+        Catch ex As Exception
+            MessageBox.Show("SQL Fehler beim Schreiben in die Datenbank! " + ex.Message)
+        End Try
+    End Sub
 End Class

@@ -532,7 +532,7 @@ Partial Public Class Form1
         Me.TabPage1.AutoScroll = True
         Me.TabPage1.Location = New System.Drawing.Point(0, 0)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage1.Size = New System.Drawing.Size(226, 268)
         Me.TabPage1.Text = "Daten"
         '
         'TabPage2
@@ -557,7 +557,7 @@ Partial Public Class Form1
         Me.TabPage2.AutoScroll = True
         Me.TabPage2.Location = New System.Drawing.Point(0, 0)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage2.Size = New System.Drawing.Size(226, 268)
         Me.TabPage2.Text = "Erzeugung"
         '
         'TabPage3
@@ -580,7 +580,7 @@ Partial Public Class Form1
         Me.TabPage3.AutoScroll = True
         Me.TabPage3.Location = New System.Drawing.Point(0, 0)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage3.Size = New System.Drawing.Size(226, 268)
         Me.TabPage3.Text = "Verteilung"
         '
         'TabPage4
@@ -602,7 +602,7 @@ Partial Public Class Form1
         Me.TabPage4.AutoScroll = True
         Me.TabPage4.Location = New System.Drawing.Point(0, 0)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage4.Size = New System.Drawing.Size(226, 268)
         Me.TabPage4.Text = "Übergabe"
         '
         'TabPage5
@@ -627,7 +627,7 @@ Partial Public Class Form1
         Me.TabPage5.AutoScroll = True
         Me.TabPage5.Location = New System.Drawing.Point(0, 0)
         Me.TabPage5.Name = "TabPage5"
-        Me.TabPage5.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage5.Size = New System.Drawing.Size(226, 268)
         Me.TabPage5.Text = "Ergebnis"
         '
         'TabPage6
@@ -647,7 +647,7 @@ Partial Public Class Form1
         Me.TabPage6.AutoScroll = True
         Me.TabPage6.Location = New System.Drawing.Point(0, 0)
         Me.TabPage6.Name = "TabPage6"
-        Me.TabPage6.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage6.Size = New System.Drawing.Size(226, 268)
         Me.TabPage6.Text = "1."
         '
         'TabPage7
@@ -668,7 +668,7 @@ Partial Public Class Form1
         Me.TabPage7.AutoScroll = True
         Me.TabPage7.Location = New System.Drawing.Point(0, 0)
         Me.TabPage7.Name = "TabPage7"
-        Me.TabPage7.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage7.Size = New System.Drawing.Size(226, 268)
         Me.TabPage7.Text = "2."
         '
         'TabPage8
@@ -689,7 +689,7 @@ Partial Public Class Form1
         Me.TabPage8.AutoScroll = True
         Me.TabPage8.Location = New System.Drawing.Point(0, 0)
         Me.TabPage8.Name = "TabPage8"
-        Me.TabPage8.Size = New System.Drawing.Size(232, 268)
+        Me.TabPage8.Size = New System.Drawing.Size(226, 268)
         Me.TabPage8.Text = "3."
         '
         'Cmb_pers_anrede
@@ -700,56 +700,56 @@ Partial Public Class Form1
         Me.Cmb_pers_anrede.Items.Add("Firma")
         Me.Cmb_pers_anrede.Location = New System.Drawing.Point(100, 21)
         Me.Cmb_pers_anrede.Name = "Cmb_pers_anrede"
-        Me.Cmb_pers_anrede.Size = New System.Drawing.Size(128, 21)
+        Me.Cmb_pers_anrede.Size = New System.Drawing.Size(122, 21)
         Me.Cmb_pers_anrede.Visible = False
         '
         'Txt_pers_vorname
         '
         Me.Txt_pers_vorname.Location = New System.Drawing.Point(100, 53)
         Me.Txt_pers_vorname.Name = "Txt_pers_vorname"
-        Me.Txt_pers_vorname.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_pers_vorname.Size = New System.Drawing.Size(122, 20)
         Me.Txt_pers_vorname.Visible = False
         '
         'Txt_pers_nachname
         '
         Me.Txt_pers_nachname.Location = New System.Drawing.Point(100, 85)
         Me.Txt_pers_nachname.Name = "Txt_pers_nachname"
-        Me.Txt_pers_nachname.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_pers_nachname.Size = New System.Drawing.Size(122, 20)
         Me.Txt_pers_nachname.Visible = False
         '
         'Txt_pers_zusatz
         '
         Me.Txt_pers_zusatz.Location = New System.Drawing.Point(100, 117)
         Me.Txt_pers_zusatz.Name = "Txt_pers_zusatz"
-        Me.Txt_pers_zusatz.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_pers_zusatz.Size = New System.Drawing.Size(122, 20)
         Me.Txt_pers_zusatz.Visible = False
         '
         'Txt_pers_strasse
         '
         Me.Txt_pers_strasse.Location = New System.Drawing.Point(100, 149)
         Me.Txt_pers_strasse.Name = "Txt_pers_strasse"
-        Me.Txt_pers_strasse.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_pers_strasse.Size = New System.Drawing.Size(122, 20)
         Me.Txt_pers_strasse.Visible = False
         '
         'Txt_pers_ort
         '
         Me.Txt_pers_ort.Location = New System.Drawing.Point(100, 181)
         Me.Txt_pers_ort.Name = "Txt_pers_ort"
-        Me.Txt_pers_ort.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_pers_ort.Size = New System.Drawing.Size(122, 20)
         Me.Txt_pers_ort.Visible = False
         '
         'Txt_pers_tel
         '
         Me.Txt_pers_tel.Location = New System.Drawing.Point(100, 213)
         Me.Txt_pers_tel.Name = "Txt_pers_tel"
-        Me.Txt_pers_tel.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_pers_tel.Size = New System.Drawing.Size(122, 20)
         Me.Txt_pers_tel.Visible = False
         '
         'Txt_geb_bauj
         '
         Me.Txt_geb_bauj.Location = New System.Drawing.Point(100, 21)
         Me.Txt_geb_bauj.Name = "Txt_geb_bauj"
-        Me.Txt_geb_bauj.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_geb_bauj.Size = New System.Drawing.Size(122, 20)
         Me.Txt_geb_bauj.Visible = False
         '
         'Cmb_geb_waermesch
@@ -761,35 +761,35 @@ Partial Public Class Form1
         Me.Cmb_geb_waermesch.Items.Add("ab 2002")
         Me.Cmb_geb_waermesch.Location = New System.Drawing.Point(100, 53)
         Me.Cmb_geb_waermesch.Name = "Cmb_geb_waermesch"
-        Me.Cmb_geb_waermesch.Size = New System.Drawing.Size(128, 21)
+        Me.Cmb_geb_waermesch.Size = New System.Drawing.Size(122, 21)
         Me.Cmb_geb_waermesch.Visible = False
         '
         'Txt_geb_flaeche
         '
         Me.Txt_geb_flaeche.Location = New System.Drawing.Point(100, 85)
         Me.Txt_geb_flaeche.Name = "Txt_geb_flaeche"
-        Me.Txt_geb_flaeche.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_geb_flaeche.Size = New System.Drawing.Size(122, 20)
         Me.Txt_geb_flaeche.Visible = False
         '
         'Txt_geb_geschosshoehe
         '
         Me.Txt_geb_geschosshoehe.Location = New System.Drawing.Point(100, 117)
         Me.Txt_geb_geschosshoehe.Name = "Txt_geb_geschosshoehe"
-        Me.Txt_geb_geschosshoehe.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_geb_geschosshoehe.Size = New System.Drawing.Size(122, 20)
         Me.Txt_geb_geschosshoehe.Visible = False
         '
         'Txt_geb_geschosszahl
         '
         Me.Txt_geb_geschosszahl.Location = New System.Drawing.Point(100, 149)
         Me.Txt_geb_geschosszahl.Name = "Txt_geb_geschosszahl"
-        Me.Txt_geb_geschosszahl.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_geb_geschosszahl.Size = New System.Drawing.Size(122, 20)
         Me.Txt_geb_geschosszahl.Visible = False
         '
         'Txt_geb_wohneinh
         '
         Me.Txt_geb_wohneinh.Location = New System.Drawing.Point(100, 181)
         Me.Txt_geb_wohneinh.Name = "Txt_geb_wohneinh"
-        Me.Txt_geb_wohneinh.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_geb_wohneinh.Size = New System.Drawing.Size(122, 20)
         Me.Txt_geb_wohneinh.Visible = False
         '
         'Cmb_geb_art
@@ -799,21 +799,21 @@ Partial Public Class Form1
         Me.Cmb_geb_art.Items.Add("Mehrfamilienhaus")
         Me.Cmb_geb_art.Location = New System.Drawing.Point(100, 213)
         Me.Cmb_geb_art.Name = "Cmb_geb_art"
-        Me.Cmb_geb_art.Size = New System.Drawing.Size(128, 21)
+        Me.Cmb_geb_art.Size = New System.Drawing.Size(122, 21)
         Me.Cmb_geb_art.Visible = False
         '
         'Txt_nennleistung
         '
         Me.Txt_nennleistung.Location = New System.Drawing.Point(100, 85)
         Me.Txt_nennleistung.Name = "Txt_nennleistung"
-        Me.Txt_nennleistung.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_nennleistung.Size = New System.Drawing.Size(122, 20)
         Me.Txt_nennleistung.Visible = False
         '
         'Check_Trinkw
         '
         Me.Check_Trinkw.Location = New System.Drawing.Point(100, 116)
         Me.Check_Trinkw.Name = "Check_Trinkw"
-        Me.Check_Trinkw.Size = New System.Drawing.Size(128, 16)
+        Me.Check_Trinkw.Size = New System.Drawing.Size(122, 16)
         Me.Check_Trinkw.Text = "ja"
         Me.Check_Trinkw.Visible = False
         '
@@ -821,7 +821,7 @@ Partial Public Class Form1
         '
         Me.Radio_geregelt.Location = New System.Drawing.Point(100, 116)
         Me.Radio_geregelt.Name = "Radio_geregelt"
-        Me.Radio_geregelt.Size = New System.Drawing.Size(128, 16)
+        Me.Radio_geregelt.Size = New System.Drawing.Size(122, 16)
         Me.Radio_geregelt.Text = "geregelt"
         Me.Radio_geregelt.Visible = False
         '
@@ -829,7 +829,7 @@ Partial Public Class Form1
         '
         Me.Radio_ungeregelt.Location = New System.Drawing.Point(100, 132)
         Me.Radio_ungeregelt.Name = "Radio_ungeregelt"
-        Me.Radio_ungeregelt.Size = New System.Drawing.Size(128, 16)
+        Me.Radio_ungeregelt.Size = New System.Drawing.Size(122, 16)
         Me.Radio_ungeregelt.Text = "ungeregelt"
         Me.Radio_ungeregelt.Visible = False
         '
@@ -841,7 +841,7 @@ Partial Public Class Form1
         Me.Cmb_Heizk.Items.Add("Wandheizung")
         Me.Cmb_Heizk.Location = New System.Drawing.Point(100, 149)
         Me.Cmb_Heizk.Name = "Cmb_Heizk"
-        Me.Cmb_Heizk.Size = New System.Drawing.Size(128, 21)
+        Me.Cmb_Heizk.Size = New System.Drawing.Size(122, 21)
         Me.Cmb_Heizk.Visible = False
         '
         'Cmb_Systemp
@@ -852,21 +852,21 @@ Partial Public Class Form1
         Me.Cmb_Systemp.Items.Add("Fußbodenheizung")
         Me.Cmb_Systemp.Location = New System.Drawing.Point(100, 181)
         Me.Cmb_Systemp.Name = "Cmb_Systemp"
-        Me.Cmb_Systemp.Size = New System.Drawing.Size(128, 21)
+        Me.Cmb_Systemp.Size = New System.Drawing.Size(122, 21)
         Me.Cmb_Systemp.Visible = False
         '
         'Txt_Leistung
         '
         Me.Txt_Leistung.Location = New System.Drawing.Point(100, 213)
         Me.Txt_Leistung.Name = "Txt_Leistung"
-        Me.Txt_Leistung.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_Leistung.Size = New System.Drawing.Size(122, 20)
         Me.Txt_Leistung.Visible = False
         '
         'Txt_Foerderh
         '
         Me.Txt_Foerderh.Location = New System.Drawing.Point(100, 213)
         Me.Txt_Foerderh.Name = "Txt_Foerderh"
-        Me.Txt_Foerderh.Size = New System.Drawing.Size(128, 20)
+        Me.Txt_Foerderh.Size = New System.Drawing.Size(122, 20)
         Me.Txt_Foerderh.Visible = False
         '
         'List_pers
@@ -889,13 +889,13 @@ Partial Public Class Form1
         Me.List_pers.Location = New System.Drawing.Point(0, 0)
         Me.List_pers.Name = "List_pers"
         Me.List_pers.Scrollable = False
-        Me.List_pers.Size = New System.Drawing.Size(232, 22)
+        Me.List_pers.Size = New System.Drawing.Size(226, 22)
         Me.List_pers.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader16
         '
         Me.ColumnHeader16.Text = "Persönliche Daten"
-        Me.ColumnHeader16.Width = 228
+        Me.ColumnHeader16.Width = 222
         '
         'List_Gebaeude
         '
@@ -906,7 +906,7 @@ Partial Public Class Form1
         Me.List_Gebaeude.Items.Add("")
         Me.List_Gebaeude.Items.Add("Fläche (m²)")
         Me.List_Gebaeude.Items.Add("")
-        Me.List_Gebaeude.Items.Add("Geschosshöhe (m)")
+        Me.List_Gebaeude.Items.Add("Geschosshöhe")
         Me.List_Gebaeude.Items.Add("")
         Me.List_Gebaeude.Items.Add("Geschosszahl")
         Me.List_Gebaeude.Items.Add("")
@@ -917,26 +917,26 @@ Partial Public Class Form1
         Me.List_Gebaeude.Location = New System.Drawing.Point(0, 48)
         Me.List_Gebaeude.Name = "List_Gebaeude"
         Me.List_Gebaeude.Scrollable = False
-        Me.List_Gebaeude.Size = New System.Drawing.Size(232, 22)
+        Me.List_Gebaeude.Size = New System.Drawing.Size(226, 22)
         Me.List_Gebaeude.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader7
         '
         Me.ColumnHeader7.Text = "Gebäude"
-        Me.ColumnHeader7.Width = 228
+        Me.ColumnHeader7.Width = 222
         '
         'List_Kessel
         '
         Me.List_Kessel.Columns.Add(Me.ColumnHeader4)
         Me.List_Kessel.Columns.Add(Me.ColumnHeader21)
         Me.List_Kessel.Items.Add("Heizlast (kW)")
-        Me.List_Kessel.Items.Add("Nennleistung (kW)")
+        Me.List_Kessel.Items.Add("Nennleist. (kW)")
         Me.List_Kessel.Items.Add("")
-        Me.List_Kessel.Items.Add("Trinkwassererwärmung")
+        Me.List_Kessel.Items.Add("Trinkwasser")
         Me.List_Kessel.Location = New System.Drawing.Point(0, 96)
         Me.List_Kessel.Name = "List_Kessel"
         Me.List_Kessel.Scrollable = False
-        Me.List_Kessel.Size = New System.Drawing.Size(232, 22)
+        Me.List_Kessel.Size = New System.Drawing.Size(226, 22)
         Me.List_Kessel.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader4
@@ -947,7 +947,7 @@ Partial Public Class Form1
         'ColumnHeader21
         '
         Me.ColumnHeader21.Text = ""
-        Me.ColumnHeader21.Width = 128
+        Me.ColumnHeader21.Width = 122
         '
         'List_Pumpe
         '
@@ -956,32 +956,32 @@ Partial Public Class Form1
         Me.List_Pumpe.Items.Add("")
         Me.List_Pumpe.Items.Add("Heizflächen")
         Me.List_Pumpe.Items.Add("")
-        Me.List_Pumpe.Items.Add("Systemtemperatur")
+        Me.List_Pumpe.Items.Add("Systemtemp.")
         Me.List_Pumpe.Items.Add("")
-        Me.List_Pumpe.Items.Add("Ist-Leistung / -Höhe")
+        Me.List_Pumpe.Items.Add("Ist-Wert")
         Me.List_Pumpe.Items.Add("")
         Me.List_Pumpe.Location = New System.Drawing.Point(0, 144)
         Me.List_Pumpe.Name = "List_Pumpe"
         Me.List_Pumpe.Scrollable = False
-        Me.List_Pumpe.Size = New System.Drawing.Size(232, 22)
+        Me.List_Pumpe.Size = New System.Drawing.Size(226, 22)
         Me.List_Pumpe.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader5
         '
         Me.ColumnHeader5.Text = "Heizsystem / Pumpe"
-        Me.ColumnHeader5.Width = 228
+        Me.ColumnHeader5.Width = 222
         '
         'PictureBox2
         '
         Me.PictureBox2.Location = New System.Drawing.Point(0, 246)
         Me.PictureBox2.Name = "PictureBox2"
-        Me.PictureBox2.Size = New System.Drawing.Size(178, 20)
+        Me.PictureBox2.Size = New System.Drawing.Size(164, 20)
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(180, 246)
+        Me.Button3.Location = New System.Drawing.Point(166, 244)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(50, 20)
+        Me.Button3.Size = New System.Drawing.Size(60, 22)
         Me.Button3.Text = "Vollbild"
         '
         'Txt_abgas
@@ -998,29 +998,29 @@ Partial Public Class Form1
         '
         'btn_oberflaeche
         '
-        Me.btn_oberflaeche.Location = New System.Drawing.Point(94, 186)
+        Me.btn_oberflaeche.Location = New System.Drawing.Point(94, 185)
         Me.btn_oberflaeche.Name = "btn_oberflaeche"
-        Me.btn_oberflaeche.Size = New System.Drawing.Size(26, 20)
+        Me.btn_oberflaeche.Size = New System.Drawing.Size(28, 22)
         Me.btn_oberflaeche.Text = "..."
         '
         'Txt_vent
         '
-        Me.Txt_vent.Location = New System.Drawing.Point(126, 186)
+        Me.Txt_vent.Location = New System.Drawing.Point(128, 186)
         Me.Txt_vent.Name = "Txt_vent"
         Me.Txt_vent.Size = New System.Drawing.Size(44, 20)
         '
         'btn_ventilation
         '
-        Me.btn_ventilation.Location = New System.Drawing.Point(170, 186)
+        Me.btn_ventilation.Location = New System.Drawing.Point(172, 185)
         Me.btn_ventilation.Name = "btn_ventilation"
-        Me.btn_ventilation.Size = New System.Drawing.Size(26, 20)
+        Me.btn_ventilation.Size = New System.Drawing.Size(28, 22)
         Me.btn_ventilation.Text = "..."
         '
         'Label10
         '
         Me.Label10.Location = New System.Drawing.Point(0, 170)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(232, 16)
+        Me.Label10.Size = New System.Drawing.Size(226, 16)
         Me.Label10.Text = "Abgas-, Oberflächen-, Ventilationsverl. (%)"
         '
         'Check_zeitsteuerung
@@ -1034,61 +1034,61 @@ Partial Public Class Form1
         '
         Me.Check_regler_eingestellt.Location = New System.Drawing.Point(112, 210)
         Me.Check_regler_eingestellt.Name = "Check_regler_eingestellt"
-        Me.Check_regler_eingestellt.Size = New System.Drawing.Size(124, 20)
+        Me.Check_regler_eingestellt.Size = New System.Drawing.Size(114, 20)
         Me.Check_regler_eingestellt.Text = "Regler eingestellt"
         '
         'txt_pkt_abgas
         '
-        Me.txt_pkt_abgas.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_abgas.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_abgas.Name = "txt_pkt_abgas"
         Me.txt_pkt_abgas.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_abgas.Visible = False
         '
         'txt_pkt_vent
         '
-        Me.txt_pkt_vent.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_vent.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_vent.Name = "txt_pkt_vent"
         Me.txt_pkt_vent.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_vent.Visible = False
         '
         'txt_pkt_oberfl
         '
-        Me.txt_pkt_oberfl.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_oberfl.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_oberfl.Name = "txt_pkt_oberfl"
         Me.txt_pkt_oberfl.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_oberfl.Visible = False
         '
         'txt_pkt_kesseldim
         '
-        Me.txt_pkt_kesseldim.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_kesseldim.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_kesseldim.Name = "txt_pkt_kesseldim"
         Me.txt_pkt_kesseldim.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_kesseldim.Visible = False
         '
         'txt_pkt_brennwert
         '
-        Me.txt_pkt_brennwert.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_brennwert.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_brennwert.Name = "txt_pkt_brennwert"
         Me.txt_pkt_brennwert.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_brennwert.Visible = False
         '
         'txt_pkt_witterungsg
         '
-        Me.txt_pkt_witterungsg.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_witterungsg.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_witterungsg.Name = "txt_pkt_witterungsg"
         Me.txt_pkt_witterungsg.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_witterungsg.Visible = False
         '
         'txt_pkt_raumtherm
         '
-        Me.txt_pkt_raumtherm.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_raumtherm.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_raumtherm.Name = "txt_pkt_raumtherm"
         Me.txt_pkt_raumtherm.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_raumtherm.Visible = False
         '
         'txt_pkt_ungereg
         '
-        Me.txt_pkt_ungereg.Location = New System.Drawing.Point(200, 186)
+        Me.txt_pkt_ungereg.Location = New System.Drawing.Point(0, 186)
         Me.txt_pkt_ungereg.Name = "txt_pkt_ungereg"
         Me.txt_pkt_ungereg.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_ungereg.Visible = False
@@ -1110,13 +1110,13 @@ Partial Public Class Form1
         Me.List_erzeugung.CheckBoxes = True
         Me.List_erzeugung.Location = New System.Drawing.Point(0, 0)
         Me.List_erzeugung.Name = "List_erzeugung"
-        Me.List_erzeugung.Size = New System.Drawing.Size(232, 168)
+        Me.List_erzeugung.Size = New System.Drawing.Size(226, 168)
         Me.List_erzeugung.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader1
         '
         Me.ColumnHeader1.Text = "Wärmeerzeugung"
-        Me.ColumnHeader1.Width = 156
+        Me.ColumnHeader1.Width = 150
         '
         'ColumnHeader2
         '
@@ -1141,12 +1141,12 @@ Partial Public Class Form1
         '
         Me.check_eigenePkt.Location = New System.Drawing.Point(134, 170)
         Me.check_eigenePkt.Name = "check_eigenePkt"
-        Me.check_eigenePkt.Size = New System.Drawing.Size(60, 20)
+        Me.check_eigenePkt.Size = New System.Drawing.Size(56, 20)
         Me.check_eigenePkt.Text = "eigene"
         '
         'Txt_eigenePkt
         '
-        Me.Txt_eigenePkt.Location = New System.Drawing.Point(196, 170)
+        Me.Txt_eigenePkt.Location = New System.Drawing.Point(190, 170)
         Me.Txt_eigenePkt.Name = "Txt_eigenePkt"
         Me.Txt_eigenePkt.Size = New System.Drawing.Size(36, 20)
         Me.Txt_eigenePkt.Visible = False
@@ -1155,65 +1155,65 @@ Partial Public Class Form1
         '
         Me.lbl_pumpe1.Location = New System.Drawing.Point(0, 196)
         Me.lbl_pumpe1.Name = "lbl_pumpe1"
-        Me.lbl_pumpe1.Size = New System.Drawing.Size(116, 16)
+        Me.lbl_pumpe1.Size = New System.Drawing.Size(110, 16)
         Me.lbl_pumpe1.Text = "      Ist-Höhe"
         '
         'lbl_pumpe_dim
         '
-        Me.lbl_pumpe_dim.Location = New System.Drawing.Point(116, 196)
+        Me.lbl_pumpe_dim.Location = New System.Drawing.Point(110, 196)
         Me.lbl_pumpe_dim.Name = "lbl_pumpe_dim"
-        Me.lbl_pumpe_dim.Size = New System.Drawing.Size(120, 16)
+        Me.lbl_pumpe_dim.Size = New System.Drawing.Size(116, 16)
         '
         'lbl_soll_leistung2
         '
         Me.lbl_soll_leistung2.Location = New System.Drawing.Point(0, 214)
         Me.lbl_soll_leistung2.Name = "lbl_soll_leistung2"
-        Me.lbl_soll_leistung2.Size = New System.Drawing.Size(76, 16)
+        Me.lbl_soll_leistung2.Size = New System.Drawing.Size(70, 16)
         Me.lbl_soll_leistung2.Text = "Soll-Höhe:"
         '
         'lbl_soll_leistung
         '
-        Me.lbl_soll_leistung.Location = New System.Drawing.Point(76, 214)
+        Me.lbl_soll_leistung.Location = New System.Drawing.Point(70, 214)
         Me.lbl_soll_leistung.Name = "lbl_soll_leistung"
         Me.lbl_soll_leistung.Size = New System.Drawing.Size(40, 16)
         '
         'lbl_volstrom2
         '
-        Me.lbl_volstrom2.Location = New System.Drawing.Point(116, 214)
+        Me.lbl_volstrom2.Location = New System.Drawing.Point(110, 214)
         Me.lbl_volstrom2.Name = "lbl_volstrom2"
-        Me.lbl_volstrom2.Size = New System.Drawing.Size(80, 16)
+        Me.lbl_volstrom2.Size = New System.Drawing.Size(76, 16)
         Me.lbl_volstrom2.Text = "Volumenstrom:"
         '
         'lbl_volstrom
         '
-        Me.lbl_volstrom.Location = New System.Drawing.Point(196, 214)
+        Me.lbl_volstrom.Location = New System.Drawing.Point(186, 214)
         Me.lbl_volstrom.Name = "lbl_volstrom"
         Me.lbl_volstrom.Size = New System.Drawing.Size(40, 16)
         '
         'txt_pkt_pumpe
         '
-        Me.txt_pkt_pumpe.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_pumpe.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_pumpe.Name = "txt_pkt_pumpe"
         Me.txt_pkt_pumpe.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_pumpe.Visible = False
         '
         'Txt_pkt_daemmung
         '
-        Me.Txt_pkt_daemmung.Location = New System.Drawing.Point(200, 240)
+        Me.Txt_pkt_daemmung.Location = New System.Drawing.Point(0, 240)
         Me.Txt_pkt_daemmung.Name = "Txt_pkt_daemmung"
         Me.Txt_pkt_daemmung.Size = New System.Drawing.Size(30, 20)
         Me.Txt_pkt_daemmung.Visible = False
         '
         'txt_pkt_zweirohrsys
         '
-        Me.txt_pkt_zweirohrsys.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_zweirohrsys.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_zweirohrsys.Name = "txt_pkt_zweirohrsys"
         Me.txt_pkt_zweirohrsys.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_zweirohrsys.Visible = False
         '
         'txt_pkt_einrohrsys
         '
-        Me.txt_pkt_einrohrsys.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_einrohrsys.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_einrohrsys.Name = "txt_pkt_einrohrsys"
         Me.txt_pkt_einrohrsys.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_einrohrsys.Visible = False
@@ -1223,7 +1223,7 @@ Partial Public Class Form1
         Me.Panel1.BackColor = System.Drawing.Color.Gray
         Me.Panel1.Location = New System.Drawing.Point(0, 193)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(232, 1)
+        Me.Panel1.Size = New System.Drawing.Size(226, 1)
         '
         'List_verteilung
         '
@@ -1242,13 +1242,13 @@ Partial Public Class Form1
         Me.List_verteilung.CheckBoxes = True
         Me.List_verteilung.Location = New System.Drawing.Point(0, 0)
         Me.List_verteilung.Name = "List_verteilung"
-        Me.List_verteilung.Size = New System.Drawing.Size(232, 168)
+        Me.List_verteilung.Size = New System.Drawing.Size(226, 168)
         Me.List_verteilung.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader6
         '
         Me.ColumnHeader6.Text = "Wärmeverteilung"
-        Me.ColumnHeader6.Width = 156
+        Me.ColumnHeader6.Width = 150
         '
         'ColumnHeader8
         '
@@ -1271,68 +1271,68 @@ Partial Public Class Form1
         '
         Me.Radio_fussbodenh.Location = New System.Drawing.Point(112, 0)
         Me.Radio_fussbodenh.Name = "Radio_fussbodenh"
-        Me.Radio_fussbodenh.Size = New System.Drawing.Size(124, 20)
+        Me.Radio_fussbodenh.Size = New System.Drawing.Size(114, 20)
         Me.Radio_fussbodenh.Text = "Fußbodenheizung"
         '
         'Check_verdeckt
         '
         Me.Check_verdeckt.Location = New System.Drawing.Point(0, 128)
         Me.Check_verdeckt.Name = "Check_verdeckt"
-        Me.Check_verdeckt.Size = New System.Drawing.Size(232, 20)
+        Me.Check_verdeckt.Size = New System.Drawing.Size(226, 20)
         Me.Check_verdeckt.Text = "Heizkörper verdeckt"
         '
         'txt_pkt_handrad
         '
-        Me.txt_pkt_handrad.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_handrad.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_handrad.Name = "txt_pkt_handrad"
         Me.txt_pkt_handrad.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_handrad.Visible = False
         '
         'txt_pkt_zeitprog
         '
-        Me.txt_pkt_zeitprog.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_zeitprog.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_zeitprog.Name = "txt_pkt_zeitprog"
         Me.txt_pkt_zeitprog.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_zeitprog.Visible = False
         '
         'txt_pkt_ventilneu
         '
-        Me.txt_pkt_ventilneu.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_ventilneu.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_ventilneu.Name = "txt_pkt_ventilneu"
         Me.txt_pkt_ventilneu.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_ventilneu.Visible = False
         '
         'txt_pkt_ohneCencer
         '
-        Me.txt_pkt_ohneCencer.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_ohneCencer.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_ohneCencer.Name = "txt_pkt_ohneCencer"
         Me.txt_pkt_ohneCencer.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_ohneCencer.Visible = False
         '
         'txt_pkt_handventil
         '
-        Me.txt_pkt_handventil.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_handventil.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_handventil.Name = "txt_pkt_handventil"
         Me.txt_pkt_handventil.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_handventil.Visible = False
         '
         'txt_pkt_fuss_zeitprog
         '
-        Me.txt_pkt_fuss_zeitprog.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_fuss_zeitprog.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_fuss_zeitprog.Name = "txt_pkt_fuss_zeitprog"
         Me.txt_pkt_fuss_zeitprog.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_fuss_zeitprog.Visible = False
         '
         'txt_pkt_einzelraumreg
         '
-        Me.txt_pkt_einzelraumreg.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_einzelraumreg.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_einzelraumreg.Name = "txt_pkt_einzelraumreg"
         Me.txt_pkt_einzelraumreg.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_einzelraumreg.Visible = False
         '
         'txt_pkt_ventilalt
         '
-        Me.txt_pkt_ventilalt.Location = New System.Drawing.Point(200, 240)
+        Me.txt_pkt_ventilalt.Location = New System.Drawing.Point(0, 240)
         Me.txt_pkt_ventilalt.Name = "txt_pkt_ventilalt"
         Me.txt_pkt_ventilalt.Size = New System.Drawing.Size(30, 20)
         Me.txt_pkt_ventilalt.Visible = False
@@ -1342,7 +1342,7 @@ Partial Public Class Form1
         Me.Panel2.BackColor = System.Drawing.Color.Gray
         Me.Panel2.Location = New System.Drawing.Point(0, 150)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(232, 1)
+        Me.Panel2.Size = New System.Drawing.Size(226, 1)
         '
         'List_Heizkoerper
         '
@@ -1357,13 +1357,13 @@ Partial Public Class Form1
         Me.List_Heizkoerper.CheckBoxes = True
         Me.List_Heizkoerper.Location = New System.Drawing.Point(0, 22)
         Me.List_Heizkoerper.Name = "List_Heizkoerper"
-        Me.List_Heizkoerper.Size = New System.Drawing.Size(232, 104)
+        Me.List_Heizkoerper.Size = New System.Drawing.Size(226, 104)
         Me.List_Heizkoerper.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader10
         '
         Me.ColumnHeader10.Text = "Heizkörperventile"
-        Me.ColumnHeader10.Width = 156
+        Me.ColumnHeader10.Width = 150
         '
         'ColumnHeader11
         '
@@ -1386,13 +1386,13 @@ Partial Public Class Form1
         Me.List_Fussbodenh.CheckBoxes = True
         Me.List_Fussbodenh.Location = New System.Drawing.Point(0, 154)
         Me.List_Fussbodenh.Name = "List_Fussbodenh"
-        Me.List_Fussbodenh.Size = New System.Drawing.Size(232, 72)
+        Me.List_Fussbodenh.Size = New System.Drawing.Size(226, 72)
         Me.List_Fussbodenh.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader13
         '
         Me.ColumnHeader13.Text = "Fußbodenheizung"
-        Me.ColumnHeader13.Width = 156
+        Me.ColumnHeader13.Width = 150
         '
         'ColumnHeader14
         '
@@ -1409,7 +1409,7 @@ Partial Public Class Form1
         Me.PictureBox3.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PictureBox3.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox3.Name = "PictureBox3"
-        Me.PictureBox3.Size = New System.Drawing.Size(232, 20)
+        Me.PictureBox3.Size = New System.Drawing.Size(210, 20)
         '
         'Panel9
         '
@@ -1419,7 +1419,7 @@ Partial Public Class Form1
         Me.Panel9.Controls.Add(Me.pic_geschosszahl)
         Me.Panel9.Location = New System.Drawing.Point(0, 20)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(110, 80)
+        Me.Panel9.Size = New System.Drawing.Size(100, 80)
         '
         'Panel10
         '
@@ -1427,61 +1427,61 @@ Partial Public Class Form1
         Me.Panel10.Controls.Add(Me.txt_ausw_waermesch)
         Me.Panel10.Controls.Add(Me.txt_ausw_geschosshoehe)
         Me.Panel10.Controls.Add(Me.txt_ausw_geschosszahl)
-        Me.Panel10.Location = New System.Drawing.Point(110, 20)
+        Me.Panel10.Location = New System.Drawing.Point(100, 20)
         Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(126, 80)
+        Me.Panel10.Size = New System.Drawing.Size(110, 80)
         '
         'pic_baujahr
         '
         Me.pic_baujahr.Location = New System.Drawing.Point(0, 0)
         Me.pic_baujahr.Name = "pic_baujahr"
-        Me.pic_baujahr.Size = New System.Drawing.Size(110, 20)
+        Me.pic_baujahr.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_baujahr
         '
         Me.txt_ausw_baujahr.Location = New System.Drawing.Point(0, 0)
         Me.txt_ausw_baujahr.Name = "txt_ausw_baujahr"
         Me.txt_ausw_baujahr.ReadOnly = True
-        Me.txt_ausw_baujahr.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_baujahr.Size = New System.Drawing.Size(110, 20)
         '
         'pic_waermesch
         '
         Me.pic_waermesch.Location = New System.Drawing.Point(0, 20)
         Me.pic_waermesch.Name = "pic_waermesch"
-        Me.pic_waermesch.Size = New System.Drawing.Size(110, 20)
+        Me.pic_waermesch.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_waermesch
         '
         Me.txt_ausw_waermesch.Location = New System.Drawing.Point(0, 20)
         Me.txt_ausw_waermesch.Name = "txt_ausw_waermesch"
         Me.txt_ausw_waermesch.ReadOnly = True
-        Me.txt_ausw_waermesch.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_waermesch.Size = New System.Drawing.Size(110, 20)
         '
         'pic_geschosshoehe
         '
         Me.pic_geschosshoehe.Location = New System.Drawing.Point(0, 40)
         Me.pic_geschosshoehe.Name = "pic_geschosshoehe"
-        Me.pic_geschosshoehe.Size = New System.Drawing.Size(110, 20)
+        Me.pic_geschosshoehe.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_geschosshoehe
         '
         Me.txt_ausw_geschosshoehe.Location = New System.Drawing.Point(0, 40)
         Me.txt_ausw_geschosshoehe.Name = "txt_ausw_geschosshoehe"
         Me.txt_ausw_geschosshoehe.ReadOnly = True
-        Me.txt_ausw_geschosshoehe.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_geschosshoehe.Size = New System.Drawing.Size(110, 20)
         '
         'pic_geschosszahl
         '
         Me.pic_geschosszahl.Location = New System.Drawing.Point(0, 60)
         Me.pic_geschosszahl.Name = "pic_geschosszahl"
-        Me.pic_geschosszahl.Size = New System.Drawing.Size(110, 20)
+        Me.pic_geschosszahl.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_geschosszahl
         '
         Me.txt_ausw_geschosszahl.Location = New System.Drawing.Point(0, 60)
         Me.txt_ausw_geschosszahl.Name = "txt_ausw_geschosszahl"
         Me.txt_ausw_geschosszahl.ReadOnly = True
-        Me.txt_ausw_geschosszahl.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_geschosszahl.Size = New System.Drawing.Size(110, 20)
         '
         'Panel11
         '
@@ -1490,69 +1490,69 @@ Partial Public Class Form1
         Me.Panel11.Controls.Add(Me.pic_wohneinheiten)
         Me.Panel11.Location = New System.Drawing.Point(0, 100)
         Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(110, 60)
+        Me.Panel11.Size = New System.Drawing.Size(100, 60)
         '
         'Panel12
         '
         Me.Panel12.Controls.Add(Me.txt_ausw_gebaeudeart)
         Me.Panel12.Controls.Add(Me.txt_ausw_flaeche)
         Me.Panel12.Controls.Add(Me.txt_ausw_wohneinh)
-        Me.Panel12.Location = New System.Drawing.Point(110, 100)
+        Me.Panel12.Location = New System.Drawing.Point(100, 100)
         Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(126, 60)
+        Me.Panel12.Size = New System.Drawing.Size(110, 60)
         '
         'pic_gebaeudeart
         '
         Me.pic_gebaeudeart.Location = New System.Drawing.Point(0, 0)
         Me.pic_gebaeudeart.Name = "pic_gebaeudeart"
-        Me.pic_gebaeudeart.Size = New System.Drawing.Size(110, 20)
+        Me.pic_gebaeudeart.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_gebaeudeart
         '
         Me.txt_ausw_gebaeudeart.Location = New System.Drawing.Point(0, 0)
         Me.txt_ausw_gebaeudeart.Name = "txt_ausw_gebaeudeart"
         Me.txt_ausw_gebaeudeart.ReadOnly = True
-        Me.txt_ausw_gebaeudeart.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_gebaeudeart.Size = New System.Drawing.Size(110, 20)
         '
         'pic_flaeche
         '
         Me.pic_flaeche.Location = New System.Drawing.Point(0, 20)
         Me.pic_flaeche.Name = "pic_flaeche"
-        Me.pic_flaeche.Size = New System.Drawing.Size(110, 20)
+        Me.pic_flaeche.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_flaeche
         '
         Me.txt_ausw_flaeche.Location = New System.Drawing.Point(0, 20)
         Me.txt_ausw_flaeche.Name = "txt_ausw_flaeche"
         Me.txt_ausw_flaeche.ReadOnly = True
-        Me.txt_ausw_flaeche.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_flaeche.Size = New System.Drawing.Size(110, 20)
         '
         'pic_wohneinheiten
         '
         Me.pic_wohneinheiten.Location = New System.Drawing.Point(0, 40)
         Me.pic_wohneinheiten.Name = "pic_wohneinheiten"
-        Me.pic_wohneinheiten.Size = New System.Drawing.Size(110, 20)
+        Me.pic_wohneinheiten.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_wohneinh
         '
         Me.txt_ausw_wohneinh.Location = New System.Drawing.Point(0, 40)
         Me.txt_ausw_wohneinh.Name = "txt_ausw_wohneinh"
         Me.txt_ausw_wohneinh.ReadOnly = True
-        Me.txt_ausw_wohneinh.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_wohneinh.Size = New System.Drawing.Size(110, 20)
         '
         'Panel3
         '
         Me.Panel3.BackColor = System.Drawing.Color.Gray
         Me.Panel3.Location = New System.Drawing.Point(0, 160)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(232, 2)
+        Me.Panel3.Size = New System.Drawing.Size(210, 2)
         '
         'PictureBox4
         '
         Me.PictureBox4.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PictureBox4.Location = New System.Drawing.Point(0, 162)
         Me.PictureBox4.Name = "PictureBox4"
-        Me.PictureBox4.Size = New System.Drawing.Size(232, 20)
+        Me.PictureBox4.Size = New System.Drawing.Size(210, 20)
         '
         'Panel15
         '
@@ -1562,7 +1562,7 @@ Partial Public Class Form1
         Me.Panel15.Controls.Add(Me.pic_Waermeleistung)
         Me.Panel15.Location = New System.Drawing.Point(0, 182)
         Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(110, 80)
+        Me.Panel15.Size = New System.Drawing.Size(100, 80)
         '
         'Panel14
         '
@@ -1570,61 +1570,61 @@ Partial Public Class Form1
         Me.Panel14.Controls.Add(Me.txt_ausw_errichtung)
         Me.Panel14.Controls.Add(Me.txt_ausw_brennstoff)
         Me.Panel14.Controls.Add(Me.txt_ausw_waermeleistung)
-        Me.Panel14.Location = New System.Drawing.Point(110, 182)
+        Me.Panel14.Location = New System.Drawing.Point(100, 182)
         Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(126, 80)
+        Me.Panel14.Size = New System.Drawing.Size(110, 80)
         '
         'pic_hersttypnr
         '
         Me.pic_hersttypnr.Location = New System.Drawing.Point(0, 0)
         Me.pic_hersttypnr.Name = "pic_hersttypnr"
-        Me.pic_hersttypnr.Size = New System.Drawing.Size(110, 20)
+        Me.pic_hersttypnr.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_hersttypnr
         '
         Me.txt_ausw_hersttypnr.Location = New System.Drawing.Point(0, 0)
         Me.txt_ausw_hersttypnr.Name = "txt_ausw_hersttypnr"
         Me.txt_ausw_hersttypnr.ReadOnly = True
-        Me.txt_ausw_hersttypnr.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_hersttypnr.Size = New System.Drawing.Size(110, 20)
         '
         'pic_errichtung
         '
         Me.pic_errichtung.Location = New System.Drawing.Point(0, 20)
         Me.pic_errichtung.Name = "pic_errichtung"
-        Me.pic_errichtung.Size = New System.Drawing.Size(110, 20)
+        Me.pic_errichtung.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_errichtung
         '
         Me.txt_ausw_errichtung.Location = New System.Drawing.Point(0, 20)
         Me.txt_ausw_errichtung.Name = "txt_ausw_errichtung"
         Me.txt_ausw_errichtung.ReadOnly = True
-        Me.txt_ausw_errichtung.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_errichtung.Size = New System.Drawing.Size(110, 20)
         '
         'pic_brennstoff
         '
         Me.pic_brennstoff.Location = New System.Drawing.Point(0, 40)
         Me.pic_brennstoff.Name = "pic_brennstoff"
-        Me.pic_brennstoff.Size = New System.Drawing.Size(110, 20)
+        Me.pic_brennstoff.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_brennstoff
         '
         Me.txt_ausw_brennstoff.Location = New System.Drawing.Point(0, 40)
         Me.txt_ausw_brennstoff.Name = "txt_ausw_brennstoff"
         Me.txt_ausw_brennstoff.ReadOnly = True
-        Me.txt_ausw_brennstoff.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_brennstoff.Size = New System.Drawing.Size(110, 20)
         '
         'pic_Waermeleistung
         '
         Me.pic_Waermeleistung.Location = New System.Drawing.Point(0, 60)
         Me.pic_Waermeleistung.Name = "pic_Waermeleistung"
-        Me.pic_Waermeleistung.Size = New System.Drawing.Size(110, 20)
+        Me.pic_Waermeleistung.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_waermeleistung
         '
         Me.txt_ausw_waermeleistung.Location = New System.Drawing.Point(0, 60)
         Me.txt_ausw_waermeleistung.Name = "txt_ausw_waermeleistung"
         Me.txt_ausw_waermeleistung.ReadOnly = True
-        Me.txt_ausw_waermeleistung.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_waermeleistung.Size = New System.Drawing.Size(110, 20)
         '
         'Panel13
         '
@@ -1633,69 +1633,69 @@ Partial Public Class Form1
         Me.Panel13.Controls.Add(Me.pic_anlagenart)
         Me.Panel13.Location = New System.Drawing.Point(0, 262)
         Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(110, 60)
+        Me.Panel13.Size = New System.Drawing.Size(100, 60)
         '
         'Panel16
         '
         Me.Panel16.Controls.Add(Me.txt_ausw_feuerstaettenart)
         Me.Panel16.Controls.Add(Me.txt_ausw_betriebsweise)
         Me.Panel16.Controls.Add(Me.txt_ausw_anlagenart)
-        Me.Panel16.Location = New System.Drawing.Point(110, 262)
+        Me.Panel16.Location = New System.Drawing.Point(100, 262)
         Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(126, 60)
+        Me.Panel16.Size = New System.Drawing.Size(110, 60)
         '
         'pic_feuerstaettenart
         '
         Me.pic_feuerstaettenart.Location = New System.Drawing.Point(0, 0)
         Me.pic_feuerstaettenart.Name = "pic_feuerstaettenart"
-        Me.pic_feuerstaettenart.Size = New System.Drawing.Size(110, 20)
+        Me.pic_feuerstaettenart.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_feuerstaettenart
         '
         Me.txt_ausw_feuerstaettenart.Location = New System.Drawing.Point(0, 0)
         Me.txt_ausw_feuerstaettenart.Name = "txt_ausw_feuerstaettenart"
         Me.txt_ausw_feuerstaettenart.ReadOnly = True
-        Me.txt_ausw_feuerstaettenart.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_feuerstaettenart.Size = New System.Drawing.Size(110, 20)
         '
         'pic_betriebsweise
         '
         Me.pic_betriebsweise.Location = New System.Drawing.Point(0, 20)
         Me.pic_betriebsweise.Name = "pic_betriebsweise"
-        Me.pic_betriebsweise.Size = New System.Drawing.Size(110, 20)
+        Me.pic_betriebsweise.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_betriebsweise
         '
         Me.txt_ausw_betriebsweise.Location = New System.Drawing.Point(0, 20)
         Me.txt_ausw_betriebsweise.Name = "txt_ausw_betriebsweise"
         Me.txt_ausw_betriebsweise.ReadOnly = True
-        Me.txt_ausw_betriebsweise.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_betriebsweise.Size = New System.Drawing.Size(110, 20)
         '
         'pic_anlagenart
         '
         Me.pic_anlagenart.Location = New System.Drawing.Point(0, 40)
         Me.pic_anlagenart.Name = "pic_anlagenart"
-        Me.pic_anlagenart.Size = New System.Drawing.Size(110, 20)
+        Me.pic_anlagenart.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_anlagenart
         '
         Me.txt_ausw_anlagenart.Location = New System.Drawing.Point(0, 40)
         Me.txt_ausw_anlagenart.Name = "txt_ausw_anlagenart"
         Me.txt_ausw_anlagenart.ReadOnly = True
-        Me.txt_ausw_anlagenart.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_anlagenart.Size = New System.Drawing.Size(110, 20)
         '
         'Panel7
         '
         Me.Panel7.BackColor = System.Drawing.Color.Gray
         Me.Panel7.Location = New System.Drawing.Point(0, 322)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(232, 2)
+        Me.Panel7.Size = New System.Drawing.Size(210, 2)
         '
         'PictureBox5
         '
         Me.PictureBox5.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PictureBox5.Location = New System.Drawing.Point(0, 324)
         Me.PictureBox5.Name = "PictureBox5"
-        Me.PictureBox5.Size = New System.Drawing.Size(232, 20)
+        Me.PictureBox5.Size = New System.Drawing.Size(210, 20)
         '
         'Panel4
         '
@@ -1705,7 +1705,7 @@ Partial Public Class Form1
         Me.Panel4.Controls.Add(Me.pic_pkt_gesamt)
         Me.Panel4.Location = New System.Drawing.Point(0, 344)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(110, 80)
+        Me.Panel4.Size = New System.Drawing.Size(100, 80)
         '
         'Panel8
         '
@@ -1713,61 +1713,61 @@ Partial Public Class Form1
         Me.Panel8.Controls.Add(Me.txt_ausw_pkt_waermevert)
         Me.Panel8.Controls.Add(Me.txt_ausw_pkt_waermeueberg)
         Me.Panel8.Controls.Add(Me.txt_ausw_pkt_gesamt)
-        Me.Panel8.Location = New System.Drawing.Point(110, 344)
+        Me.Panel8.Location = New System.Drawing.Point(100, 344)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(126, 80)
+        Me.Panel8.Size = New System.Drawing.Size(110, 80)
         '
         'pic_pkt_waermeerz
         '
         Me.pic_pkt_waermeerz.Location = New System.Drawing.Point(0, 0)
         Me.pic_pkt_waermeerz.Name = "pic_pkt_waermeerz"
-        Me.pic_pkt_waermeerz.Size = New System.Drawing.Size(110, 20)
+        Me.pic_pkt_waermeerz.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_pkt_waermeerz
         '
         Me.txt_ausw_pkt_waermeerz.Location = New System.Drawing.Point(0, 0)
         Me.txt_ausw_pkt_waermeerz.Name = "txt_ausw_pkt_waermeerz"
         Me.txt_ausw_pkt_waermeerz.ReadOnly = True
-        Me.txt_ausw_pkt_waermeerz.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_pkt_waermeerz.Size = New System.Drawing.Size(110, 20)
         '
         'pic_pkt_waermevert
         '
         Me.pic_pkt_waermevert.Location = New System.Drawing.Point(0, 20)
         Me.pic_pkt_waermevert.Name = "pic_pkt_waermevert"
-        Me.pic_pkt_waermevert.Size = New System.Drawing.Size(110, 20)
+        Me.pic_pkt_waermevert.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_pkt_waermevert
         '
         Me.txt_ausw_pkt_waermevert.Location = New System.Drawing.Point(0, 20)
         Me.txt_ausw_pkt_waermevert.Name = "txt_ausw_pkt_waermevert"
         Me.txt_ausw_pkt_waermevert.ReadOnly = True
-        Me.txt_ausw_pkt_waermevert.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_pkt_waermevert.Size = New System.Drawing.Size(110, 20)
         '
         'pic_pkt_waermeueberg
         '
         Me.pic_pkt_waermeueberg.Location = New System.Drawing.Point(0, 40)
         Me.pic_pkt_waermeueberg.Name = "pic_pkt_waermeueberg"
-        Me.pic_pkt_waermeueberg.Size = New System.Drawing.Size(110, 20)
+        Me.pic_pkt_waermeueberg.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_pkt_waermeueberg
         '
         Me.txt_ausw_pkt_waermeueberg.Location = New System.Drawing.Point(0, 40)
         Me.txt_ausw_pkt_waermeueberg.Name = "txt_ausw_pkt_waermeueberg"
         Me.txt_ausw_pkt_waermeueberg.ReadOnly = True
-        Me.txt_ausw_pkt_waermeueberg.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_pkt_waermeueberg.Size = New System.Drawing.Size(110, 20)
         '
         'pic_pkt_gesamt
         '
         Me.pic_pkt_gesamt.Location = New System.Drawing.Point(0, 60)
         Me.pic_pkt_gesamt.Name = "pic_pkt_gesamt"
-        Me.pic_pkt_gesamt.Size = New System.Drawing.Size(110, 20)
+        Me.pic_pkt_gesamt.Size = New System.Drawing.Size(100, 20)
         '
         'txt_ausw_pkt_gesamt
         '
         Me.txt_ausw_pkt_gesamt.Location = New System.Drawing.Point(0, 60)
         Me.txt_ausw_pkt_gesamt.Name = "txt_ausw_pkt_gesamt"
         Me.txt_ausw_pkt_gesamt.ReadOnly = True
-        Me.txt_ausw_pkt_gesamt.Size = New System.Drawing.Size(126, 20)
+        Me.txt_ausw_pkt_gesamt.Size = New System.Drawing.Size(110, 20)
         '
         'Panel5
         '
@@ -1777,7 +1777,7 @@ Partial Public Class Form1
         Me.Panel5.Controls.Add(Me.Label2)
         Me.Panel5.Location = New System.Drawing.Point(4, 428)
         Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(228, 40)
+        Me.Panel5.Size = New System.Drawing.Size(202, 40)
         '
         'Pic_pfeil
         '
@@ -1791,7 +1791,7 @@ Partial Public Class Form1
         Me.Pic_leiste.BackColor = System.Drawing.Color.YellowGreen
         Me.Pic_leiste.Location = New System.Drawing.Point(0, 0)
         Me.Pic_leiste.Name = "Pic_leiste"
-        Me.Pic_leiste.Size = New System.Drawing.Size(228, 12)
+        Me.Pic_leiste.Size = New System.Drawing.Size(202, 12)
         '
         'Label1
         '
@@ -1802,7 +1802,7 @@ Partial Public Class Form1
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(190, 22)
+        Me.Label2.Location = New System.Drawing.Point(164, 22)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(38, 16)
         Me.Label2.Text = "100"
@@ -1813,311 +1813,311 @@ Partial Public Class Form1
         Me.Panel6.BackColor = System.Drawing.Color.Gray
         Me.Panel6.Location = New System.Drawing.Point(0, 470)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(232, 2)
+        Me.Panel6.Size = New System.Drawing.Size(210, 2)
         '
         'PictureBox6
         '
         Me.PictureBox6.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PictureBox6.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox6.Name = "PictureBox6"
-        Me.PictureBox6.Size = New System.Drawing.Size(232, 22)
+        Me.PictureBox6.Size = New System.Drawing.Size(210, 22)
         '
         'Panel17
         '
         Me.Panel17.Controls.Add(Me.pnl_bewertung)
         Me.Panel17.Controls.Add(Me.pnl_ermittelt)
         Me.Panel17.Controls.Add(Me.pic_ausw_pkt_moegl)
-        Me.Panel17.Location = New System.Drawing.Point(0, 22)
+        Me.Panel17.Location = New System.Drawing.Point(0, 0)
         Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(232, 70)
+        Me.Panel17.Size = New System.Drawing.Size(210, 70)
         '
         'pnl_bewertung
         '
         Me.pnl_bewertung.Location = New System.Drawing.Point(0, 0)
         Me.pnl_bewertung.Name = "pnl_bewertung"
-        Me.pnl_bewertung.Size = New System.Drawing.Size(92, 70)
+        Me.pnl_bewertung.Size = New System.Drawing.Size(90, 70)
         '
         'pnl_ermittelt
         '
-        Me.pnl_ermittelt.Location = New System.Drawing.Point(92, 0)
+        Me.pnl_ermittelt.Location = New System.Drawing.Point(90, 0)
         Me.pnl_ermittelt.Name = "pnl_ermittelt"
-        Me.pnl_ermittelt.Size = New System.Drawing.Size(68, 70)
+        Me.pnl_ermittelt.Size = New System.Drawing.Size(50, 70)
         '
         'pic_ausw_pkt_moegl
         '
-        Me.pic_ausw_pkt_moegl.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_moegl.Location = New System.Drawing.Point(140, 28)
         Me.pic_ausw_pkt_moegl.Name = "pic_ausw_pkt_moegl"
-        Me.pic_ausw_pkt_moegl.Size = New System.Drawing.Size(72, 70)
+        Me.pic_ausw_pkt_moegl.Size = New System.Drawing.Size(70, 42)
         '
         'Panel18
         '
         Me.Panel18.Controls.Add(Me.TextBox1)
         Me.Panel18.Controls.Add(Me.txt_ausw_pkt_abgas)
         Me.Panel18.Controls.Add(Me.pic_ausw_pkt_abgas)
-        Me.Panel18.Location = New System.Drawing.Point(0, 92)
+        Me.Panel18.Location = New System.Drawing.Point(0, 70)
         Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(232, 20)
+        Me.Panel18.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox1
         '
         Me.TextBox1.Location = New System.Drawing.Point(0, 0)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(90, 20)
         Me.TextBox1.Text = "Abgasverlust"
         '
         'txt_ausw_pkt_abgas
         '
-        Me.txt_ausw_pkt_abgas.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_abgas.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_abgas.Name = "txt_ausw_pkt_abgas"
         Me.txt_ausw_pkt_abgas.ReadOnly = True
-        Me.txt_ausw_pkt_abgas.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_abgas.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_abgas
         '
-        Me.pic_ausw_pkt_abgas.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_abgas.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_abgas.Name = "pic_ausw_pkt_abgas"
-        Me.pic_ausw_pkt_abgas.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_abgas.Size = New System.Drawing.Size(70, 20)
         '
         'Panel19
         '
         Me.Panel19.Controls.Add(Me.TextBox4)
         Me.Panel19.Controls.Add(Me.txt_ausw_pkt_oberfl)
         Me.Panel19.Controls.Add(Me.pic_ausw_pkt_oberfl)
-        Me.Panel19.Location = New System.Drawing.Point(0, 112)
+        Me.Panel19.Location = New System.Drawing.Point(0, 90)
         Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(232, 20)
+        Me.Panel19.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox4
         '
         Me.TextBox4.Location = New System.Drawing.Point(0, 0)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.ReadOnly = True
-        Me.TextBox4.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox4.Size = New System.Drawing.Size(90, 20)
         Me.TextBox4.Text = "Oberflächenverlust"
         '
         'txt_ausw_pkt_oberfl
         '
-        Me.txt_ausw_pkt_oberfl.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_oberfl.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_oberfl.Name = "txt_ausw_pkt_oberfl"
         Me.txt_ausw_pkt_oberfl.ReadOnly = True
-        Me.txt_ausw_pkt_oberfl.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_oberfl.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_oberfl
         '
-        Me.pic_ausw_pkt_oberfl.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_oberfl.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_oberfl.Name = "pic_ausw_pkt_oberfl"
-        Me.pic_ausw_pkt_oberfl.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_oberfl.Size = New System.Drawing.Size(70, 20)
         '
         'Panel20
         '
         Me.Panel20.Controls.Add(Me.TextBox6)
         Me.Panel20.Controls.Add(Me.txt_ausw_pkt_vent)
         Me.Panel20.Controls.Add(Me.pic_ausw_pkt_vent)
-        Me.Panel20.Location = New System.Drawing.Point(0, 132)
+        Me.Panel20.Location = New System.Drawing.Point(0, 110)
         Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(232, 20)
+        Me.Panel20.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox6
         '
         Me.TextBox6.Location = New System.Drawing.Point(0, 0)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.ReadOnly = True
-        Me.TextBox6.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox6.Size = New System.Drawing.Size(90, 20)
         Me.TextBox6.Text = "Ventilationsverlust"
         '
         'txt_ausw_pkt_vent
         '
-        Me.txt_ausw_pkt_vent.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_vent.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_vent.Name = "txt_ausw_pkt_vent"
         Me.txt_ausw_pkt_vent.ReadOnly = True
-        Me.txt_ausw_pkt_vent.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_vent.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_vent
         '
-        Me.pic_ausw_pkt_vent.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_vent.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_vent.Name = "pic_ausw_pkt_vent"
-        Me.pic_ausw_pkt_vent.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_vent.Size = New System.Drawing.Size(70, 20)
         '
         'Panel21
         '
         Me.Panel21.Controls.Add(Me.TextBox8)
         Me.Panel21.Controls.Add(Me.txt_ausw_pkt_brennw)
         Me.Panel21.Controls.Add(Me.pic_ausw_pkt_brennw)
-        Me.Panel21.Location = New System.Drawing.Point(0, 152)
+        Me.Panel21.Location = New System.Drawing.Point(0, 130)
         Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(232, 20)
+        Me.Panel21.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox8
         '
         Me.TextBox8.Location = New System.Drawing.Point(0, 0)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.ReadOnly = True
-        Me.TextBox8.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox8.Size = New System.Drawing.Size(90, 20)
         Me.TextBox8.Text = "Brennwertnutzung"
         '
         'txt_ausw_pkt_brennw
         '
-        Me.txt_ausw_pkt_brennw.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_brennw.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_brennw.Name = "txt_ausw_pkt_brennw"
         Me.txt_ausw_pkt_brennw.ReadOnly = True
-        Me.txt_ausw_pkt_brennw.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_brennw.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_brennw
         '
-        Me.pic_ausw_pkt_brennw.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_brennw.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_brennw.Name = "pic_ausw_pkt_brennw"
-        Me.pic_ausw_pkt_brennw.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_brennw.Size = New System.Drawing.Size(70, 20)
         '
         'Panel22
         '
         Me.Panel22.Controls.Add(Me.TextBox10)
         Me.Panel22.Controls.Add(Me.txt_ausw_pkt_kesseldim)
         Me.Panel22.Controls.Add(Me.pic_ausw_pkt_kesseldim)
-        Me.Panel22.Location = New System.Drawing.Point(0, 172)
+        Me.Panel22.Location = New System.Drawing.Point(0, 150)
         Me.Panel22.Name = "Panel22"
-        Me.Panel22.Size = New System.Drawing.Size(232, 20)
+        Me.Panel22.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox10
         '
         Me.TextBox10.Location = New System.Drawing.Point(0, 0)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True
-        Me.TextBox10.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox10.Size = New System.Drawing.Size(90, 20)
         Me.TextBox10.Text = "Kesseldimension."
         '
         'txt_ausw_pkt_kesseldim
         '
-        Me.txt_ausw_pkt_kesseldim.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_kesseldim.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_kesseldim.Name = "txt_ausw_pkt_kesseldim"
         Me.txt_ausw_pkt_kesseldim.ReadOnly = True
-        Me.txt_ausw_pkt_kesseldim.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_kesseldim.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_kesseldim
         '
-        Me.pic_ausw_pkt_kesseldim.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_kesseldim.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_kesseldim.Name = "pic_ausw_pkt_kesseldim"
-        Me.pic_ausw_pkt_kesseldim.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_kesseldim.Size = New System.Drawing.Size(70, 20)
         '
         'Panel23
         '
         Me.Panel23.Controls.Add(Me.TextBox11)
         Me.Panel23.Controls.Add(Me.TextBox12)
         Me.Panel23.Controls.Add(Me.PictureBox12)
-        Me.Panel23.Location = New System.Drawing.Point(0, 192)
+        Me.Panel23.Location = New System.Drawing.Point(0, 170)
         Me.Panel23.Name = "Panel23"
-        Me.Panel23.Size = New System.Drawing.Size(232, 20)
+        Me.Panel23.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox11
         '
         Me.TextBox11.Location = New System.Drawing.Point(0, 0)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.ReadOnly = True
-        Me.TextBox11.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox11.Size = New System.Drawing.Size(90, 20)
         Me.TextBox11.Text = "Regelung:"
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(92, 0)
+        Me.TextBox12.Location = New System.Drawing.Point(90, 0)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.ReadOnly = True
-        Me.TextBox12.Size = New System.Drawing.Size(68, 20)
+        Me.TextBox12.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox12
         '
-        Me.PictureBox12.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox12.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox12.Name = "PictureBox12"
-        Me.PictureBox12.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox12.Size = New System.Drawing.Size(70, 20)
         '
         'Panel24
         '
         Me.Panel24.Controls.Add(Me.TextBox14)
         Me.Panel24.Controls.Add(Me.txt_ausw_pkt_ungeregelt)
         Me.Panel24.Controls.Add(Me.pic_ausw_pkt_ungeregelt)
-        Me.Panel24.Location = New System.Drawing.Point(0, 212)
+        Me.Panel24.Location = New System.Drawing.Point(0, 190)
         Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(232, 20)
+        Me.Panel24.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox14
         '
         Me.TextBox14.Location = New System.Drawing.Point(0, 0)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.ReadOnly = True
-        Me.TextBox14.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox14.Size = New System.Drawing.Size(90, 20)
         Me.TextBox14.Text = "ungeregelt"
         '
         'txt_ausw_pkt_ungeregelt
         '
-        Me.txt_ausw_pkt_ungeregelt.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_ungeregelt.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_ungeregelt.Name = "txt_ausw_pkt_ungeregelt"
         Me.txt_ausw_pkt_ungeregelt.ReadOnly = True
-        Me.txt_ausw_pkt_ungeregelt.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_ungeregelt.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_ungeregelt
         '
-        Me.pic_ausw_pkt_ungeregelt.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_ungeregelt.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_ungeregelt.Name = "pic_ausw_pkt_ungeregelt"
-        Me.pic_ausw_pkt_ungeregelt.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_ungeregelt.Size = New System.Drawing.Size(70, 20)
         '
         'Panel25
         '
         Me.Panel25.Controls.Add(Me.TextBox16)
         Me.Panel25.Controls.Add(Me.txt_ausw_pkt_raumtherm)
         Me.Panel25.Controls.Add(Me.pic_ausw_pkt_geregelt)
-        Me.Panel25.Location = New System.Drawing.Point(0, 232)
+        Me.Panel25.Location = New System.Drawing.Point(0, 210)
         Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(232, 20)
+        Me.Panel25.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox16
         '
         Me.TextBox16.Location = New System.Drawing.Point(0, 0)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True
-        Me.TextBox16.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox16.Size = New System.Drawing.Size(90, 20)
         Me.TextBox16.Text = "Raumthermostat"
         '
         'txt_ausw_pkt_raumtherm
         '
-        Me.txt_ausw_pkt_raumtherm.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_raumtherm.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_raumtherm.Name = "txt_ausw_pkt_raumtherm"
         Me.txt_ausw_pkt_raumtherm.ReadOnly = True
-        Me.txt_ausw_pkt_raumtherm.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_raumtherm.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_geregelt
         '
-        Me.pic_ausw_pkt_geregelt.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_geregelt.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_geregelt.Name = "pic_ausw_pkt_geregelt"
-        Me.pic_ausw_pkt_geregelt.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_geregelt.Size = New System.Drawing.Size(70, 20)
         '
         'Panel26
         '
         Me.Panel26.Controls.Add(Me.TextBox18)
         Me.Panel26.Controls.Add(Me.txt_ausw_pkt_witterungsg)
         Me.Panel26.Controls.Add(Me.pic_ausw_pkt_witterungsg)
-        Me.Panel26.Location = New System.Drawing.Point(0, 252)
+        Me.Panel26.Location = New System.Drawing.Point(0, 230)
         Me.Panel26.Name = "Panel26"
-        Me.Panel26.Size = New System.Drawing.Size(232, 20)
+        Me.Panel26.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox18
         '
         Me.TextBox18.Location = New System.Drawing.Point(0, 0)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.ReadOnly = True
-        Me.TextBox18.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox18.Size = New System.Drawing.Size(90, 20)
         Me.TextBox18.Text = "witterungsgeführt"
         '
         'txt_ausw_pkt_witterungsg
         '
-        Me.txt_ausw_pkt_witterungsg.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_witterungsg.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_witterungsg.Name = "txt_ausw_pkt_witterungsg"
         Me.txt_ausw_pkt_witterungsg.ReadOnly = True
-        Me.txt_ausw_pkt_witterungsg.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_witterungsg.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_witterungsg
         '
-        Me.pic_ausw_pkt_witterungsg.Location = New System.Drawing.Point(160, 0)
+        Me.pic_ausw_pkt_witterungsg.Location = New System.Drawing.Point(140, 0)
         Me.pic_ausw_pkt_witterungsg.Name = "pic_ausw_pkt_witterungsg"
-        Me.pic_ausw_pkt_witterungsg.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_witterungsg.Size = New System.Drawing.Size(70, 20)
         '
         'Panel27
         '
@@ -2125,55 +2125,55 @@ Partial Public Class Form1
         Me.Panel27.Controls.Add(Me.pic_ausw_zwischens)
         Me.Panel27.Controls.Add(Me.pic_ausw_pkt_gesamt)
         Me.Panel27.Controls.Add(Me.pic_ausw_pkt_max)
-        Me.Panel27.Location = New System.Drawing.Point(0, 272)
+        Me.Panel27.Location = New System.Drawing.Point(0, 250)
         Me.Panel27.Name = "Panel27"
-        Me.Panel27.Size = New System.Drawing.Size(232, 21)
+        Me.Panel27.Size = New System.Drawing.Size(210, 21)
         '
         'PictureBox16
         '
         Me.PictureBox16.BackColor = System.Drawing.Color.Black
         Me.PictureBox16.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox16.Name = "PictureBox16"
-        Me.PictureBox16.Size = New System.Drawing.Size(232, 1)
+        Me.PictureBox16.Size = New System.Drawing.Size(210, 1)
         '
         'pic_ausw_zwischens
         '
         Me.pic_ausw_zwischens.Location = New System.Drawing.Point(0, 1)
         Me.pic_ausw_zwischens.Name = "pic_ausw_zwischens"
-        Me.pic_ausw_zwischens.Size = New System.Drawing.Size(92, 20)
+        Me.pic_ausw_zwischens.Size = New System.Drawing.Size(90, 20)
         '
         'pic_ausw_pkt_gesamt
         '
-        Me.pic_ausw_pkt_gesamt.Location = New System.Drawing.Point(92, 1)
+        Me.pic_ausw_pkt_gesamt.Location = New System.Drawing.Point(90, 1)
         Me.pic_ausw_pkt_gesamt.Name = "pic_ausw_pkt_gesamt"
-        Me.pic_ausw_pkt_gesamt.Size = New System.Drawing.Size(68, 20)
+        Me.pic_ausw_pkt_gesamt.Size = New System.Drawing.Size(50, 20)
         '
         'pic_ausw_pkt_max
         '
-        Me.pic_ausw_pkt_max.Location = New System.Drawing.Point(160, 1)
+        Me.pic_ausw_pkt_max.Location = New System.Drawing.Point(140, 1)
         Me.pic_ausw_pkt_max.Name = "pic_ausw_pkt_max"
-        Me.pic_ausw_pkt_max.Size = New System.Drawing.Size(72, 20)
+        Me.pic_ausw_pkt_max.Size = New System.Drawing.Size(70, 20)
         '
         'Panel28
         '
         Me.Panel28.Controls.Add(Me.PictureBox7)
         Me.Panel28.Location = New System.Drawing.Point(0, 0)
         Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(232, 22)
+        Me.Panel28.Size = New System.Drawing.Size(210, 22)
         '
         'PictureBox7
         '
         Me.PictureBox7.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PictureBox7.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox7.Name = "PictureBox7"
-        Me.PictureBox7.Size = New System.Drawing.Size(232, 22)
+        Me.PictureBox7.Size = New System.Drawing.Size(210, 22)
         '
         'Panel29
         '
         Me.Panel29.BackColor = System.Drawing.Color.Gray
         Me.Panel29.Location = New System.Drawing.Point(0, 22)
         Me.Panel29.Name = "Panel29"
-        Me.Panel29.Size = New System.Drawing.Size(232, 2)
+        Me.Panel29.Size = New System.Drawing.Size(210, 2)
         '
         'Panel30
         '
@@ -2182,28 +2182,28 @@ Partial Public Class Form1
         Me.Panel30.Controls.Add(Me.PictureBox14)
         Me.Panel30.Location = New System.Drawing.Point(0, 24)
         Me.Panel30.Name = "Panel30"
-        Me.Panel30.Size = New System.Drawing.Size(232, 20)
+        Me.Panel30.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox3
         '
         Me.TextBox3.Location = New System.Drawing.Point(0, 0)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.ReadOnly = True
-        Me.TextBox3.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox3.Size = New System.Drawing.Size(90, 20)
         Me.TextBox3.Text = "Hydraulik"
         '
         'txt_ausw_pkt_hydraulisch
         '
-        Me.txt_ausw_pkt_hydraulisch.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_hydraulisch.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_hydraulisch.Name = "txt_ausw_pkt_hydraulisch"
         Me.txt_ausw_pkt_hydraulisch.ReadOnly = True
-        Me.txt_ausw_pkt_hydraulisch.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_hydraulisch.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox14
         '
-        Me.PictureBox14.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox14.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox14.Name = "PictureBox14"
-        Me.PictureBox14.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox14.Size = New System.Drawing.Size(70, 20)
         '
         'Panel31
         '
@@ -2212,28 +2212,28 @@ Partial Public Class Form1
         Me.Panel31.Controls.Add(Me.PictureBox15)
         Me.Panel31.Location = New System.Drawing.Point(0, 44)
         Me.Panel31.Name = "Panel31"
-        Me.Panel31.Size = New System.Drawing.Size(232, 20)
+        Me.Panel31.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox5
         '
         Me.TextBox5.Location = New System.Drawing.Point(0, 0)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.ReadOnly = True
-        Me.TextBox5.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox5.Size = New System.Drawing.Size(90, 20)
         Me.TextBox5.Text = "Pumpe:"
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(92, 0)
+        Me.TextBox7.Location = New System.Drawing.Point(90, 0)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.ReadOnly = True
-        Me.TextBox7.Size = New System.Drawing.Size(68, 20)
+        Me.TextBox7.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox15
         '
-        Me.PictureBox15.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox15.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox15.Name = "PictureBox15"
-        Me.PictureBox15.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox15.Size = New System.Drawing.Size(70, 20)
         '
         'Panel32
         '
@@ -2242,28 +2242,28 @@ Partial Public Class Form1
         Me.Panel32.Controls.Add(Me.PictureBox17)
         Me.Panel32.Location = New System.Drawing.Point(0, 64)
         Me.Panel32.Name = "Panel32"
-        Me.Panel32.Size = New System.Drawing.Size(232, 20)
+        Me.Panel32.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox13
         '
         Me.TextBox13.Location = New System.Drawing.Point(0, 0)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.ReadOnly = True
-        Me.TextBox13.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox13.Size = New System.Drawing.Size(90, 20)
         Me.TextBox13.Text = "ungereg. überdim."
         '
         'txt_ausw_pkt_ungereg_ueberdim
         '
-        Me.txt_ausw_pkt_ungereg_ueberdim.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_ungereg_ueberdim.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_ungereg_ueberdim.Name = "txt_ausw_pkt_ungereg_ueberdim"
         Me.txt_ausw_pkt_ungereg_ueberdim.ReadOnly = True
-        Me.txt_ausw_pkt_ungereg_ueberdim.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_ungereg_ueberdim.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox17
         '
-        Me.PictureBox17.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox17.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox17.Name = "PictureBox17"
-        Me.PictureBox17.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox17.Size = New System.Drawing.Size(70, 20)
         '
         'Panel33
         '
@@ -2272,28 +2272,28 @@ Partial Public Class Form1
         Me.Panel33.Controls.Add(Me.PictureBox18)
         Me.Panel33.Location = New System.Drawing.Point(0, 84)
         Me.Panel33.Name = "Panel33"
-        Me.Panel33.Size = New System.Drawing.Size(232, 20)
+        Me.Panel33.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox17
         '
         Me.TextBox17.Location = New System.Drawing.Point(0, 0)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.ReadOnly = True
-        Me.TextBox17.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox17.Size = New System.Drawing.Size(90, 20)
         Me.TextBox17.Text = "ungereg. richtig"
         '
         'txt_ausw_pkt_unger_richtig
         '
-        Me.txt_ausw_pkt_unger_richtig.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_unger_richtig.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_unger_richtig.Name = "txt_ausw_pkt_unger_richtig"
         Me.txt_ausw_pkt_unger_richtig.ReadOnly = True
-        Me.txt_ausw_pkt_unger_richtig.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_unger_richtig.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox18
         '
-        Me.PictureBox18.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox18.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox18.Name = "PictureBox18"
-        Me.PictureBox18.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox18.Size = New System.Drawing.Size(70, 20)
         '
         'Panel34
         '
@@ -2302,28 +2302,28 @@ Partial Public Class Form1
         Me.Panel34.Controls.Add(Me.PictureBox19)
         Me.Panel34.Location = New System.Drawing.Point(0, 104)
         Me.Panel34.Name = "Panel34"
-        Me.Panel34.Size = New System.Drawing.Size(232, 20)
+        Me.Panel34.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox20
         '
         Me.TextBox20.Location = New System.Drawing.Point(0, 0)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.ReadOnly = True
-        Me.TextBox20.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox20.Size = New System.Drawing.Size(90, 20)
         Me.TextBox20.Text = "geregelt zu hoch"
         '
         'txt_ausw_pkt_gereg_zuhoch
         '
-        Me.txt_ausw_pkt_gereg_zuhoch.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_gereg_zuhoch.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_gereg_zuhoch.Name = "txt_ausw_pkt_gereg_zuhoch"
         Me.txt_ausw_pkt_gereg_zuhoch.ReadOnly = True
-        Me.txt_ausw_pkt_gereg_zuhoch.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_gereg_zuhoch.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox19
         '
-        Me.PictureBox19.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox19.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox19.Name = "PictureBox19"
-        Me.PictureBox19.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox19.Size = New System.Drawing.Size(70, 20)
         '
         'Panel35
         '
@@ -2332,28 +2332,28 @@ Partial Public Class Form1
         Me.Panel35.Controls.Add(Me.PictureBox20)
         Me.Panel35.Location = New System.Drawing.Point(0, 124)
         Me.Panel35.Name = "Panel35"
-        Me.Panel35.Size = New System.Drawing.Size(232, 20)
+        Me.Panel35.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox22
         '
         Me.TextBox22.Location = New System.Drawing.Point(0, 0)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.ReadOnly = True
-        Me.TextBox22.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox22.Size = New System.Drawing.Size(90, 20)
         Me.TextBox22.Text = "geregelt korrekt"
         '
         'txt_ausw_pkt_gereg_korrekt
         '
-        Me.txt_ausw_pkt_gereg_korrekt.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_gereg_korrekt.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_gereg_korrekt.Name = "txt_ausw_pkt_gereg_korrekt"
         Me.txt_ausw_pkt_gereg_korrekt.ReadOnly = True
-        Me.txt_ausw_pkt_gereg_korrekt.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_gereg_korrekt.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox20
         '
-        Me.PictureBox20.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox20.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox20.Name = "PictureBox20"
-        Me.PictureBox20.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox20.Size = New System.Drawing.Size(70, 20)
         '
         'Panel36
         '
@@ -2362,28 +2362,28 @@ Partial Public Class Form1
         Me.Panel36.Controls.Add(Me.PictureBox21)
         Me.Panel36.Location = New System.Drawing.Point(0, 144)
         Me.Panel36.Name = "Panel36"
-        Me.Panel36.Size = New System.Drawing.Size(232, 20)
+        Me.Panel36.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox23
         '
         Me.TextBox23.Location = New System.Drawing.Point(0, 0)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.ReadOnly = True
-        Me.TextBox23.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox23.Size = New System.Drawing.Size(90, 20)
         Me.TextBox23.Text = "Dämmung:"
         '
         'TextBox24
         '
-        Me.TextBox24.Location = New System.Drawing.Point(92, 0)
+        Me.TextBox24.Location = New System.Drawing.Point(90, 0)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.ReadOnly = True
-        Me.TextBox24.Size = New System.Drawing.Size(68, 20)
+        Me.TextBox24.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox21
         '
-        Me.PictureBox21.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox21.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox21.Name = "PictureBox21"
-        Me.PictureBox21.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox21.Size = New System.Drawing.Size(70, 20)
         '
         'Panel37
         '
@@ -2392,28 +2392,28 @@ Partial Public Class Form1
         Me.Panel37.Controls.Add(Me.PictureBox22)
         Me.Panel37.Location = New System.Drawing.Point(0, 164)
         Me.Panel37.Name = "Panel37"
-        Me.Panel37.Size = New System.Drawing.Size(232, 20)
+        Me.Panel37.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox26
         '
         Me.TextBox26.Location = New System.Drawing.Point(0, 0)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.ReadOnly = True
-        Me.TextBox26.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox26.Size = New System.Drawing.Size(90, 20)
         Me.TextBox26.Text = "ungedämmt"
         '
         'txt_ausw_pkt_ungedaemmt
         '
-        Me.txt_ausw_pkt_ungedaemmt.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_ungedaemmt.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_ungedaemmt.Name = "txt_ausw_pkt_ungedaemmt"
         Me.txt_ausw_pkt_ungedaemmt.ReadOnly = True
-        Me.txt_ausw_pkt_ungedaemmt.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_ungedaemmt.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox22
         '
-        Me.PictureBox22.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox22.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox22.Name = "PictureBox22"
-        Me.PictureBox22.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox22.Size = New System.Drawing.Size(70, 20)
         '
         'Panel38
         '
@@ -2422,28 +2422,28 @@ Partial Public Class Form1
         Me.Panel38.Controls.Add(Me.PictureBox23)
         Me.Panel38.Location = New System.Drawing.Point(0, 184)
         Me.Panel38.Name = "Panel38"
-        Me.Panel38.Size = New System.Drawing.Size(232, 20)
+        Me.Panel38.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox28
         '
         Me.TextBox28.Location = New System.Drawing.Point(0, 0)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.ReadOnly = True
-        Me.TextBox28.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox28.Size = New System.Drawing.Size(90, 20)
         Me.TextBox28.Text = "mäßig gedämmt"
         '
         'txt_ausw_pkt_maessiggedaemmt
         '
-        Me.txt_ausw_pkt_maessiggedaemmt.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_maessiggedaemmt.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_maessiggedaemmt.Name = "txt_ausw_pkt_maessiggedaemmt"
         Me.txt_ausw_pkt_maessiggedaemmt.ReadOnly = True
-        Me.txt_ausw_pkt_maessiggedaemmt.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_maessiggedaemmt.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox23
         '
-        Me.PictureBox23.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox23.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox23.Name = "PictureBox23"
-        Me.PictureBox23.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox23.Size = New System.Drawing.Size(70, 20)
         '
         'Panel39
         '
@@ -2452,28 +2452,28 @@ Partial Public Class Form1
         Me.Panel39.Controls.Add(Me.PictureBox24)
         Me.Panel39.Location = New System.Drawing.Point(0, 204)
         Me.Panel39.Name = "Panel39"
-        Me.Panel39.Size = New System.Drawing.Size(232, 20)
+        Me.Panel39.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox30
         '
         Me.TextBox30.Location = New System.Drawing.Point(0, 0)
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.ReadOnly = True
-        Me.TextBox30.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox30.Size = New System.Drawing.Size(90, 20)
         Me.TextBox30.Text = "voll gedämmt"
         '
         'txt_ausw_pkt_vollgedaemmt
         '
-        Me.txt_ausw_pkt_vollgedaemmt.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_vollgedaemmt.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_vollgedaemmt.Name = "txt_ausw_pkt_vollgedaemmt"
         Me.txt_ausw_pkt_vollgedaemmt.ReadOnly = True
-        Me.txt_ausw_pkt_vollgedaemmt.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_vollgedaemmt.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox24
         '
-        Me.PictureBox24.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox24.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox24.Name = "PictureBox24"
-        Me.PictureBox24.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox24.Size = New System.Drawing.Size(70, 20)
         '
         'Panel40
         '
@@ -2483,46 +2483,46 @@ Partial Public Class Form1
         Me.Panel40.Controls.Add(Me.PictureBox10)
         Me.Panel40.Location = New System.Drawing.Point(0, 224)
         Me.Panel40.Name = "Panel40"
-        Me.Panel40.Size = New System.Drawing.Size(232, 21)
+        Me.Panel40.Size = New System.Drawing.Size(210, 21)
         '
         'PictureBox11
         '
         Me.PictureBox11.BackColor = System.Drawing.Color.Black
         Me.PictureBox11.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox11.Name = "PictureBox11"
-        Me.PictureBox11.Size = New System.Drawing.Size(232, 1)
+        Me.PictureBox11.Size = New System.Drawing.Size(210, 1)
         '
         'PictureBox13
         '
         Me.PictureBox13.Location = New System.Drawing.Point(0, 1)
         Me.PictureBox13.Name = "PictureBox13"
-        Me.PictureBox13.Size = New System.Drawing.Size(92, 20)
+        Me.PictureBox13.Size = New System.Drawing.Size(90, 20)
         '
         'PictureBox9
         '
-        Me.PictureBox9.Location = New System.Drawing.Point(92, 1)
+        Me.PictureBox9.Location = New System.Drawing.Point(90, 1)
         Me.PictureBox9.Name = "PictureBox9"
-        Me.PictureBox9.Size = New System.Drawing.Size(68, 20)
+        Me.PictureBox9.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox10
         '
-        Me.PictureBox10.Location = New System.Drawing.Point(160, 1)
+        Me.PictureBox10.Location = New System.Drawing.Point(140, 1)
         Me.PictureBox10.Name = "PictureBox10"
-        Me.PictureBox10.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox10.Size = New System.Drawing.Size(70, 20)
         '
         'Panel41
         '
         Me.Panel41.Controls.Add(Me.PictureBox8)
         Me.Panel41.Location = New System.Drawing.Point(0, 0)
         Me.Panel41.Name = "Panel41"
-        Me.Panel41.Size = New System.Drawing.Size(232, 22)
+        Me.Panel41.Size = New System.Drawing.Size(210, 22)
         '
         'PictureBox8
         '
         Me.PictureBox8.BackColor = System.Drawing.Color.LightSteelBlue
         Me.PictureBox8.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox8.Name = "PictureBox8"
-        Me.PictureBox8.Size = New System.Drawing.Size(232, 22)
+        Me.PictureBox8.Size = New System.Drawing.Size(210, 22)
         '
         'Panel42
         '
@@ -2531,28 +2531,28 @@ Partial Public Class Form1
         Me.Panel42.Controls.Add(Me.PictureBox29)
         Me.Panel42.Location = New System.Drawing.Point(0, 22)
         Me.Panel42.Name = "Panel42"
-        Me.Panel42.Size = New System.Drawing.Size(232, 20)
+        Me.Panel42.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox31
         '
         Me.TextBox31.Location = New System.Drawing.Point(0, 0)
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.ReadOnly = True
-        Me.TextBox31.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox31.Size = New System.Drawing.Size(90, 20)
         Me.TextBox31.Text = "Heizkörper:"
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(92, 0)
+        Me.TextBox32.Location = New System.Drawing.Point(90, 0)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.ReadOnly = True
-        Me.TextBox32.Size = New System.Drawing.Size(68, 20)
+        Me.TextBox32.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox29
         '
-        Me.PictureBox29.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox29.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox29.Name = "PictureBox29"
-        Me.PictureBox29.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox29.Size = New System.Drawing.Size(70, 20)
         '
         'Panel43
         '
@@ -2561,28 +2561,28 @@ Partial Public Class Form1
         Me.Panel43.Controls.Add(Me.PictureBox30)
         Me.Panel43.Location = New System.Drawing.Point(0, 42)
         Me.Panel43.Name = "Panel43"
-        Me.Panel43.Size = New System.Drawing.Size(232, 20)
+        Me.Panel43.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox34
         '
         Me.TextBox34.Location = New System.Drawing.Point(0, 0)
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.ReadOnly = True
-        Me.TextBox34.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox34.Size = New System.Drawing.Size(90, 20)
         Me.TextBox34.Text = "Handradventile"
         '
         'txt_ausw_pkt_handrad
         '
-        Me.txt_ausw_pkt_handrad.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_handrad.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_handrad.Name = "txt_ausw_pkt_handrad"
         Me.txt_ausw_pkt_handrad.ReadOnly = True
-        Me.txt_ausw_pkt_handrad.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_handrad.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox30
         '
-        Me.PictureBox30.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox30.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox30.Name = "PictureBox30"
-        Me.PictureBox30.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox30.Size = New System.Drawing.Size(70, 20)
         '
         'Panel44
         '
@@ -2591,28 +2591,28 @@ Partial Public Class Form1
         Me.Panel44.Controls.Add(Me.PictureBox31)
         Me.Panel44.Location = New System.Drawing.Point(0, 62)
         Me.Panel44.Name = "Panel44"
-        Me.Panel44.Size = New System.Drawing.Size(232, 20)
+        Me.Panel44.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox36
         '
         Me.TextBox36.Location = New System.Drawing.Point(0, 0)
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.ReadOnly = True
-        Me.TextBox36.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox36.Size = New System.Drawing.Size(90, 20)
         Me.TextBox36.Text = "TV ohne Sensor"
         '
         'txt_ausw_pkt_oCencer
         '
-        Me.txt_ausw_pkt_oCencer.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_oCencer.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_oCencer.Name = "txt_ausw_pkt_oCencer"
         Me.txt_ausw_pkt_oCencer.ReadOnly = True
-        Me.txt_ausw_pkt_oCencer.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_oCencer.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox31
         '
-        Me.PictureBox31.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox31.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox31.Name = "PictureBox31"
-        Me.PictureBox31.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox31.Size = New System.Drawing.Size(70, 20)
         '
         'Panel45
         '
@@ -2621,28 +2621,28 @@ Partial Public Class Form1
         Me.Panel45.Controls.Add(Me.PictureBox32)
         Me.Panel45.Location = New System.Drawing.Point(0, 82)
         Me.Panel45.Name = "Panel45"
-        Me.Panel45.Size = New System.Drawing.Size(232, 20)
+        Me.Panel45.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox38
         '
         Me.TextBox38.Location = New System.Drawing.Point(0, 0)
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.ReadOnly = True
-        Me.TextBox38.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox38.Size = New System.Drawing.Size(90, 20)
         Me.TextBox38.Text = "TV alt"
         '
         'txt_ausw_pkt_ventilalt
         '
-        Me.txt_ausw_pkt_ventilalt.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_ventilalt.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_ventilalt.Name = "txt_ausw_pkt_ventilalt"
         Me.txt_ausw_pkt_ventilalt.ReadOnly = True
-        Me.txt_ausw_pkt_ventilalt.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_ventilalt.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox32
         '
-        Me.PictureBox32.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox32.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox32.Name = "PictureBox32"
-        Me.PictureBox32.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox32.Size = New System.Drawing.Size(70, 20)
         '
         'Panel46
         '
@@ -2651,28 +2651,28 @@ Partial Public Class Form1
         Me.Panel46.Controls.Add(Me.PictureBox33)
         Me.Panel46.Location = New System.Drawing.Point(0, 102)
         Me.Panel46.Name = "Panel46"
-        Me.Panel46.Size = New System.Drawing.Size(232, 20)
+        Me.Panel46.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox40
         '
         Me.TextBox40.Location = New System.Drawing.Point(0, 0)
         Me.TextBox40.Name = "TextBox40"
         Me.TextBox40.ReadOnly = True
-        Me.TextBox40.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox40.Size = New System.Drawing.Size(90, 20)
         Me.TextBox40.Text = "TV neu"
         '
         'txt_ausw_pkt_ventilneu
         '
-        Me.txt_ausw_pkt_ventilneu.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_ventilneu.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_ventilneu.Name = "txt_ausw_pkt_ventilneu"
         Me.txt_ausw_pkt_ventilneu.ReadOnly = True
-        Me.txt_ausw_pkt_ventilneu.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_ventilneu.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox33
         '
-        Me.PictureBox33.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox33.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox33.Name = "PictureBox33"
-        Me.PictureBox33.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox33.Size = New System.Drawing.Size(70, 20)
         '
         'Panel47
         '
@@ -2681,28 +2681,28 @@ Partial Public Class Form1
         Me.Panel47.Controls.Add(Me.PictureBox34)
         Me.Panel47.Location = New System.Drawing.Point(0, 122)
         Me.Panel47.Name = "Panel47"
-        Me.Panel47.Size = New System.Drawing.Size(232, 20)
+        Me.Panel47.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox42
         '
         Me.TextBox42.Location = New System.Drawing.Point(0, 0)
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.ReadOnly = True
-        Me.TextBox42.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox42.Size = New System.Drawing.Size(90, 20)
         Me.TextBox42.Text = "mit Zeitprogramm"
         '
         'txt_ausw_pkt_zeitprog
         '
-        Me.txt_ausw_pkt_zeitprog.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_zeitprog.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_zeitprog.Name = "txt_ausw_pkt_zeitprog"
         Me.txt_ausw_pkt_zeitprog.ReadOnly = True
-        Me.txt_ausw_pkt_zeitprog.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_zeitprog.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox34
         '
-        Me.PictureBox34.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox34.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox34.Name = "PictureBox34"
-        Me.PictureBox34.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox34.Size = New System.Drawing.Size(70, 20)
         '
         'Panel48
         '
@@ -2711,28 +2711,28 @@ Partial Public Class Form1
         Me.Panel48.Controls.Add(Me.PictureBox35)
         Me.Panel48.Location = New System.Drawing.Point(0, 142)
         Me.Panel48.Name = "Panel48"
-        Me.Panel48.Size = New System.Drawing.Size(232, 20)
+        Me.Panel48.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox43
         '
         Me.TextBox43.Location = New System.Drawing.Point(0, 0)
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.ReadOnly = True
-        Me.TextBox43.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox43.Size = New System.Drawing.Size(90, 20)
         Me.TextBox43.Text = "Fußbodenheizung:"
         '
         'TextBox44
         '
-        Me.TextBox44.Location = New System.Drawing.Point(92, 0)
+        Me.TextBox44.Location = New System.Drawing.Point(90, 0)
         Me.TextBox44.Name = "TextBox44"
         Me.TextBox44.ReadOnly = True
-        Me.TextBox44.Size = New System.Drawing.Size(68, 20)
+        Me.TextBox44.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox35
         '
-        Me.PictureBox35.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox35.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox35.Name = "PictureBox35"
-        Me.PictureBox35.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox35.Size = New System.Drawing.Size(70, 20)
         '
         'Panel49
         '
@@ -2741,28 +2741,28 @@ Partial Public Class Form1
         Me.Panel49.Controls.Add(Me.PictureBox36)
         Me.Panel49.Location = New System.Drawing.Point(0, 162)
         Me.Panel49.Name = "Panel49"
-        Me.Panel49.Size = New System.Drawing.Size(232, 20)
+        Me.Panel49.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox46
         '
         Me.TextBox46.Location = New System.Drawing.Point(0, 0)
         Me.TextBox46.Name = "TextBox46"
         Me.TextBox46.ReadOnly = True
-        Me.TextBox46.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox46.Size = New System.Drawing.Size(90, 20)
         Me.TextBox46.Text = "Handventile"
         '
         'txt_ausw_pkt_handventil
         '
-        Me.txt_ausw_pkt_handventil.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_handventil.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_handventil.Name = "txt_ausw_pkt_handventil"
         Me.txt_ausw_pkt_handventil.ReadOnly = True
-        Me.txt_ausw_pkt_handventil.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_handventil.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox36
         '
-        Me.PictureBox36.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox36.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox36.Name = "PictureBox36"
-        Me.PictureBox36.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox36.Size = New System.Drawing.Size(70, 20)
         '
         'Panel50
         '
@@ -2771,28 +2771,28 @@ Partial Public Class Form1
         Me.Panel50.Controls.Add(Me.PictureBox37)
         Me.Panel50.Location = New System.Drawing.Point(0, 182)
         Me.Panel50.Name = "Panel50"
-        Me.Panel50.Size = New System.Drawing.Size(232, 20)
+        Me.Panel50.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox48
         '
         Me.TextBox48.Location = New System.Drawing.Point(0, 0)
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.ReadOnly = True
-        Me.TextBox48.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox48.Size = New System.Drawing.Size(90, 20)
         Me.TextBox48.Text = "Einzelraumreg."
         '
         'txt_ausw_pkt_einzelraumreg
         '
-        Me.txt_ausw_pkt_einzelraumreg.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_einzelraumreg.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_einzelraumreg.Name = "txt_ausw_pkt_einzelraumreg"
         Me.txt_ausw_pkt_einzelraumreg.ReadOnly = True
-        Me.txt_ausw_pkt_einzelraumreg.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_einzelraumreg.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox37
         '
-        Me.PictureBox37.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox37.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox37.Name = "PictureBox37"
-        Me.PictureBox37.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox37.Size = New System.Drawing.Size(70, 20)
         '
         'Panel51
         '
@@ -2801,28 +2801,28 @@ Partial Public Class Form1
         Me.Panel51.Controls.Add(Me.PictureBox38)
         Me.Panel51.Location = New System.Drawing.Point(0, 202)
         Me.Panel51.Name = "Panel51"
-        Me.Panel51.Size = New System.Drawing.Size(232, 20)
+        Me.Panel51.Size = New System.Drawing.Size(210, 20)
         '
         'TextBox50
         '
         Me.TextBox50.Location = New System.Drawing.Point(0, 0)
         Me.TextBox50.Name = "TextBox50"
         Me.TextBox50.ReadOnly = True
-        Me.TextBox50.Size = New System.Drawing.Size(92, 20)
+        Me.TextBox50.Size = New System.Drawing.Size(90, 20)
         Me.TextBox50.Text = "mit Zeitprogramm"
         '
         'txt_ausw_pkt_einzelr_zeitprog
         '
-        Me.txt_ausw_pkt_einzelr_zeitprog.Location = New System.Drawing.Point(92, 0)
+        Me.txt_ausw_pkt_einzelr_zeitprog.Location = New System.Drawing.Point(90, 0)
         Me.txt_ausw_pkt_einzelr_zeitprog.Name = "txt_ausw_pkt_einzelr_zeitprog"
         Me.txt_ausw_pkt_einzelr_zeitprog.ReadOnly = True
-        Me.txt_ausw_pkt_einzelr_zeitprog.Size = New System.Drawing.Size(68, 20)
+        Me.txt_ausw_pkt_einzelr_zeitprog.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox38
         '
-        Me.PictureBox38.Location = New System.Drawing.Point(160, 0)
+        Me.PictureBox38.Location = New System.Drawing.Point(140, 0)
         Me.PictureBox38.Name = "PictureBox38"
-        Me.PictureBox38.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox38.Size = New System.Drawing.Size(70, 20)
         '
         'Panel52
         '
@@ -2832,32 +2832,32 @@ Partial Public Class Form1
         Me.Panel52.Controls.Add(Me.PictureBox26)
         Me.Panel52.Location = New System.Drawing.Point(0, 222)
         Me.Panel52.Name = "Panel52"
-        Me.Panel52.Size = New System.Drawing.Size(232, 21)
+        Me.Panel52.Size = New System.Drawing.Size(210, 21)
         '
         'PictureBox27
         '
         Me.PictureBox27.BackColor = System.Drawing.Color.Black
         Me.PictureBox27.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox27.Name = "PictureBox27"
-        Me.PictureBox27.Size = New System.Drawing.Size(232, 1)
+        Me.PictureBox27.Size = New System.Drawing.Size(210, 1)
         '
         'PictureBox28
         '
         Me.PictureBox28.Location = New System.Drawing.Point(0, 1)
         Me.PictureBox28.Name = "PictureBox28"
-        Me.PictureBox28.Size = New System.Drawing.Size(92, 20)
+        Me.PictureBox28.Size = New System.Drawing.Size(90, 20)
         '
         'PictureBox25
         '
-        Me.PictureBox25.Location = New System.Drawing.Point(92, 1)
+        Me.PictureBox25.Location = New System.Drawing.Point(90, 1)
         Me.PictureBox25.Name = "PictureBox25"
-        Me.PictureBox25.Size = New System.Drawing.Size(68, 20)
+        Me.PictureBox25.Size = New System.Drawing.Size(50, 20)
         '
         'PictureBox26
         '
-        Me.PictureBox26.Location = New System.Drawing.Point(160, 1)
+        Me.PictureBox26.Location = New System.Drawing.Point(140, 1)
         Me.PictureBox26.Name = "PictureBox26"
-        Me.PictureBox26.Size = New System.Drawing.Size(72, 20)
+        Me.PictureBox26.Size = New System.Drawing.Size(70, 20)
         '
         'Panel53
         '
@@ -2867,25 +2867,25 @@ Partial Public Class Form1
         Me.Panel53.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Panel53.Location = New System.Drawing.Point(0, 247)
         Me.Panel53.Name = "Panel53"
-        Me.Panel53.Size = New System.Drawing.Size(232, 48)
+        Me.Panel53.Size = New System.Drawing.Size(210, 48)
         '
         'PictureBox39
         '
         Me.PictureBox39.Location = New System.Drawing.Point(0, 0)
         Me.PictureBox39.Name = "PictureBox39"
-        Me.PictureBox39.Size = New System.Drawing.Size(150, 24)
+        Me.PictureBox39.Size = New System.Drawing.Size(130, 24)
         '
         'PictureBox41
         '
-        Me.PictureBox41.Location = New System.Drawing.Point(150, 0)
+        Me.PictureBox41.Location = New System.Drawing.Point(130, 0)
         Me.PictureBox41.Name = "PictureBox41"
-        Me.PictureBox41.Size = New System.Drawing.Size(86, 24)
+        Me.PictureBox41.Size = New System.Drawing.Size(80, 24)
         '
         'PictureBox40
         '
         Me.PictureBox40.Location = New System.Drawing.Point(0, 24)
         Me.PictureBox40.Name = "PictureBox40"
-        Me.PictureBox40.Size = New System.Drawing.Size(232, 24)
+        Me.PictureBox40.Size = New System.Drawing.Size(210, 24)
         '
         'Form1
         '

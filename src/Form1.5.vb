@@ -292,14 +292,14 @@ Partial Public Class Form1
                 ' code m is used only when the valve code is not positive, and checks floor item m
                 ' - 1.
                 If dr("Heizkoerperventile") > 0 Then
-                    List_Heizkoerper.Items(dr("Heizkoerperventile") - 1).Checked = True
+                    List_Heizkoerper.Items(CInt(dr("Heizkoerperventile")) - 1).Checked = True
                     If dr("Einbausituation") = 1 Then
                         Check_verdeckt.Checked = True
                     Else
                         Check_verdeckt.Checked = False
                     End If
                 ElseIf dr("Fussbodenheizung") > 0 Then
-                    List_Fussbodenh.Items(dr("Fussbodenheizung") - 1).Checked = True
+                    List_Fussbodenh.Items(CInt(dr("Fussbodenheizung")) - 1).Checked = True
                 End If
             End If
             ' The evaluation fields copy the input controls, so these lines must stay after the

@@ -3129,7 +3129,7 @@ Partial Public Class Form1
             Berechnung_Verteilung(-1)
             Auswertung_Punkte()
         End If
-        If TabControl1.SelectedIndex = 2 Then
+        If TabControl1.SelectedIndex = 3 Then
             Heizlast()
             Berechnung_Uebergabe(-1)
             Auswertung_Punkte()

@@ -77,6 +77,11 @@ Friend Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A click of the user; under Mono only this raises a check box's CheckStateChanged.</summary>
+    Public Sub Click(ByVal target As Control)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
     Public Sub ClickHeader(ByVal list As ListView)
         Raise(list, "OnColumnClick", New ColumnClickEventArgs(0))
     End Sub

@@ -69,7 +69,7 @@ Public Class ProjectTests
                    Ui.Exec(Three)
                    Dim count As String = ""
                    InList(Ui.Main(), Sub(l)
-                                         Ui.Raise(l.PictureBox2, "OnClick", EventArgs.Empty)
+                                         Ui.Click(l.PictureBox2)
                                          count = l.lbl_projekte.Text
                                          l.MenuItem1.PerformClick()
                                      End Sub)
@@ -102,12 +102,12 @@ Public Class ProjectTests
                    Dim afterNo() As String = Nothing, afterYes() As String = Nothing
                    InList(Ui.Main(), Sub(l)
                                          l.DataGrid1.CurrentRowIndex = 1
-                                         Ui.Raise(l.PictureBox1, "OnClick", EventArgs.Empty)
+                                         Ui.Click(l.PictureBox1)
                                          afterNo = Names(l)
                                          l.DataGrid1.CurrentRowIndex = 1
-                                         Ui.Raise(l.PictureBox1, "OnClick", EventArgs.Empty)
+                                         Ui.Click(l.PictureBox1)
                                          afterYes = Names(l)
-                                         Ui.Raise(l.PictureBox2, "OnClick", EventArgs.Empty)
+                                         Ui.Click(l.PictureBox2)
                                          l.MenuItem1.PerformClick()
                                      End Sub, {DialogResult.No, DialogResult.Yes})
                    Assert.Equal({"Anna", "Bernd", "Dora"}, afterNo)
@@ -181,7 +181,7 @@ Public Class ProjectTests
                    f.List_verteilung.Items(8).Checked = True
                    f.Radio_ungeregelt.Checked = True
                    f.List_Heizkoerper.Items(2).Checked = True
-                   f.Check_verdeckt.Checked = True
+                   Ui.Click(f.Check_verdeckt)
                    Using d As New Dialogs()
                        f.MenuItem14.PerformClick()
                        Assert.Empty(d.Messages)
@@ -203,6 +203,7 @@ Public Class ProjectTests
                    Assert.True(f.Check_verdeckt.Checked)
                End Sub)
     End Sub
+
     <Fact>
     Public Sub OkInTheListSavesTheOpenProjectBeforeOpeningTheChosenOne()
         Ui.Run(Sub()

@@ -53,6 +53,28 @@ Friend Module Ui
         Return f
     End Function
 
+    ''' <summary>Opens Form2 from the menu, runs act in it and returns its Dialogs.</summary>
+    Public Function InList(ByVal f As SmartDeviceProject1.Form1, ByVal act As Action(Of SmartDeviceProject1.Form2), Optional ByVal answers() As DialogResult = Nothing) As Dialogs
+        Dim d As New Dialogs()
+        d.Answer(Of SmartDeviceProject1.Form2)(act)
+        If answers IsNot Nothing Then
+            For Each a As DialogResult In answers
+                d.Message(a)
+            Next
+        End If
+        f.MenuItem16.PerformClick()
+        d.Dispose()
+        Return d
+    End Function
+
+    ''' <summary>Opens the project in the given row of Form2's list; no message may show.</summary>
+    Public Sub Open(ByVal f As SmartDeviceProject1.Form1, ByVal row As Integer)
+        Assert.Empty(InList(f, Sub(l)
+                                   l.DataGrid1.CurrentRowIndex = row
+                                   l.MenuItem2.PerformClick()
+                               End Sub).Messages)
+    End Sub
+
     Public Sub NewDatabase()
         File.Delete("Mobile_HCheck\heizung_db.sqb")
         Exec(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Mobile_HCheck", "heizung_db.sql")))

@@ -12,26 +12,12 @@ Public Class ProjectTests
         Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Name1"))).ToArray()
     End Function
 
-    ''' <summary>Opens Form2 from the menu, runs act in it and returns the texts it collected.</summary>
-    Private Shared Function InList(ByVal f As Form1, ByVal act As Action(Of Form2), Optional ByVal answers() As DialogResult = Nothing) As Dialogs
-        Dim d As New Dialogs()
-        d.Answer(Of Form2)(act)
-        If answers IsNot Nothing Then
-            For Each a As DialogResult In answers
-                d.Message(a)
-            Next
-        End If
-        f.MenuItem16.PerformClick()
-        d.Dispose()
-        Return d
-    End Function
-
     <Fact>
     Public Sub ListShowsTheProjectsThatAreNotDeletedWithTheirCount()
         Ui.Run(Sub()
                    Ui.Exec(Three & ", (-3, '2', 'Carl', 'Chor', 'Celle')")
                    Dim shown() As String = Nothing, count As String = ""
-                   InList(Ui.Main(), Sub(l)
+                   Ui.InList(Ui.Main(), Sub(l)
                                          shown = Names(l)
                                          count = l.lbl_projekte.Text
                                          l.MenuItem1.PerformClick()
@@ -46,7 +32,7 @@ Public Class ProjectTests
         Ui.Run(Sub()
                    Ui.Exec(Three)
                    Dim byOrt() As String = Nothing, byName2() As String = Nothing, all() As String = Nothing
-                   InList(Ui.Main(), Sub(l)
+                   Ui.InList(Ui.Main(), Sub(l)
                                          l.cmb_suche.SelectedIndex = 3
                                          l.txt_suche.Text = "Ham"
                                          byOrt = Names(l)
@@ -68,7 +54,7 @@ Public Class ProjectTests
         Ui.Run(Sub()
                    Ui.Exec(Three)
                    Dim count As String = ""
-                   InList(Ui.Main(), Sub(l)
+                   Ui.InList(Ui.Main(), Sub(l)
                                          Ui.Click(l.PictureBox2)
                                          count = l.lbl_projekte.Text
                                          l.MenuItem1.PerformClick()
@@ -100,7 +86,7 @@ Public Class ProjectTests
         Ui.Run(Sub()
                    Ui.Exec(Three)
                    Dim afterNo() As String = Nothing, afterYes() As String = Nothing
-                   InList(Ui.Main(), Sub(l)
+                   Ui.InList(Ui.Main(), Sub(l)
                                          l.DataGrid1.CurrentRowIndex = 1
                                          Ui.Click(l.PictureBox1)
                                          afterNo = Names(l)
@@ -141,7 +127,7 @@ Public Class ProjectTests
                    Ui.Exec(Three)
                    Ui.Exec("UPDATE Personen SET Beheizte_flaeche = '110', Baualtersklasse = 'bis 1977', Nennwaermeleistung = '27', Abgasverlust = '6', Regelung_Waermeerzeuger = '312', Brennwertnutzung = '1' WHERE Projekt = 2")
                    Dim f = Ui.Main()
-                   InList(f, Sub(l)
+                   Ui.InList(f, Sub(l)
                                  l.DataGrid1.CurrentRowIndex = 1
                                  l.MenuItem2.PerformClick()
                              End Sub)
@@ -158,20 +144,12 @@ Public Class ProjectTests
                End Sub)
     End Sub
 
-    ''' <summary>Opens the project in the given row of Form2's list; no message may show.</summary>
-    Private Shared Sub Open(ByVal f As Form1, ByVal row As Integer)
-        Assert.Empty(InList(f, Sub(l)
-                                   l.DataGrid1.CurrentRowIndex = row
-                                   l.MenuItem2.PerformClick()
-                               End Sub).Messages)
-    End Sub
-
     <Fact>
     Public Sub SaveWritesTheFieldsAndCodesThatOpeningShowsAgain()
         Ui.Run(Sub()
                    Ui.Exec(Three)
                    Dim f = Ui.Main()
-                   Open(f, 0)
+                   Ui.Open(f, 0)
                    f.Txt_pers_ort.Text = "Köln"
                    f.Txt_geb_flaeche.Text = "110"
                    f.List_erzeugung.Items(7).Checked = True
@@ -191,7 +169,7 @@ Public Class ProjectTests
 
                    SmartDeviceProject1.My.MyProject.Forms.Form1 = Nothing
                    f = Ui.Main()
-                   Open(f, 0)
+                   Ui.Open(f, 0)
                    Assert.Equal("Köln", f.Txt_pers_ort.Text)
                    Assert.Equal("110", f.Txt_geb_flaeche.Text)
                    Assert.True(f.List_erzeugung.Items(7).Checked)
@@ -209,9 +187,9 @@ Public Class ProjectTests
         Ui.Run(Sub()
                    Ui.Exec(Three)
                    Dim f = Ui.Main()
-                   Open(f, 0)
+                   Ui.Open(f, 0)
                    f.Txt_pers_ort.Text = "Köln"
-                   Open(f, 2)
+                   Ui.Open(f, 2)
                    Assert.Equal("Köln", Ui.Exec("SELECT Ort FROM Personen WHERE Projekt = 1"))
                    Assert.Equal(4, f.Projekt)
                    Assert.Equal("Bonn", f.Txt_pers_ort.Text)

@@ -53,7 +53,6 @@ Partial Class Form2
         Me.DataGrid1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.DataGrid1.Location = New System.Drawing.Point(3, 62)
         Me.DataGrid1.Name = "DataGrid1"
-        Me.DataGrid1.ReadOnly = True
         Me.DataGrid1.Size = New System.Drawing.Size(234, 200)
         Me.DataGrid1.TabIndex = 2
         '

@@ -22,7 +22,7 @@ Public Class Form2
             MessageBox.Show("SQL Fehler beim lesen der Datensätze! " & exc.Message)
         End Try
         Sql_Connection.Close()
-        Projektanzahl = DataGrid1.VisibleRowCount
+        Projektanzahl = data_ds.Tables("lesen").Rows.Count
         lbl_projekte.Text = Projektanzahl.ToString & " Projekte"
     End Sub
 

@@ -1,7 +1,7 @@
-''' <summary>The program starts as Sub Main starts it, and the input sections open and close.</summary>
+''' <summary>The program starts as Sub Main starts it and ends from its menu; the input sections open and close.</summary>
 Public Class StartTests
     <Fact>
-    Public Sub MainOpensTheWindowWithMenuAndTabs()
+    Public Sub MainOpensTheWindowWithMenuAndTabsAndExitEndsIt()
         Ui.Run(Sub()
                    Dim menus As New List(Of String)
                    Dim tabs As Integer
@@ -11,7 +11,7 @@ Public Class StartTests
                                                                       menus.Add(m.Text)
                                                                   Next
                                                                   tabs = f.TabControl1.TabPages.Count
-                                                                  f.Close()
+                                                                  f.MenuItem2.PerformClick()
                                                               End Sub)
                        SmartDeviceProject1.Form1.Main()
                    End Using

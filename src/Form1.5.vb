@@ -214,8 +214,9 @@ Partial Public Class Form1
                 End If
 
             Else
-                ' The first digit 2 with second digit 1 checks item 2, plus item 4 when the fourth
-                ' digit is 1. Example: "2101" checks items 2 and 4.
+                ' The first digit 2 with second digit 1 checks item 2, plus item 4 when the last
+                ' digit is 1; the area digit before it may be missing. Example: "2111" and "211"
+                ' check items 2 and 4.
                 Zahl_s = CInt(Mid(zahl, 1, 1))
                 If Zahl_s = 2 Then
                     Zahl_s = CInt(Mid(zahl, 2, 1))
@@ -226,7 +227,7 @@ Partial Public Class Form1
                             List_verteilung.Items(2).Checked = True
                         End If
 
-                        Zahl_s = CInt(Mid(zahl, 4, 1))
+                        Zahl_s = CInt(Mid(zahl, Len(zahl), 1))
                         If Zahl_s = 1 Then
                             List_verteilung.Tag = 1
                             If List_verteilung.Items(4).Checked = True Then
@@ -240,6 +241,8 @@ Partial Public Class Form1
                         Else
                             List_verteilung.Tag = 1
                             List_verteilung.Items(2).Checked = True
+                        End If
+                        If List_verteilung.Items(3).Checked = False Then
                             List_verteilung.Tag = 1
                             List_verteilung.Items(3).Checked = True
                         End If
@@ -368,9 +371,12 @@ Partial Public Class Form1
             dr.Close()
             sqlcon.Close()
         Catch ex As Exception
-            ' On any exception the remaining fields keep their previous contents, and the reader
-            ' and connection are not closed here.
+            ' On any exception the remaining fields keep their previous contents; the Finally
+            ' closes the reader and connection.
             MessageBox.Show("SQL Fehler beim Auslesen der Datenbank! " & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If sqlcon IsNot Nothing Then sqlcon.Close()
         End Try
         ' The flag reset and the calculations are outside the Try block. They always run, even
         ' after a load error, on whatever the controls currently hold: heating load first, then

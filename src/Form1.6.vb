@@ -10,6 +10,10 @@ Partial Public Class Form1
     ''' in the Catch and writes nothing.
     ''' </summary>
     Public Sub daten_speichern()
+        ' Declared outside the Try, so that the Finally closes them after an exception too.
+        Dim mySQLConn_in As SQLiteConnection
+        Dim mydata_io As SQLiteDataReader
+        Dim myDB = New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
         Try
             ' Bounds are inclusive, so this holds 51 pairs, rows 0 to 50. Column 0 is the column
             ' name and column 1 the value. At most 31 rows are filled below. Rows never filled
@@ -24,9 +28,7 @@ Partial Public Class Form1
             ' opens the same path again, so the two must stay identical.
             Dim strDatenquelle_in As String =
                    "Data Source=Mobile_HCheck\heizung_db.sqb"
-            Dim mySQLConn_in As SQLiteConnection
             Dim Lese_sql As String
-            Dim mydata_io As SQLiteDataReader
             Dim myCmd_in As SQLiteCommand = New SQLiteCommand
 
             mySQLConn_in = New SQLiteConnection(strDatenquelle_in)
@@ -43,7 +45,7 @@ Partial Public Class Form1
             mydata_io.Read()
 
             'Personen-Anrede
-            If Cmb_pers_anrede.Text <> "" Then
+            If Cmb_pers_anrede.Text <> "" Or mydata_io("Anrede") <> "" Then
                 array_speicher(speicher_index, 0) = "Anrede"
                 array_speicher(speicher_index, 1) = Cmb_pers_anrede.Text
                 speicher_index = speicher_index + 1
@@ -56,7 +58,7 @@ Partial Public Class Form1
             End If
 
             'Personen-Vorname
-            If Txt_pers_vorname.Text <> "" Then
+            If Txt_pers_vorname.Text <> "" Or mydata_io("Name1") <> "" Then
                 array_speicher(speicher_index, 0) = "Name1"
                 array_speicher(speicher_index, 1) = Txt_pers_vorname.Text
                 speicher_index = speicher_index + 1
@@ -69,7 +71,7 @@ Partial Public Class Form1
             End If
 
             'Personen-Nachname
-            If Txt_pers_nachname.Text <> "" Then
+            If Txt_pers_nachname.Text <> "" Or mydata_io("Name2") <> "" Then
                 array_speicher(speicher_index, 0) = "Name2"
                 array_speicher(speicher_index, 1) = Txt_pers_nachname.Text
                 speicher_index = speicher_index + 1
@@ -82,7 +84,7 @@ Partial Public Class Form1
             End If
 
             'Personen-Zusatz
-            If Txt_pers_zusatz.Text <> "" Then
+            If Txt_pers_zusatz.Text <> "" Or mydata_io("Zusatz") <> "" Then
                 array_speicher(speicher_index, 0) = "Zusatz"
                 array_speicher(speicher_index, 1) = Txt_pers_zusatz.Text
                 speicher_index = speicher_index + 1
@@ -95,7 +97,7 @@ Partial Public Class Form1
             End If
 
             'Personen-Strasse
-            If Txt_pers_strasse.Text <> "" Then
+            If Txt_pers_strasse.Text <> "" Or mydata_io("Strasse") <> "" Then
                 array_speicher(speicher_index, 0) = "Strasse"
                 array_speicher(speicher_index, 1) = Txt_pers_strasse.Text
                 speicher_index = speicher_index + 1
@@ -108,7 +110,7 @@ Partial Public Class Form1
             End If
 
             'Personen-Ort
-            If Txt_pers_ort.Text <> "" Then
+            If Txt_pers_ort.Text <> "" Or mydata_io("Ort") <> "" Then
                 array_speicher(speicher_index, 0) = "Ort"
                 array_speicher(speicher_index, 1) = Txt_pers_ort.Text
                 speicher_index = speicher_index + 1
@@ -121,7 +123,7 @@ Partial Public Class Form1
             End If
 
             'Personen-Telefon
-            If Txt_pers_tel.Text <> "" Then
+            If Txt_pers_tel.Text <> "" Or mydata_io("Telefon") <> "" Then
                 array_speicher(speicher_index, 0) = "Telefon"
                 array_speicher(speicher_index, 1) = Txt_pers_tel.Text
                 speicher_index = speicher_index + 1
@@ -134,7 +136,7 @@ Partial Public Class Form1
             End If
 
             'Gebaeude-Geschosshoehe
-            If Txt_geb_geschosshoehe.Text <> "" Then
+            If Txt_geb_geschosshoehe.Text <> "" Or mydata_io("Geschosshoehe") <> "" Then
                 array_speicher(speicher_index, 0) = "Geschosshoehe"
                 array_speicher(speicher_index, 1) = Txt_geb_geschosshoehe.Text
                 speicher_index = speicher_index + 1
@@ -147,7 +149,7 @@ Partial Public Class Form1
             End If
 
             'Gebaeude-beheizte Flaeche
-            If Txt_geb_flaeche.Text <> "" Then
+            If Txt_geb_flaeche.Text <> "" Or mydata_io("Beheizte_flaeche") <> "" Then
                 array_speicher(speicher_index, 0) = "Beheizte_flaeche"
                 array_speicher(speicher_index, 1) = Txt_geb_flaeche.Text
                 speicher_index = speicher_index + 1
@@ -160,7 +162,7 @@ Partial Public Class Form1
             End If
 
             'Gebaeude-Wohneinheiten
-            If Txt_geb_wohneinh.Text <> "" Then
+            If Txt_geb_wohneinh.Text <> "" Or mydata_io("Wohneinheiten") <> "" Then
                 array_speicher(speicher_index, 0) = "Wohneinheiten"
                 array_speicher(speicher_index, 1) = Txt_geb_wohneinh.Text
                 speicher_index = speicher_index + 1
@@ -173,7 +175,7 @@ Partial Public Class Form1
             End If
 
             'Gebaeude-Geschosszahl
-            If Txt_geb_geschosszahl.Text <> "" Then
+            If Txt_geb_geschosszahl.Text <> "" Or mydata_io("Geschosszahl") <> "" Then
                 array_speicher(speicher_index, 0) = "Geschosszahl"
                 array_speicher(speicher_index, 1) = Txt_geb_geschosszahl.Text
                 speicher_index = speicher_index + 1
@@ -186,7 +188,7 @@ Partial Public Class Form1
             End If
 
             'Gebaeude-Baualtersklasse
-            If Cmb_geb_waermesch.Text <> "" Then
+            If Cmb_geb_waermesch.Text <> "" Or mydata_io("Baualtersklasse") <> "" Then
                 array_speicher(speicher_index, 0) = "Baualtersklasse"
                 array_speicher(speicher_index, 1) = Cmb_geb_waermesch.Text
                 speicher_index = speicher_index + 1
@@ -199,7 +201,7 @@ Partial Public Class Form1
             End If
 
             'Gebaeude-Gebaeudeart
-            If Cmb_geb_art.Text <> "" Then
+            If Cmb_geb_art.Text <> "" Or mydata_io("Gebaeudeart") <> "" Then
                 array_speicher(speicher_index, 0) = "Gebaeudeart"
                 array_speicher(speicher_index, 1) = Cmb_geb_art.Text
                 speicher_index = speicher_index + 1
@@ -229,15 +231,15 @@ Partial Public Class Form1
             Else
             End If
 
-            ' Compares with the last pair added, which is the Typ_Leistung pair only when one of
-            ' the two radio buttons was checked.
-            If Not (mydata_io("Typ_Leistung") = array_speicher(speicher_index - 1, 1)) Then
+            ' Compares with the last pair added, which is the Typ_Leistung pair; with neither radio
+            ' button checked nothing is written, so nothing has changed.
+            If (Radio_geregelt.Checked Or Radio_ungeregelt.Checked) AndAlso Not (mydata_io("Typ_Leistung") = array_speicher(speicher_index - 1, 1)) Then
                 eintrag = True
             Else
             End If
 
             'Heizsystem-Foerderhoehe eingestellt
-            If Txt_Foerderh.Text <> "" Then
+            If Txt_Foerderh.Text <> "" Or mydata_io("Foerderhoehe_eingest") <> "" Then
                 array_speicher(speicher_index, 0) = "Foerderhoehe_eingest"
                 array_speicher(speicher_index, 1) = Txt_Foerderh.Text
                 speicher_index = speicher_index + 1
@@ -250,7 +252,7 @@ Partial Public Class Form1
             End If
 
             'Heizsystem-Pumpenleistung eingestellt
-            If Txt_Leistung.Text <> "" Then
+            If Txt_Leistung.Text <> "" Or mydata_io("Pumpenleistung") <> "" Then
                 array_speicher(speicher_index, 0) = "Pumpenleistung"
                 array_speicher(speicher_index, 1) = Txt_Leistung.Text
                 speicher_index = speicher_index + 1
@@ -263,7 +265,7 @@ Partial Public Class Form1
             End If
 
             'Heizsystem-Heizflaechenart
-            If Cmb_Heizk.Text <> "" Then
+            If Cmb_Heizk.Text <> "" Or mydata_io("Heizflaechenart") <> "" Then
                 array_speicher(speicher_index, 0) = "Heizflaechenart"
                 array_speicher(speicher_index, 1) = Cmb_Heizk.Text
                 speicher_index = speicher_index + 1
@@ -276,7 +278,7 @@ Partial Public Class Form1
             End If
 
             'Heizsystem-Systemtemperatur
-            If Cmb_Systemp.Text <> "" Then
+            If Cmb_Systemp.Text <> "" Or mydata_io("Systemtemp") <> "" Then
                 array_speicher(speicher_index, 0) = "Systemtemp"
                 array_speicher(speicher_index, 1) = Cmb_Systemp.Text
                 speicher_index = speicher_index + 1
@@ -289,7 +291,7 @@ Partial Public Class Form1
             End If
 
             'Leistungsverluste-Nennwaermeleistung
-            If Txt_nennleistung.Text <> "" Then
+            If Txt_nennleistung.Text <> "" Or mydata_io("Nennwaermeleistung") <> "" Then
                 array_speicher(speicher_index, 0) = "Nennwaermeleistung"
                 array_speicher(speicher_index, 1) = Txt_nennleistung.Text
                 speicher_index = speicher_index + 1
@@ -302,7 +304,7 @@ Partial Public Class Form1
             End If
 
             'Leistungsverluste-Abgasverlust
-            If Txt_abgas.Text <> "" Then
+            If Txt_abgas.Text <> "" Or mydata_io("Abgasverlust") <> "" Then
                 array_speicher(speicher_index, 0) = "Abgasverlust"
                 array_speicher(speicher_index, 1) = Txt_abgas.Text
                 speicher_index = speicher_index + 1
@@ -315,7 +317,7 @@ Partial Public Class Form1
             End If
 
             'Leistungsverluste-Oberflaechenverlust
-            If Txt_oberfl.Text <> "" Then
+            If Txt_oberfl.Text <> "" Or mydata_io("Oberflaechenverlust") <> "" Then
                 array_speicher(speicher_index, 0) = "Oberflaechenverlust"
                 array_speicher(speicher_index, 1) = Txt_oberfl.Text
                 speicher_index = speicher_index + 1
@@ -328,7 +330,7 @@ Partial Public Class Form1
             End If
 
             'Leistungsverluste-Ventilationsverlust
-            If Txt_vent.Text <> "" Then
+            If Txt_vent.Text <> "" Or mydata_io("Ventilationsverlust") <> "" Then
                 array_speicher(speicher_index, 0) = "Ventilationsverlust"
                 array_speicher(speicher_index, 1) = Txt_vent.Text
                 speicher_index = speicher_index + 1
@@ -418,9 +420,9 @@ Partial Public Class Form1
             ' Code for the pipe system. Item 0 gives "1", then "2" if item 1 is checked, else "1".
             ' Item 2 with item 3 gives "22", then "10" or "20" by item 4. Item 2 without item 3
             ' gives "21", then an area digit, then "1" or "2" by item 4. The area digit is "2"
-            ' above 500 and "1" below 500. Exactly 500, zero, a negative area or an empty field
-            ' adds no digit. Example: item 2, item 3 off, area 120, item 4 on gives "2111"; the
-            ' same with area 500 gives "211".
+            ' above 500 and "1" up to 500, as in the heating load bands. Zero, a negative area or
+            ' an empty field adds no digit. Example: item 2, item 3 off, area 120, item 4 on gives
+            ' "2111"; the same with area 500 gives "2111" too.
             If List_verteilung.Items(0).Checked Or List_verteilung.Items(2).Checked Then
                 If List_verteilung.Items(0).Checked Then
                     array_baustein_rohr = "1"
@@ -448,7 +450,7 @@ Partial Public Class Form1
                             If CInt(Txt_geb_flaeche.Text) > 0 Then
                                 If CInt(Txt_geb_flaeche.Text) > 500 Then
                                     array_baustein_rohr = array_baustein_rohr + "2"
-                                ElseIf CInt(Txt_geb_flaeche.Text) < 500 Then
+                                ElseIf CInt(Txt_geb_flaeche.Text) <= 500 Then
                                     array_baustein_rohr = array_baustein_rohr + "1"
                                 End If
                             End If
@@ -467,9 +469,9 @@ Partial Public Class Form1
                 speicher_index = speicher_index + 1
             End If
 
-            ' Compares with the last pair added, which is the Rohrsystem pair only when item 0 or
-            ' item 2 was checked.
-            If Not (mydata_io("Rohrsystem") = array_speicher(speicher_index - 1, 1)) Then
+            ' Compares with the last pair added, which is the Rohrsystem pair; with neither item 0
+            ' nor item 2 checked nothing is written, so nothing has changed.
+            If (List_verteilung.Items(0).Checked Or List_verteilung.Items(2).Checked) AndAlso Not (mydata_io("Rohrsystem") = array_speicher(speicher_index - 1, 1)) Then
                 eintrag = True
             Else
             End If
@@ -498,7 +500,7 @@ Partial Public Class Form1
                 array_speicher(speicher_index, 1) = "-1"
                 speicher_index = speicher_index + 1
 
-                ' When no valve item is checked, the value stays Nothing and is written as "".
+                ' When no valve item is checked, "0" is written, the code for no choice.
                 If List_Heizkoerper.Items(0).Checked Then
                     array_speicher(speicher_index, 1) = "1"
                 ElseIf List_Heizkoerper.Items(1).Checked Then
@@ -510,7 +512,7 @@ Partial Public Class Form1
                 ElseIf List_Heizkoerper.Items(4).Checked Then
                     array_speicher(speicher_index, 1) = "5"
                 Else
-
+                    array_speicher(speicher_index, 1) = "0"
                 End If
 
                 array_speicher(speicher_index, 0) = "Heizkoerperventile"
@@ -533,6 +535,7 @@ Partial Public Class Form1
                 ElseIf List_Fussbodenh.Items(2).Checked Then
                     array_speicher(speicher_index, 1) = "3"
                 Else
+                    array_speicher(speicher_index, 1) = "0"
                 End If
 
                 array_speicher(speicher_index, 0) = "Fussbodenheizung"
@@ -546,17 +549,17 @@ Partial Public Class Form1
             Else
             End If
 
-            If Not (mydata_io("Fussbodenheizung") = array_speicher(speicher_index - 3, 1)) Then
+            If (Radio_heizk.Checked Or Radio_fussbodenh.Checked) AndAlso Not (mydata_io("Fussbodenheizung") = array_speicher(speicher_index - 3, 1)) Then
                 eintrag = True
             Else
             End If
 
-            If Not (mydata_io("Heizkoerperventile") = array_speicher(speicher_index - 2, 1)) Then
+            If (Radio_heizk.Checked Or Radio_fussbodenh.Checked) AndAlso Not (mydata_io("Heizkoerperventile") = array_speicher(speicher_index - 2, 1)) Then
                 eintrag = True
             Else
             End If
 
-            If Not (mydata_io("Einbausituation") = array_speicher(speicher_index - 1, 1)) Then
+            If (Radio_heizk.Checked Or Radio_fussbodenh.Checked) AndAlso Not (mydata_io("Einbausituation") = array_speicher(speicher_index - 1, 1)) Then
                 eintrag = True
             Else
             End If
@@ -611,7 +614,6 @@ Partial Public Class Form1
 
             sql = sql + " WHERE Projekt = " + Projekt.ToString
 
-            Dim myDB = New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
             Dim myCommand As SQLiteCommand
             Dim da As SQLiteDataAdapter
             Dim ds As DataSet
@@ -634,6 +636,10 @@ Partial Public Class Form1
             myDB.Close()
         Catch ex As Exception
             MessageBox.Show("SQL Fehler beim Schreiben in die Datenbank! " + ex.Message)
+        Finally
+            If mydata_io IsNot Nothing Then mydata_io.Close()
+            If mySQLConn_in IsNot Nothing Then mySQLConn_in.Close()
+            myDB.Close()
         End Try
     End Sub
 End Class

@@ -54,7 +54,7 @@ Partial Public Class Form1
         'berechnung der zugehörigen Spalte 
         Dim spalte As Double
         Dim wert As Double
-        If Not (Txt_geb_flaeche.Text = "") Then
+        If IsNumeric(Txt_geb_flaeche.Text) Then
             geb_flaeche = Txt_geb_flaeche.Text
             'berechnung nur ausführen wenn nicht gerade geladen wird
             If Not laden Then
@@ -213,7 +213,8 @@ Partial Public Class Form1
                     If Cmb_geb_waermesch.Text = "ab 2002" Then
                         wert = heiz_const(4, 8)
                     End If
-                ElseIf geb_flaeche <= 3000 Then
+                Else
+                    ' Areas above 3000 take the last band and are scaled from it.
                     spalte = 3000
                     If Cmb_geb_waermesch.Text = "bis 1977" Then
                         wert = heiz_const(0, 9)
@@ -255,6 +256,12 @@ Partial Public Class Form1
             txt_pkt_ungereg.Text = ""
             txt_pkt_raumtherm.Text = ""
             txt_pkt_witterungsg.Text = ""
+            ' The loss and boiler scores are cleared too, so an emptied field or another project
+            ' keeps no points from before.
+            txt_pkt_vent.Text = ""
+            txt_pkt_oberfl.Text = ""
+            txt_pkt_abgas.Text = ""
+            txt_pkt_kesseldim.Text = ""
             Dim wert As Double
             ' The item at index is read inverted, so the result reflects its state after a pending
             ' check toggle. An index that matches none of 3, 6, 7 or 8 reads all of those items as
@@ -294,9 +301,9 @@ Partial Public Class Form1
             Else
                 txt_pkt_brennwert.Text = 5
             End If
-            If Not Txt_vent.Text = "" Then
-                ' The text is converted implicitly to Double. Non-numeric input throws
-                ' InvalidCastException.
+            If IsNumeric(Txt_vent.Text) Then
+                ' The text is converted implicitly to Double. Empty or non-numeric text scores
+                ' nothing.
                 wert = Txt_vent.Text
                 ' The bands are 0.70 wide starting at 1.36, giving 0 to 5 points. For example, 2.5
                 ' falls in the 2.06 band and scores 2.
@@ -314,7 +321,7 @@ Partial Public Class Form1
                     txt_pkt_vent.Text = 0
                 End If
             End If
-            If Not Txt_oberfl.Text = "" Then
+            If IsNumeric(Txt_oberfl.Text) Then
                 wert = Txt_oberfl.Text
                 ' The bands are about 0.375 wide starting at 1.19, giving 0 to 8 points. For
                 ' example, 3.0 falls in the 2.69 band and scores 5.
@@ -338,10 +345,10 @@ Partial Public Class Form1
                     txt_pkt_oberfl.Text = 0
                 End If
             End If
-            If Not Txt_abgas.Text = "" Then
+            If IsNumeric(Txt_abgas.Text) Then
                 wert = Txt_abgas.Text
-                ' The bands are about 0.73 wide starting at 1.37, giving 1 to 15 points. For
-                ' example, 6.0 falls in the 5.77 band and scores 7.
+                ' The bands are about 0.73 wide starting at 1.37, giving 1 to 15 points, and 0
+                ' below. For example, 6.0 falls in the 5.77 band and scores 7.
                 If wert >= 11.64 Then
                     txt_pkt_abgas.Text = 15
                 ElseIf wert >= 10.9 Then
@@ -372,9 +379,12 @@ Partial Public Class Form1
                     txt_pkt_abgas.Text = 2
                 ElseIf wert >= 1.37 Then
                     txt_pkt_abgas.Text = 1
+                ElseIf wert < 1.37 Then
+                    txt_pkt_abgas.Text = 0
                 End If
             End If
-            If Not List_Kessel.Items(0).SubItems(0).Text = "" And Not Txt_nennleistung.Text = "" Then
+            ' The heating load must have been worked out, so that SubItems(1) exists.
+            If List_Kessel.Items(0).SubItems.Count > 1 And IsNumeric(Txt_nennleistung.Text) Then
                 ' With drinking water heating, the oversize test applies only above a nominal
                 ' output of 30. The texts are compared as numbers through implicit conversion.
                 If (Check_Trinkw.Checked = True And Txt_nennleistung.Text > 30) Or (Check_Trinkw.Checked = False) Then

@@ -110,8 +110,8 @@ Partial Public Class Form1
             End If
             '-----------------------------------------------------------------------------
             'Wärmebedarf berechnen von Gebäude, falls Geschosshöhe und Fläche eingetragen sind
-            If Txt_geb_flaeche.Text <> "" And Txt_geb_geschosshoehe.Text <> "" Then
-                ' CDbl is not guarded here, so both building fields must hold numbers it accepts.
+            If IsNumeric(Txt_geb_flaeche.Text) And IsNumeric(Txt_geb_geschosshoehe.Text) Then
+                ' Both building fields hold numbers that CDbl accepts; otherwise Vs stays 0.
                 ha = CDbl(Txt_geb_geschosshoehe.Text)
                 ba = 10
                 la = 11.4 + 0.0059 * CDbl(Txt_geb_flaeche.Text)
@@ -151,7 +151,7 @@ Partial Public Class Form1
             FP = 2.21 * Ak + 55 * (1 - Math.Exp(-0.39 * Ak))
             'Pumpe auswerten
             If Radio_ungeregelt.Checked = True Then
-                If Txt_Leistung.Text <> "" Then
+                If IsNumeric(Txt_Leistung.Text) Then
                     ' A 20 % margin over the target is allowed. When FP is 0, any positive entered
                     ' power counts as oversized.
                     If CDbl(Txt_Leistung.Text) > FP * 1.2 Then
@@ -169,7 +169,7 @@ Partial Public Class Form1
                 End If
             Else
                 If Radio_geregelt.Checked = True Then
-                    If Txt_Foerderh.Text <> "" Then
+                    If IsNumeric(Txt_Foerderh.Text) Then
                         ' A 15 % margin over the target head is allowed. When Vs is 0, any
                         ' positive entered head counts as too high.
                         If CDbl(Txt_Foerderh.Text) > Vs * 1.15 Then
@@ -406,13 +406,13 @@ Partial Public Class Form1
                 Else
                 End If
                 ' A score of 5 comes from both pump modes. List_verteilung item 5 decides whether
-                ' the regulated field is filled, while unger_richtig always gets the 5.
+                ' the regulated or the unregulated field is filled.
                 If txt_pkt_pumpe.Text = 5 Then
                     If List_verteilung.Items(5).Checked = True Then
                         txt_ausw_pkt_gereg_zuhoch.Text = 5
                     Else
+                        txt_ausw_pkt_unger_richtig.Text = 5
                     End If
-                    txt_ausw_pkt_unger_richtig.Text = 5
                 End If
 
             End If
@@ -425,8 +425,10 @@ Partial Public Class Form1
                     txt_ausw_pkt_vollgedaemmt.Text = 0
                 Else
                 End If
-                ' The moderate field takes the insulation score in every case, including 20 and 0.
-                txt_ausw_pkt_maessiggedaemmt.Text = Txt_pkt_daemmung.Text
+                ' The moderate field takes every other insulation score.
+                If Txt_pkt_daemmung.Text <> 20 And Txt_pkt_daemmung.Text <> 0 Then
+                    txt_ausw_pkt_maessiggedaemmt.Text = Txt_pkt_daemmung.Text
+                End If
             End If
 
             '-----------------------------------------------------------------------------

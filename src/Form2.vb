@@ -34,35 +34,39 @@ Public Class Form2
     End Sub
 
     Private Sub txt_suche_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_suche.TextChanged
+        Dim Sql_Connection As New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
         Try
-            Dim Sql_Connection As New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
             Dim daten_sql As String
             Dim data_greif As New SQLiteDataAdapter
             Dim data_ds As New DataSet("suche")
             Sql_Connection.Open()
+            ' The field chosen in the combo box; the column of "Straße" is Strasse.
             Dim suchteext As String
             If cmb_suche.Text = "Straße" Then
                 suchteext = "Strasse"
             Else
-                suchteext = txt_suche.Text
+                suchteext = cmb_suche.Text
             End If
             If txt_suche.Text <> "" Then
                 ' The chosen field name goes into brackets with any ] doubled, so it stays one
                 ' identifier. The search text goes in as a parameter wrapped in % to match
                 ' anywhere in the field.
-                daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen WHERE [" & cmb_suche.Text.Replace("]", "]]") & "] LIKE @suche"
+                daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen WHERE [" & suchteext.Replace("]", "]]") & "] LIKE @suche AND NOT sys_updt = '2'"
             Else
-                daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen"
+                ' Deleted rows stay out of the list, as in daten_lesen.
+                daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen WHERE NOT sys_updt = '2'"
             End If
             data_greif.SelectCommand = New SQLiteCommand(daten_sql, Sql_Connection)
             If txt_suche.Text <> "" Then
-                data_greif.SelectCommand.Parameters.AddWithValue("@suche", "%" & suchteext & "%")
+                data_greif.SelectCommand.Parameters.AddWithValue("@suche", "%" & txt_suche.Text & "%")
             End If
             data_greif.Fill(data_ds, "suche")
             DataGrid1.DataSource = data_ds.Tables("suche")
             Sql_Connection.Close()
         Catch exc As Exception
             MessageBox.Show("Fehler bei der Suche in der Tabelle! " & exc.Message)
+        Finally
+            Sql_Connection.Close()
         End Try
     End Sub
 
@@ -80,6 +84,8 @@ Public Class Form2
         ' new-project search.
         daten_sql = "UPDATE Personen SET sys_updt = 2, Projekt = -@projekt WHERE Projekt = @projekt"
         ' Column 0 holds Projekt because every query that fills the grid selects Projekt first.
+        ' An empty list has no current row and nothing to delete.
+        If DataGrid1.CurrentRowIndex < 0 Then Exit Sub
         Dim projekt_wert As Object = DataGrid1.Item(DataGrid1.CurrentRowIndex, 0)
         Dim Sql_Connection As New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
         Sql_Connection.Open()

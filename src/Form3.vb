@@ -69,7 +69,7 @@ Public Class Form3
         myReader.Close()
         cn.Close()
         ' Filling the text boxes above already raises TextChanged, but the calculation waits until
-        ' all six are non-empty. This call covers a label-only difference.
+        ' all six are numbers. This call covers a label-only difference.
         Berechnung_ventilation()
     End Sub
     Private Sub daten_speichern()
@@ -167,13 +167,19 @@ Public Class Form3
                 tcount = tcount + 1
                 t_userdata(tcount, 0) = "sys_date"
                 t_userdata(tcount, 1) = DateString + TimeString
+                If X1 Then
+                    sqlupdate = sqlupdate + ","
+                End If
+                sqlupdate = sqlupdate + " sys_updt= @sys_updt, sys_date= @sys_date"
+                X1 = True
             End If
 
             ' The reader is closed before the second connection writes. An open SQLite reader
             ' holds a read lock that would block the UPDATE.
             dw.Close()
             FlipCn1.Close()
-
+            ' With every field empty and nothing changed there is nothing to write.
+            If Not X1 Then Exit Sub
 
             sqlupdate += " WHERE Projekt = "
             sqlupdate += "@Projekt"
@@ -205,6 +211,10 @@ Public Class Form3
             If txt_aussentemp.Text <> "" Then
                 da.SelectCommand.Parameters.AddWithValue("@Temp_Aussen", txt_aussentemp.Text)
             End If
+            If t_userdata(0, 0) = "sys_updt" Then
+                da.SelectCommand.Parameters.AddWithValue("@sys_updt", t_userdata(0, 1))
+                da.SelectCommand.Parameters.AddWithValue("@sys_date", t_userdata(1, 1))
+            End If
             da.SelectCommand.Parameters.AddWithValue("@Projekt", Form1.Projekt)
             ' Fill is what executes the UPDATE. It returns no rows, so ds stays empty.
             da.Fill(ds, "update")
@@ -215,15 +225,14 @@ Public Class Form3
         End Try
     End Sub
     Private Sub Berechnung_ventilation()
-        ' All six values must be present. Until then the result label and warning keep their
-        ' previous state. CType throws on text that does not parse as a number in the device
-        ' culture.
-        If txt_geschw.Text <> "" Then
-            If txt_resttemp.Text <> "" Then
-                If lbl_leistung.Text <> "" Then
-                    If txt_durchmesser.Text <> "" Then
-                        If txt_raumtemp.Text <> "" Then
-                            If txt_aussentemp.Text <> "" Then
+        ' All six values must be numbers in the device culture. Until then the result label and
+        ' warning keep their previous state.
+        If IsNumeric(txt_geschw.Text) Then
+            If IsNumeric(txt_resttemp.Text) Then
+                If IsNumeric(lbl_leistung.Text) Then
+                    If IsNumeric(txt_durchmesser.Text) Then
+                        If IsNumeric(txt_raumtemp.Text) Then
+                            If IsNumeric(txt_aussentemp.Text) Then
                                 Dim Geschwindigkeit As Double = CType(txt_geschw.Text, Double)
                                 Dim Restt30s As Double = CType(txt_resttemp.Text, Double)
                                 ' The label holds kW; the formula needs W.

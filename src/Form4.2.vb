@@ -3,35 +3,35 @@ Partial Public Class Form4
 
 
     ''' <summary>
-    ''' Area of each face = first dimension × second. A pair with an empty field keeps its previous
-    ''' area.
+    ''' Area of each face = first dimension × second. A pair with an empty or not yet numeric field
+    ''' keeps its previous area.
     ''' </summary>
     Private Sub oberfl_berechnen()
-        If Not (txt_dim19.Text = "" Or txt_dim20.Text = "") Then
+        If IsNumeric(txt_dim19.Text) And IsNumeric(txt_dim20.Text) Then
             txt_dim21.Text = txt_dim19.Text * txt_dim20.Text
         End If
-        If Not (txt_dim1.Text = "" Or txt_dim2.Text = "") Then
+        If IsNumeric(txt_dim1.Text) And IsNumeric(txt_dim2.Text) Then
             txt_dim3.Text = txt_dim1.Text * txt_dim2.Text
         End If
-        If Not (txt_dim4.Text = "" Or txt_dim5.Text = "") Then
+        If IsNumeric(txt_dim4.Text) And IsNumeric(txt_dim5.Text) Then
             txt_dim6.Text = txt_dim4.Text * txt_dim5.Text
         End If
-        If Not (txt_dim7.Text = "" Or txt_dim8.Text = "") Then
+        If IsNumeric(txt_dim7.Text) And IsNumeric(txt_dim8.Text) Then
             txt_dim9.Text = txt_dim7.Text * txt_dim8.Text
         End If
-        If Not (txt_dim10.Text = "" Or txt_dim11.Text = "") Then
+        If IsNumeric(txt_dim10.Text) And IsNumeric(txt_dim11.Text) Then
             txt_dim12.Text = txt_dim10.Text * txt_dim11.Text
         End If
-        If Not (txt_dim13.Text = "" Or txt_dim14.Text = "") Then
+        If IsNumeric(txt_dim13.Text) And IsNumeric(txt_dim14.Text) Then
             txt_dim15.Text = txt_dim13.Text * txt_dim14.Text
         End If
-        If Not (txt_dim16.Text = "" Or txt_dim17.Text = "") Then
+        If IsNumeric(txt_dim16.Text) And IsNumeric(txt_dim17.Text) Then
             txt_dim18.Text = txt_dim16.Text * txt_dim17.Text
         End If
-        If Not (txt_dim22.Text = "" Or txt_dim23.Text = "") Then
+        If IsNumeric(txt_dim22.Text) And IsNumeric(txt_dim23.Text) Then
             txt_dim24.Text = txt_dim22.Text * txt_dim23.Text
         End If
-        If Not (txt_dim25.Text = "" Or txt_dim26.Text = "") Then
+        If IsNumeric(txt_dim25.Text) And IsNumeric(txt_dim26.Text) Then
             txt_dim27.Text = txt_dim25.Text * txt_dim26.Text
         End If
         ' The heat-loss figure depends on the areas, so it is recomputed after them.
@@ -45,139 +45,139 @@ Partial Public Class Form4
         Dim temp(27), ges_temp As Double
         Dim anz_temp, index As Integer
         If check_temperatur.Enabled = True Then
-            ' 9999 marks an empty field and is skipped when averaging, so a typed reading of
-            ' exactly 9999 is also ignored.
-            If txt_temp25.Text = "" Then
+            ' 9999 marks an empty or not yet numeric field and is skipped when averaging, so a
+            ' typed reading of exactly 9999 is also ignored.
+            If Not IsNumeric(txt_temp25.Text) Then
                 temp(1) = 9999
             Else
                 temp(1) = txt_temp25.Text
             End If
-            If txt_temp26.Text = "" Then
+            If Not IsNumeric(txt_temp26.Text) Then
                 temp(2) = 9999
             Else
                 temp(2) = txt_temp26.Text
             End If
-            If txt_temp27.Text = "" Then
+            If Not IsNumeric(txt_temp27.Text) Then
                 temp(3) = 9999
             Else
                 temp(3) = txt_temp27.Text
             End If
-            If txt_temp1.Text = "" Then
+            If Not IsNumeric(txt_temp1.Text) Then
                 temp(4) = 9999
             Else
                 temp(4) = txt_temp1.Text
             End If
-            If txt_temp2.Text = "" Then
+            If Not IsNumeric(txt_temp2.Text) Then
                 temp(5) = 9999
             Else
                 temp(5) = txt_temp2.Text
             End If
-            If txt_temp3.Text = "" Then
+            If Not IsNumeric(txt_temp3.Text) Then
                 temp(6) = 9999
             Else
                 temp(6) = txt_temp3.Text
             End If
-            If txt_temp5.Text = "" Then
+            If Not IsNumeric(txt_temp5.Text) Then
                 temp(7) = 9999
             Else
                 temp(7) = txt_temp5.Text
             End If
-            If txt_temp6.Text = "" Then
+            If Not IsNumeric(txt_temp6.Text) Then
                 temp(8) = 9999
             Else
                 temp(8) = txt_temp6.Text
             End If
-            If txt_temp7.Text = "" Then
+            If Not IsNumeric(txt_temp7.Text) Then
                 temp(9) = 9999
             Else
                 temp(9) = txt_temp7.Text
             End If
-            If txt_temp9.Text = "" Then
+            If Not IsNumeric(txt_temp9.Text) Then
                 temp(10) = 9999
             Else
                 temp(10) = txt_temp9.Text
             End If
-            If txt_temp10.Text = "" Then
+            If Not IsNumeric(txt_temp10.Text) Then
                 temp(11) = 9999
             Else
                 temp(11) = txt_temp10.Text
             End If
-            If txt_temp11.Text = "" Then
+            If Not IsNumeric(txt_temp11.Text) Then
                 temp(12) = 9999
             Else
                 temp(12) = txt_temp11.Text
             End If
-            If txt_temp13.Text = "" Then
+            If Not IsNumeric(txt_temp13.Text) Then
                 temp(13) = 9999
             Else
                 temp(13) = txt_temp13.Text
             End If
-            If txt_temp14.Text = "" Then
+            If Not IsNumeric(txt_temp14.Text) Then
                 temp(14) = 9999
             Else
                 temp(14) = txt_temp14.Text
             End If
-            If txt_temp15.Text = "" Then
+            If Not IsNumeric(txt_temp15.Text) Then
                 temp(15) = 9999
             Else
                 temp(15) = txt_temp15.Text
             End If
-            If txt_temp17.Text = "" Then
+            If Not IsNumeric(txt_temp17.Text) Then
                 temp(16) = 9999
             Else
                 temp(16) = txt_temp17.Text
             End If
-            If txt_temp18.Text = "" Then
+            If Not IsNumeric(txt_temp18.Text) Then
                 temp(17) = 9999
             Else
                 temp(17) = txt_temp18.Text
             End If
-            If txt_temp19.Text = "" Then
+            If Not IsNumeric(txt_temp19.Text) Then
                 temp(18) = 9999
             Else
                 temp(18) = txt_temp19.Text
             End If
-            If txt_temp21.Text = "" Then
+            If Not IsNumeric(txt_temp21.Text) Then
                 temp(19) = 9999
             Else
                 temp(19) = txt_temp21.Text
             End If
-            If txt_temp22.Text = "" Then
+            If Not IsNumeric(txt_temp22.Text) Then
                 temp(20) = 9999
             Else
                 temp(20) = txt_temp22.Text
             End If
-            If txt_temp23.Text = "" Then
+            If Not IsNumeric(txt_temp23.Text) Then
                 temp(21) = 9999
             Else
                 temp(21) = txt_temp23.Text
             End If
-            If txt_temp29.Text = "" Then
+            If Not IsNumeric(txt_temp29.Text) Then
                 temp(22) = 9999
             Else
                 temp(22) = txt_temp29.Text
             End If
-            If txt_temp30.Text = "" Then
+            If Not IsNumeric(txt_temp30.Text) Then
                 temp(23) = 9999
             Else
                 temp(23) = txt_temp30.Text
             End If
-            If txt_temp31.Text = "" Then
+            If Not IsNumeric(txt_temp31.Text) Then
                 temp(24) = 9999
             Else
                 temp(24) = txt_temp31.Text
             End If
-            If txt_temp33.Text = "" Then
+            If Not IsNumeric(txt_temp33.Text) Then
                 temp(25) = 9999
             Else
                 temp(25) = txt_temp33.Text
             End If
-            If txt_temp34.Text = "" Then
+            If Not IsNumeric(txt_temp34.Text) Then
                 temp(26) = 9999
             Else
                 temp(26) = txt_temp34.Text
             End If
-            If txt_temp35.Text = "" Then
+            If Not IsNumeric(txt_temp35.Text) Then
                 temp(27) = 9999
             Else
                 temp(27) = txt_temp35.Text
@@ -232,6 +232,11 @@ Partial Public Class Form4
                                 anz_temp = 0
                         End Select
                     End If
+                ElseIf index Mod 3 = 0 Then
+                    ' A face whose third reading is empty writes no average, and its readings
+                    ' do not count towards the next face.
+                    ges_temp = 0
+                    anz_temp = 0
                 End If
             Next
         End If
@@ -243,21 +248,22 @@ Partial Public Class Form4
         Dim erg As Double
         Dim index As Integer
 
-        ' Exits before the division by leistung below. The label keeps its last value on this and
-        ' on every other early exit.
-        If leistung = 0 Then
+        ' Exits before the division by leistung below, and while the room temperature is not a
+        ' number. The label keeps its last value on this and on every other early exit.
+        If leistung = 0 Or Not IsNumeric(txt_raumtemp.Text) Then
             Exit Sub
         End If
         ' Positions 2, 5, … 26 on TabPage1 and 3, 7, … 35 on TabPage2 are found by their place in
         ' the Controls collection, so reordering the controls in the designer changes which fields
-        ' are checked. All nine on each page must be filled, whatever the face checkboxes say.
+        ' are checked. The five fixed faces must be filled on each page; an optional face (11, 17,
+        ' 23 and 26, or 15, 23, 31 and 35) only while its checkbox is ticked, below.
         For index = 2 To 26 Step 3
-            If TabPage1.Controls(index).Text = "" Then
+            If TabPage1.Controls(index).Text = "" And index <> 11 And index <> 17 And index <> 23 And index <> 26 Then
                 Exit Sub
             End If
         Next
         For index = 3 To 35 Step 4
-            If TabPage2.Controls(index).Text = "" Then
+            If TabPage2.Controls(index).Text = "" And index <> 15 And index <> 23 And index <> 31 And index <> 35 Then
                 Exit Sub
             End If
         Next
@@ -269,17 +275,21 @@ Partial Public Class Form4
         erg = erg + (txt_dim9.Text * (txt_temp12.Text - txt_raumtemp.Text))
         ' Optional faces count only while their checkbox is ticked.
         If chk_FU.Checked = True Then
+            If txt_dim12.Text = "" Or txt_temp16.Text = "" Then Exit Sub
             erg = erg + (txt_dim12.Text * (txt_temp16.Text - txt_raumtemp.Text))
         End If
         erg = erg + (txt_dim15.Text * (txt_temp20.Text - txt_raumtemp.Text))
         If chk_RU.Checked = True Then
+            If txt_dim18.Text = "" Or txt_temp24.Text = "" Then Exit Sub
             erg = erg + (txt_dim18.Text * (txt_temp24.Text - txt_raumtemp.Text))
         End If
         erg = erg + (txt_dim21.Text * (txt_temp28.Text - txt_raumtemp.Text))
         If chk_ZF.Checked = True Then
+            If txt_dim27.Text = "" Or txt_temp36.Text = "" Then Exit Sub
             erg = erg + (txt_dim27.Text * (txt_temp36.Text - txt_raumtemp.Text))
         End If
         If chk_ZR.Checked = True Then
+            If txt_dim24.Text = "" Or txt_temp32.Text = "" Then Exit Sub
             erg = erg + (txt_dim24.Text * (txt_temp32.Text - txt_raumtemp.Text))
         End If
 
@@ -499,7 +509,7 @@ Partial Public Class Form4
     ''' The computed area fields are not in this list, so writing results does not call this handler
     ''' again.
     ''' </summary>
-    Private Sub txt_dim_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim1.TextChanged, txt_dim2.TextChanged, txt_dim4.TextChanged, txt_dim5.TextChanged, txt_dim23.TextChanged, txt_dim25.TextChanged, txt_dim26.TextChanged
+    Private Sub txt_dim_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim1.TextChanged, txt_dim2.TextChanged, txt_dim4.TextChanged, txt_dim5.TextChanged, txt_dim7.TextChanged, txt_dim8.TextChanged, txt_dim10.TextChanged, txt_dim11.TextChanged, txt_dim13.TextChanged, txt_dim14.TextChanged, txt_dim16.TextChanged, txt_dim17.TextChanged, txt_dim19.TextChanged, txt_dim20.TextChanged, txt_dim22.TextChanged, txt_dim23.TextChanged, txt_dim25.TextChanged, txt_dim26.TextChanged
         ' While updt_flaeche is set, edits do not trigger a recalculation.
         If updt_flaeche = False Then
             ' Clearing a field does not recompute, so results built from it stay until another

@@ -46,7 +46,7 @@ Partial Public Class Form4
     Private Sub txt_temp_mittel_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_temp36.LostFocus, txt_temp24.LostFocus, txt_temp28.LostFocus, txt_temp32.LostFocus, txt_temp16.LostFocus, txt_temp20.LostFocus, txt_temp4.LostFocus, txt_temp8.LostFocus, txt_temp12.LostFocus
         updt_temp = False
     End Sub
-    Private Sub txt_flaechen_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim24.TextChanged, txt_dim27.TextChanged, txt_dim3.TextChanged
+    Private Sub txt_flaechen_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim24.TextChanged, txt_dim27.TextChanged, txt_dim3.TextChanged, txt_dim6.TextChanged, txt_dim9.TextChanged, txt_dim12.TextChanged, txt_dim15.TextChanged, txt_dim18.TextChanged, txt_dim21.TextChanged
         If updt_flaeche = True Then
             If Not CType(sender, TextBox).Text = "" Then
                 If CType(sender, TextBox).Name = "txt_dim3" Or CType(sender, TextBox).Name = "txt_dim6" Or CType(sender, TextBox).Name = "txt_dim9" Or CType(sender, TextBox).Name = "txt_dim12" _
@@ -68,15 +68,15 @@ Partial Public Class Form4
         updt_flaeche = False
     End Sub
 
-    Private Sub txt_flaechen_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim24.GotFocus, txt_dim27.GotFocus, txt_dim3.GotFocus
+    Private Sub txt_flaechen_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim24.GotFocus, txt_dim27.GotFocus, txt_dim3.GotFocus, txt_dim6.GotFocus, txt_dim9.GotFocus, txt_dim12.GotFocus, txt_dim15.GotFocus, txt_dim18.GotFocus, txt_dim21.GotFocus
         updt_flaeche = True
     End Sub
 
-    Private Sub txt_flaechen_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_dim24.KeyPress, txt_dim27.KeyPress, txt_dim3.KeyPress
+    Private Sub txt_flaechen_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_dim24.KeyPress, txt_dim27.KeyPress, txt_dim3.KeyPress, txt_dim6.KeyPress, txt_dim9.KeyPress, txt_dim12.KeyPress, txt_dim15.KeyPress, txt_dim18.KeyPress, txt_dim21.KeyPress
         updt_flaeche = True
     End Sub
 
-    Private Sub txt_flaechen_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim24.LostFocus, txt_dim27.LostFocus, txt_dim3.LostFocus
+    Private Sub txt_flaechen_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_dim24.LostFocus, txt_dim27.LostFocus, txt_dim3.LostFocus, txt_dim6.LostFocus, txt_dim9.LostFocus, txt_dim12.LostFocus, txt_dim15.LostFocus, txt_dim18.LostFocus, txt_dim21.LostFocus
         updt_flaeche = False
     End Sub
 

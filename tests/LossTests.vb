@@ -30,7 +30,8 @@ Public Class LossTests
                    Using d As New Dialogs()
                        d.Answer(Of Form3)(Sub(v)
                                               shown = {v.txt_geschw.Text, v.lbl_leistung.Text, v.txt_aussentemp.Text}
-                                              Vent(v, "2", "100", "0.15", "20", "15")
+                                              Vent(v, "2", "100", "0.15", "20", "-")
+                                              v.txt_aussentemp.Text = "15"
                                               result = v.lbl_ventilationsverlust.Text
                                               warned = v.lbl_falsch.Visible
                                               v.MenuItem2.PerformClick()
@@ -43,7 +44,7 @@ Public Class LossTests
                    Assert.False(warned)
                    Assert.Equal("17.04", f.Txt_vent.Text)
                    Assert.Equal("5", f.txt_pkt_vent.Text)
-                   Assert.Equal("2|100|0.15|20|15", Ui.Exec("SELECT Vent_geschw || '|' || Vent_Resttemp || '|' || Vent_durchmesser || '|' || Temp_Raum || '|' || Temp_Aussen FROM Personen WHERE Projekt = 1"))
+                   Assert.Equal("1|2|100|0.15|20|15", Ui.Exec("SELECT sys_updt || '|' || Vent_geschw || '|' || Vent_Resttemp || '|' || Vent_durchmesser || '|' || Temp_Raum || '|' || Temp_Aussen FROM Personen WHERE Projekt = 1"))
                End Sub)
     End Sub
 
@@ -70,6 +71,23 @@ Public Class LossTests
                    Assert.True(lowWarned)
                    Assert.Equal("", f.Txt_vent.Text)
                    Assert.Equal("1.5", Ui.Exec("SELECT Vent_geschw FROM Personen WHERE Projekt = 1"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VentilationOkWithNothingEnteredWritesNothing()
+        Ui.Run(Sub()
+                   Ui.Exec("INSERT INTO Personen (Projekt, sys_updt) VALUES (1, '0')")
+                   Dim f = Ui.Main()
+                   Ui.Open(f, 0)
+                   f.TabControl1.SelectedIndex = 1
+                   Using d As New Dialogs()
+                       d.Answer(Of Form3)(Sub(v) v.MenuItem2.PerformClick())
+                       f.btn_ventilation.PerformClick()
+                       Assert.Equal(0, d.Pending)
+                       Assert.Empty(d.Messages)
+                   End Using
+                   Assert.Equal("0", Ui.Exec("SELECT sys_updt FROM Personen WHERE Projekt = 1"))
                End Sub)
     End Sub
 
@@ -119,6 +137,48 @@ Public Class LossTests
                    Assert.Equal("18.9", f.Txt_oberfl.Text)
                    Assert.Equal("8", f.txt_pkt_oberfl.Text)
                    Assert.Equal("18", Ui.Exec("SELECT Temp_Raum FROM Personen WHERE Projekt = 1"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SurfaceLossNeedsOnlyTheTickedFacesAndAveragesEachFaceAlone()
+        Ui.Run(Sub()
+                   Dim f = Project()
+                   Dim mean As String = "", result As String = "", typed As String = "", later As String = ""
+                   Using d As New Dialogs()
+                       d.Answer(Of Form4)(Sub(o)
+                                              For Each face As Integer In {0, 2, 4, 6}
+                                                  Box(o, "txt_dim" & (3 * face + 1)).Text = "1"
+                                                  Box(o, "txt_dim" & (3 * face + 2)).Text = "2"
+                                              Next
+                                              ' An area typed into its face's box counts as 1 × area.
+                                              Ui.Raise(o.txt_dim6, "OnKeyPress", New KeyPressEventArgs("2"c))
+                                              o.txt_dim6.Text = "2"
+                                              typed = o.txt_dim4.Text & "×" & o.txt_dim5.Text
+                                              o.TabControl1.SelectedIndex = 1
+                                              Ui.Click(o.check_temperatur)
+                                              o.txt_temp1.Text = "40"
+                                              o.txt_temp2.Text = "60"
+                                              o.txt_temp5.Text = "40"
+                                              o.txt_temp7.Text = "-"
+                                              o.txt_temp7.Text = "50"
+                                              mean = o.txt_temp8.Text
+                                              o.txt_temp2.Text = ""
+                                              For Each r() As Integer In {Readings(0), Readings(2), Readings(4), Readings(6)}
+                                                  Box(o, "txt_temp" & r(0)).Text = "40"
+                                                  Box(o, "txt_temp" & r(2)).Text = "50"
+                                              Next
+                                              ' Five faces of 2 m² at 45 °C in an 18 °C room, 20 kW.
+                                              result = o.lbl_oberfl.Text
+                                              o.txt_raumtemp.Text = ""
+                                              o.txt_temp9.Text = "41"
+                                              later = o.lbl_oberfl.Text
+                                              o.MenuItem1.PerformClick()
+                                          End Sub)
+                       f.btn_oberflaeche.PerformClick()
+                       Assert.Empty(d.Messages)
+                   End Using
+                   Assert.Equal({"1×2", "45", "13.5", "13.5"}, {typed, mean, result, later})
                End Sub)
     End Sub
 

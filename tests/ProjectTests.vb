@@ -30,21 +30,27 @@ Public Class ProjectTests
     <Fact>
     Public Sub SearchFiltersByTheChosenFieldAndAnEmptyTextListsAll()
         Ui.Run(Sub()
-                   Ui.Exec(Three)
-                   Dim byOrt() As String = Nothing, byName2() As String = Nothing, all() As String = Nothing
-                   Ui.InList(Ui.Main(), Sub(l)
-                                         l.cmb_suche.SelectedIndex = 3
-                                         l.txt_suche.Text = "Ham"
-                                         byOrt = Names(l)
-                                         l.cmb_suche.SelectedIndex = 2
-                                         l.txt_suche.Text = "ach"
-                                         byName2 = Names(l)
-                                         l.txt_suche.Text = ""
-                                         all = Names(l)
-                                         l.MenuItem1.PerformClick()
-                                     End Sub)
+                   Ui.Exec(Three & ", (-3, '2', 'Carl', 'Lach', 'Hamburg')")
+                   Ui.Exec("UPDATE Personen SET Strasse = 'Hauptstr. 1' WHERE Projekt = 4")
+                   Dim byOrt() As String = Nothing, byName2() As String = Nothing, byStreet() As String = Nothing, all() As String = Nothing
+                   Dim d = Ui.InList(Ui.Main(), Sub(l)
+                                                 l.cmb_suche.SelectedIndex = 3
+                                                 l.txt_suche.Text = "Ham"
+                                                 byOrt = Names(l)
+                                                 l.cmb_suche.SelectedIndex = 2
+                                                 l.txt_suche.Text = "ach"
+                                                 byName2 = Names(l)
+                                                 l.cmb_suche.Text = "Straße"
+                                                 l.txt_suche.Text = "Haupt"
+                                                 byStreet = Names(l)
+                                                 l.txt_suche.Text = ""
+                                                 all = Names(l)
+                                                 l.MenuItem1.PerformClick()
+                                             End Sub)
+                   Assert.Empty(d.Messages)
                    Assert.Equal({"Bernd"}, byOrt)
                    Assert.Equal({"Bernd", "Dora"}, byName2)
+                   Assert.Equal({"Dora"}, byStreet)
                    Assert.Equal({"Anna", "Bernd", "Dora"}, all)
                End Sub)
     End Sub
@@ -141,6 +147,10 @@ Public Class ProjectTests
                    ' Witterungsgeführt 2, Abgas 7, Brennwert 0, oversized boiler 5.
                    Assert.Equal("14", f.txt_ausw_pkt_waermeerz.Text)
                    Assert.True(f.Txt_pers_vorname.Visible)
+                   ' Project 1 has no losses and no boiler output: none of project 2's points stay.
+                   Ui.Open(f, 0)
+                   Assert.Equal({"", "", ""}, {f.Txt_abgas.Text, f.txt_pkt_abgas.Text, f.txt_pkt_kesseldim.Text})
+                   Assert.Equal("15", f.txt_ausw_pkt_waermeerz.Text)
                End Sub)
     End Sub
 
@@ -179,6 +189,68 @@ Public Class ProjectTests
                    Assert.True(f.Radio_ungeregelt.Checked)
                    Assert.True(f.List_Heizkoerper.Items(2).Checked)
                    Assert.True(f.Check_verdeckt.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesAnEmptiedFieldAndMarksOnlyARealChange()
+        Ui.Run(Sub()
+                   Ui.Exec("INSERT INTO Personen (Projekt, sys_updt, Name1, Telefon, Typ_Leistung, Brennwertnutzung, Regelung_Waermeerzeuger, Rohrsystem) VALUES (1, '0', 'Anna', '123', '1', '2', '111', '11')")
+                   Dim f = Ui.Main()
+                   Ui.Open(f, 0)
+                   Using d As New Dialogs()
+                       f.MenuItem14.PerformClick()
+                       Assert.Equal("0", Ui.Exec("SELECT sys_updt FROM Personen WHERE Projekt = 1"))
+                       f.Txt_pers_tel.Text = ""
+                       f.Radio_heizk.Checked = True
+                       f.MenuItem14.PerformClick()
+                       Assert.Empty(d.Messages)
+                   End Using
+                   Assert.Equal("1||0", Ui.Exec("SELECT sys_updt || '|' || Telefon || '|' || Heizkoerperventile FROM Personen WHERE Projekt = 1"))
+                   Ui.Open(f, 0)
+                   Assert.Equal("", f.Txt_pers_tel.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PipeCodeTakesTheAreaDigitUpTo500AndOpensWithoutOne()
+        Ui.Run(Sub()
+                   Ui.Exec(Three)
+                   Dim f = Ui.Main()
+                   Ui.Open(f, 0)
+                   f.Txt_geb_flaeche.Text = "500"
+                   f.List_verteilung.Items(4).Checked = True
+                   Using d As New Dialogs()
+                       f.MenuItem14.PerformClick()
+                       Assert.Equal("2111", Ui.Exec("SELECT Rohrsystem FROM Personen WHERE Projekt = 1"))
+                       f.Txt_geb_flaeche.Text = ""
+                       f.MenuItem14.PerformClick()
+                       Assert.Empty(d.Messages)
+                   End Using
+                   Assert.Equal("211", Ui.Exec("SELECT Rohrsystem FROM Personen WHERE Projekt = 1"))
+                   SmartDeviceProject1.My.MyProject.Forms.Form1 = Nothing
+                   f = Ui.Main()
+                   Ui.Open(f, 0)
+                   Assert.Equal({2, 4, 5}, f.List_verteilung.CheckedIndices.Cast(Of Integer)().ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsLeavesTheDatabaseFreeForTheNext()
+        Ui.Run(Sub()
+                   Ui.Exec(Three)
+                   Dim f = Ui.Main()
+                   Ui.Open(f, 0)
+                   f.List_verteilung.Items(2).Checked = True
+                   f.Txt_geb_flaeche.Text = "viel"
+                   Using d As New Dialogs()
+                       f.MenuItem14.PerformClick()
+                       Assert.Single(d.Messages)
+                       f.Txt_geb_flaeche.Text = "120"
+                       f.MenuItem14.PerformClick()
+                       Assert.Single(d.Messages)
+                   End Using
+                   Assert.Equal("120", Ui.Exec("SELECT Beheizte_flaeche FROM Personen WHERE Projekt = 1"))
                End Sub)
     End Sub
 

@@ -43,6 +43,10 @@ Public Class ScoringTests
                    f.MenuItem9.PerformClick()
                    Assert.Equal((5.59 * 101 / 125).ToString(), Load(f))
                    Assert.Equal(2, f.List_Kessel.Items(0).SubItems.Count)
+                   ' Above 3000 the last band is scaled: 105 × 4000 / 3000.
+                   f.Txt_geb_flaeche.Text = "4000"
+                   f.MenuItem9.PerformClick()
+                   Assert.Equal("140", Load(f))
                End Sub)
     End Sub
 
@@ -101,6 +105,9 @@ Public Class ScoringTests
                    f.Txt_oberfl.Text = "3.82"
                    f.Txt_abgas.Text = "11.64"
                    Assert.Equal({"0", "8", "15"}, {f.txt_pkt_vent.Text, f.txt_pkt_oberfl.Text, f.txt_pkt_abgas.Text})
+                   f.Txt_abgas.Text = "1.2"
+                   f.Txt_oberfl.Text = ""
+                   Assert.Equal({"0", "", "0"}, {f.txt_pkt_vent.Text, f.txt_pkt_oberfl.Text, f.txt_pkt_abgas.Text})
                End Sub)
     End Sub
 
@@ -121,6 +128,26 @@ Public Class ScoringTests
                    Assert.Equal("0", score("26", False))
                    Assert.Equal("0", score("27", True))
                    Assert.Equal("5", score("31", True))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TextThatIsNoNumberYetScoresNothingAndStopsNoCalculation()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   ' A nominal output before any heating load is known.
+                   f.Txt_nennleistung.Text = "20"
+                   f.MenuItem10.PerformClick()
+                   Assert.Equal("", f.txt_pkt_kesseldim.Text)
+                   f.Txt_geb_flaeche.Text = "1a"
+                   f.Txt_geb_geschosshoehe.Text = "2.5"
+                   f.Radio_ungeregelt.Checked = True
+                   f.Txt_Leistung.Text = "-"
+                   f.Radio_geregelt.Checked = True
+                   f.Txt_Foerderh.Text = "."
+                   f.Txt_abgas.Text = "-"
+                   f.MenuItem17.PerformClick()
+                   Assert.Equal({"", "", "0"}, {f.txt_pkt_pumpe.Text, f.txt_pkt_abgas.Text, f.lbl_volstrom.Text})
                End Sub)
     End Sub
 

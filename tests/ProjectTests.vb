@@ -218,39 +218,24 @@ Public Class ProjectTests
                    Ui.Exec(Three)
                    Dim f = Ui.Main()
                    Ui.Open(f, 0)
-                   f.Txt_geb_flaeche.Text = "500"
                    f.List_verteilung.Items(4).Checked = True
                    Using d As New Dialogs()
+                       ' A save that fails on the area leaves the database free for the next one.
+                       f.Txt_geb_flaeche.Text = "viel"
+                       f.MenuItem14.PerformClick()
+                       Assert.Single(d.Messages)
+                       f.Txt_geb_flaeche.Text = "500"
                        f.MenuItem14.PerformClick()
                        Assert.Equal("2111", Ui.Exec("SELECT Rohrsystem FROM Personen WHERE Projekt = 1"))
                        f.Txt_geb_flaeche.Text = ""
                        f.MenuItem14.PerformClick()
-                       Assert.Empty(d.Messages)
+                       Assert.Single(d.Messages)
                    End Using
                    Assert.Equal("211", Ui.Exec("SELECT Rohrsystem FROM Personen WHERE Projekt = 1"))
                    SmartDeviceProject1.My.MyProject.Forms.Form1 = Nothing
                    f = Ui.Main()
                    Ui.Open(f, 0)
                    Assert.Equal({2, 4, 5}, f.List_verteilung.CheckedIndices.Cast(Of Integer)().ToArray())
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ASaveThatFailsLeavesTheDatabaseFreeForTheNext()
-        Ui.Run(Sub()
-                   Ui.Exec(Three)
-                   Dim f = Ui.Main()
-                   Ui.Open(f, 0)
-                   f.List_verteilung.Items(2).Checked = True
-                   f.Txt_geb_flaeche.Text = "viel"
-                   Using d As New Dialogs()
-                       f.MenuItem14.PerformClick()
-                       Assert.Single(d.Messages)
-                       f.Txt_geb_flaeche.Text = "120"
-                       f.MenuItem14.PerformClick()
-                       Assert.Single(d.Messages)
-                   End Using
-                   Assert.Equal("120", Ui.Exec("SELECT Beheizte_flaeche FROM Personen WHERE Projekt = 1"))
                End Sub)
     End Sub
 

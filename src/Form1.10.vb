@@ -9,38 +9,28 @@ Partial Public Class Form1
     ''' a control means updating the clause. Text drawn on the event's Graphics is lost on the next
     ''' repaint, so every label is redrawn here on each Paint.
     ''' </summary>
-    Private Sub PictureBox7_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_waermeerz.Paint
+    Private Sub pic_pkt_waermeerz_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_waermeerz.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Regular)
         Dim fontbrush As New SolidBrush(Color.Black)
         g.DrawString("Erzeugung", font, fontbrush, 10, 2)
     End Sub
 
-    ''' <summary>
-    ''' Bound to pic_pkt_waermevert through Handles, whatever the method name says.
-    ''' </summary>
-    Private Sub PictureBox11_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_waermevert.Paint
+    Private Sub pic_pkt_waermevert_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_waermevert.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Regular)
         Dim fontbrush As New SolidBrush(Color.Black)
         g.DrawString("Verteilung", font, fontbrush, 10, 2)
     End Sub
 
-    ''' <summary>
-    ''' Bound to pic_pkt_waermeueberg through Handles, whatever the method name says.
-    ''' </summary>
-    Private Sub PictureBox12_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_waermeueberg.Paint
+    Private Sub pic_pkt_waermeueberg_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_waermeueberg.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Regular)
         Dim fontbrush As New SolidBrush(Color.Black)
         g.DrawString("Übergabe", font, fontbrush, 10, 2)
     End Sub
 
-    ''' <summary>
-    ''' This draws on pic_pkt_gesamt. The control PictureBox13 is drawn by PictureBox13_Paint_1, so
-    ''' the two must not be merged by name.
-    ''' </summary>
-    Private Sub PictureBox13_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_gesamt.Paint
+    Private Sub pic_pkt_gesamt_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_pkt_gesamt.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Regular)
         Dim fontbrush As New SolidBrush(Color.Black)
@@ -99,7 +89,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Bound to pic_hersttypnr through Handles. The method name refers to a different control.
     ''' </summary>
-    Private Sub PictureBox9_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_hersttypnr.Paint
+    Private Sub pic_hersttypnr_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_hersttypnr.Paint
 
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Regular)
@@ -287,20 +277,14 @@ Partial Public Class Form1
         g.DrawString("bewertung", font, fontbrush, 5, 54)
     End Sub
 
-    ''' <summary>
-    ''' Bound to PictureBox7. PictureBox7_Paint, despite its name, handles pic_pkt_waermeerz.
-    ''' </summary>
-    Private Sub PictureBox7_Paint_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox7.Paint
+    Private Sub PictureBox7_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox7.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 9, FontStyle.Bold)
         Dim fontbrush As New SolidBrush(Color.Black)
         g.DrawString("2. Wärmeverteilung", font, fontbrush, 10, 4)
     End Sub
 
-    ''' <summary>
-    ''' Bound to PictureBox13. PictureBox13_Paint, despite its name, handles pic_pkt_gesamt.
-    ''' </summary>
-    Private Sub PictureBox13_Paint_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox13.Paint
+    Private Sub PictureBox13_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox13.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Bold)
         Dim fontbrush As New SolidBrush(Color.Black)
@@ -316,10 +300,7 @@ Partial Public Class Form1
         g.DrawString("max 37 Pkt", font, fontbrush, 5, 2)
     End Sub
 
-    ''' <summary>
-    ''' Bound to PictureBox9. PictureBox9_Paint, despite its name, handles pic_hersttypnr.
-    ''' </summary>
-    Private Sub PictureBox9_Paint_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox9.Paint
+    Private Sub PictureBox9_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox9.Paint
         Dim g As Graphics = e.Graphics
         Dim font As New Font("Tahoma", 8, FontStyle.Bold)
         Dim fontbrush As New SolidBrush(Color.Black)

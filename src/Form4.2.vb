@@ -433,7 +433,7 @@ Partial Public Class Form4
         oberfl_berechnen()
     End Sub
 
-    Private Sub CheckBox1_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles check_temperatur.CheckStateChanged
+    Private Sub check_temperatur_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles check_temperatur.CheckStateChanged
         Dim index As Integer
 
         ' The visibility of txt_temp1 stands for the current state, so each state change flips

@@ -2962,11 +2962,11 @@ Partial Public Class Form1
 #End Region
 
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
-        Dim i As New Form2
-        If i.ShowDialog() = DialogResult.OK Then
+        Dim dialog As New Form2
+        If dialog.ShowDialog() = DialogResult.OK Then
             ' The project number is taken from the first column of the row selected in Form2. CInt
             ' throws if that cell is not numeric.
-            Projekt = CInt(i.DataGrid1.Item(i.DataGrid1.CurrentRowIndex, 0))
+            Projekt = CInt(dialog.DataGrid1.Item(dialog.DataGrid1.CurrentRowIndex, 0))
             daten_laden()
             ' The personal-data list is reopened only if it was shown at its small size.
             If Me.List_pers.Size = pers_size_small Then
@@ -2979,11 +2979,11 @@ Partial Public Class Form1
 
     Private Sub btn_ventilation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ventilation.Click
 
-        Dim i As New Form3
-        If i.ShowDialog() = DialogResult.OK Then
+        Dim dialog As New Form3
+        If dialog.ShowDialog() = DialogResult.OK Then
             ' Setting Txt_vent.Text also raises Txt_abgas_TextChanged when the text changes, so
             ' generation and scoring are recalculated twice.
-            Me.Txt_vent.Text = i.lbl_ventilationsverlust.Text
+            Me.Txt_vent.Text = dialog.lbl_ventilationsverlust.Text
             Heizlast()
             Berechnung_Erzeuger(-1)
             Auswertung_Punkte()
@@ -3054,7 +3054,7 @@ Partial Public Class Form1
         Dim DB As New SQLite.SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
         DB.Open()
         Dim sqlString As String
-        Dim OleDbAdapter1 As New SQLite.SQLiteDataAdapter
+        Dim da As New SQLite.SQLiteDataAdapter
         Dim DataSet1 As New DataSet("data_neu")
         Dim i As Integer = 0
         Dim Projekt_neu As Integer = 1
@@ -3086,10 +3086,10 @@ Partial Public Class Form1
 
         sqlString = "Insert into Personen (Projekt, sys_updt) values (@Projekt, 3)"
 
-        OleDbAdapter1.SelectCommand = New SQLite.SQLiteCommand(sqlString, DB)
-        OleDbAdapter1.SelectCommand.Parameters.AddWithValue("@Projekt", i)
+        da.SelectCommand = New SQLite.SQLiteCommand(sqlString, DB)
+        da.SelectCommand.Parameters.AddWithValue("@Projekt", i)
         ' Fill is used only to run the INSERT. The data set stays empty.
-        OleDbAdapter1.Fill(DataSet1, "data_neu")
+        da.Fill(DataSet1, "data_neu")
 
         DB.Close()
         Projekt = i
@@ -3100,17 +3100,17 @@ Partial Public Class Form1
 
         ' The row is not removed. Its number is negated and sys_updt is set to 2, so lookups by a
         ' positive project number no longer match it.
-        Dim test As String = "UPDATE Personen SET sys_updt = 2, Projekt = -@Projekt WHERE Projekt = @Projekt"
+        Dim sqlString As String = "UPDATE Personen SET sys_updt = 2, Projekt = -@Projekt WHERE Projekt = @Projekt"
         Dim DB As New SQLite.SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
         DB.Open()
-        Dim OleDbAdapter1 As New SQLite.SQLiteDataAdapter
+        Dim da As New SQLite.SQLiteDataAdapter
         Dim DataSet1 As New DataSet("sql_execute")
-        OleDbAdapter1.SelectCommand = New SQLite.SQLiteCommand(test, DB)
-        OleDbAdapter1.SelectCommand.Parameters.AddWithValue("@Projekt", Projekt)
+        da.SelectCommand = New SQLite.SQLiteCommand(sqlString, DB)
+        da.SelectCommand.Parameters.AddWithValue("@Projekt", Projekt)
         Try
             If MessageBox.Show("Sind sie sicher, dass sie das ausgewählte Projekt löschen wollen?", "Projekt löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                 ' The UPDATE runs only after the user confirms with Yes.
-                OleDbAdapter1.Fill(DataSet1, "sql_execute")
+                da.Fill(DataSet1, "sql_execute")
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler beim löschen des aktuellen Projektes! " & ex.Message)
@@ -3156,9 +3156,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btn_oberflaeche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_oberflaeche.Click
-        Dim i As New Form4
-        If i.ShowDialog() = DialogResult.OK Then
-            Me.Txt_oberfl.Text = i.lbl_oberfl.Text
+        Dim dialog As New Form4
+        If dialog.ShowDialog() = DialogResult.OK Then
+            Me.Txt_oberfl.Text = dialog.lbl_oberfl.Text
             Heizlast()
             Berechnung_Erzeuger(-1)
             Auswertung_Punkte()

@@ -420,11 +420,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub List_Heizkoerper_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_Heizkoerper.ItemCheck
 
-        Dim cForm As Integer = e.Index
+        Dim index As Integer = e.Index
 
         ' During ItemCheck, Checked still holds the state before the click. False here means the
         ' item is about to be ticked.
-        If List_Heizkoerper.Items(cForm).Checked = False Then
+        If List_Heizkoerper.Items(index).Checked = False Then
             Radio_heizk.Checked = True
         End If
 
@@ -432,7 +432,7 @@ Partial Public Class Form1
         ' Clears every other item so at most one radiator option stays ticked.
         For i As Integer = 0 To 4
 
-            If i <> cForm Then
+            If i <> index Then
                 If List_Heizkoerper.Items(i).Checked = True Then
                     List_Heizkoerper.Items(i).Checked = False
 
@@ -441,7 +441,7 @@ Partial Public Class Form1
 
         Next
 
-        Berechnung_Uebergabe(cForm)
+        Berechnung_Uebergabe(index)
         Auswertung_Punkte()
 
     End Sub
@@ -451,16 +451,16 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub List_Fussbodenh_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_Fussbodenh.ItemCheck
 
-        Dim cForm As Integer = e.Index
+        Dim index As Integer = e.Index
 
         ' Checked is the state before the click, so False means this item is being ticked.
-        If List_Fussbodenh.Items(cForm).Checked = False Then
+        If List_Fussbodenh.Items(index).Checked = False Then
             Radio_fussbodenh.Checked = True
         End If
 
         For i As Integer = 0 To 2
 
-            If i <> cForm Then
+            If i <> index Then
                 If List_Fussbodenh.Items(i).Checked = True Then
                     List_Fussbodenh.Items(i).Checked = False
                 End If

@@ -41,17 +41,17 @@ Public Class Form2
             Dim data_ds As New DataSet("suche")
             Sql_Connection.Open()
             ' The field chosen in the combo box; the column of "Straße" is Strasse.
-            Dim suchteext As String
+            Dim suchfeld As String
             If cmb_suche.Text = "Straße" Then
-                suchteext = "Strasse"
+                suchfeld = "Strasse"
             Else
-                suchteext = cmb_suche.Text
+                suchfeld = cmb_suche.Text
             End If
             If txt_suche.Text <> "" Then
                 ' The chosen field name goes into brackets with any ] doubled, so it stays one
                 ' identifier. The search text goes in as a parameter wrapped in % to match
                 ' anywhere in the field.
-                daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen WHERE [" & suchteext.Replace("]", "]]") & "] LIKE @suche AND NOT sys_updt = '2'"
+                daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen WHERE [" & suchfeld.Replace("]", "]]") & "] LIKE @suche AND NOT sys_updt = '2'"
             Else
                 ' Deleted rows stay out of the list, as in daten_lesen.
                 daten_sql = "SELECT Projekt, Name1, Name2, Ort, Strasse from Personen WHERE NOT sys_updt = '2'"

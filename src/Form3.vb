@@ -76,110 +76,111 @@ Public Class Form3
         Try
             Dim t_userdata(50, 1) As String 'Hier werden übergangsweise die Userdaten gespeichert
             Dim sqlupdate As String
-            Dim X1 As Boolean = False
+            Dim spalte_gesetzt As Boolean = False
             Dim changes As Boolean = False
 
-            Dim FlipCn1 As New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
-            FlipCn1.Open()
+            Dim cn As New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
+            cn.Open()
             Dim cmdsql As New SQLiteCommand
-            cmdsql.Connection = FlipCn1
+            cmdsql.Connection = cn
             cmdsql.CommandText = "SELECT * from Personen where Projekt = @Projekt"
             cmdsql.Parameters.AddWithValue("@Projekt", Form1.Projekt)
-            Dim dw As SQLiteDataReader = cmdsql.ExecuteReader
-            dw.Read()
+            Dim myReader As SQLiteDataReader = cmdsql.ExecuteReader
+            myReader.Read()
             Dim tcount As Integer = 0
 
             ' Only non-empty fields are placed in the SET list, so an emptied box leaves the
-            ' stored value untouched. X1 inserts a comma before every column after the first.
+            ' stored value untouched. spalte_gesetzt inserts a comma before every column after the
+            ' first.
             sqlupdate = "UPDATE Personen SET "
             If txt_geschw.Text <> "" Then
                 sqlupdate = sqlupdate + " Vent_geschw= @Vent_geschw"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
-            If Not (dw.Item("Vent_geschw") = txt_geschw.Text) Then
+            If Not (myReader.Item("Vent_geschw") = txt_geschw.Text) Then
                 changes = True
             End If
 
             If txt_resttemp.Text <> "" Then
-                If X1 Then
+                If spalte_gesetzt Then
                     sqlupdate = sqlupdate + ","
                 End If
                 sqlupdate = sqlupdate + " Vent_Resttemp= @Vent_Resttemp"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
-            If Not (dw.Item("Vent_Resttemp") = txt_resttemp.Text) Then
+            If Not (myReader.Item("Vent_Resttemp") = txt_resttemp.Text) Then
                 changes = True
             End If
 
             If lbl_leistung.Text <> "" Then
-                If X1 Then
+                If spalte_gesetzt Then
                     sqlupdate = sqlupdate + ","
                 End If
                 sqlupdate = sqlupdate + " Nennwaermeleistung= @Nennwaermeleistung"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
-            If Not (dw.Item("Nennwaermeleistung") = lbl_leistung.Text) Then
+            If Not (myReader.Item("Nennwaermeleistung") = lbl_leistung.Text) Then
                 changes = True
             End If
 
             If txt_durchmesser.Text <> "" Then
-                If X1 Then
+                If spalte_gesetzt Then
                     sqlupdate = sqlupdate + ","
                 End If
                 sqlupdate = sqlupdate + " Vent_durchmesser= @Vent_durchmesser"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
-            If Not (dw.Item("Vent_durchmesser") = txt_durchmesser.Text) Then
+            If Not (myReader.Item("Vent_durchmesser") = txt_durchmesser.Text) Then
                 changes = True
             End If
 
             If txt_raumtemp.Text <> "" Then
-                If X1 Then
+                If spalte_gesetzt Then
                     sqlupdate = sqlupdate + ","
                 End If
                 sqlupdate = sqlupdate + " Temp_Raum= @Temp_Raum"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
-            If Not (dw.Item("Temp_Raum") = txt_raumtemp.Text) Then
+            If Not (myReader.Item("Temp_Raum") = txt_raumtemp.Text) Then
                 changes = True
             End If
 
             If txt_aussentemp.Text <> "" Then
-                If X1 Then
+                If spalte_gesetzt Then
                     sqlupdate = sqlupdate + ","
                 End If
                 sqlupdate = sqlupdate + " Temp_Aussen= @Temp_Aussen"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
-            If Not (dw.Item("Temp_Aussen") = txt_aussentemp.Text) Then
+            If Not (myReader.Item("Temp_Aussen") = txt_aussentemp.Text) Then
                 changes = True
             End If
 
-            If changes And Not (dw.Item("sys_updt") = "3") Then
+            If changes And Not (myReader.Item("sys_updt") = "3") Then
                 t_userdata(tcount, 0) = "sys_updt"
                 t_userdata(tcount, 1) = "1"
                 tcount = tcount + 1
                 t_userdata(tcount, 0) = "sys_date"
                 t_userdata(tcount, 1) = DateString + TimeString
-                If X1 Then
+                If spalte_gesetzt Then
                     sqlupdate = sqlupdate + ","
                 End If
                 sqlupdate = sqlupdate + " sys_updt= @sys_updt, sys_date= @sys_date"
-                X1 = True
+                spalte_gesetzt = True
             End If
 
             ' The reader is closed before the second connection writes. An open SQLite reader
             ' holds a read lock that would block the UPDATE.
-            dw.Close()
-            FlipCn1.Close()
+            myReader.Close()
+            cn.Close()
             ' With every field empty and nothing changed there is nothing to write.
-            If Not X1 Then Exit Sub
+            If Not spalte_gesetzt Then Exit Sub
 
             sqlupdate += " WHERE Projekt = "
             sqlupdate += "@Projekt"

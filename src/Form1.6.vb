@@ -24,20 +24,16 @@ Partial Public Class Form1
             Dim speicher_index As Integer = 0
             sql = "UPDATE 'Personen' SET "
 
-            ' The relative path resolves against the process's current directory. The write below
-            ' opens the same path again, so the two must stay identical.
-            Dim strDatenquelle_in As String =
-                   "Data Source=Mobile_HCheck\heizung_db.sqb"
-            Dim Lese_sql As String
             Dim myCmd_in As SQLiteCommand = New SQLiteCommand
 
-            mySQLConn_in = New SQLiteConnection(strDatenquelle_in)
+            ' The relative path resolves against the process's current directory. The write below
+            ' opens the same path again, so the two must stay identical.
+            mySQLConn_in = New SQLiteConnection("Data Source=Mobile_HCheck\heizung_db.sqb")
             mySQLConn_in.Open()
 
             myCmd_in.Connection = mySQLConn_in
 
-            Lese_sql = "SELECT * from Personen where Projekt = " + Projekt.ToString
-            myCmd_in.CommandText = Lese_sql
+            myCmd_in.CommandText = "SELECT * from Personen where Projekt = " + Projekt.ToString
 
             mydata_io = myCmd_in.ExecuteReader
             ' Only the first row for Projekt is used. If there is none, the first field lookup

@@ -420,11 +420,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub List_Heizkoerper_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_Heizkoerper.ItemCheck
 
-        Dim index As Integer = e.Index
-
         ' During ItemCheck, Checked still holds the state before the click. False here means the
         ' item is about to be ticked.
-        If List_Heizkoerper.Items(index).Checked = False Then
+        If List_Heizkoerper.Items(e.Index).Checked = False Then
             Radio_heizk.Checked = True
         End If
 
@@ -432,7 +430,7 @@ Partial Public Class Form1
         ' Clears every other item so at most one radiator option stays ticked.
         For i As Integer = 0 To 4
 
-            If i <> index Then
+            If i <> e.Index Then
                 If List_Heizkoerper.Items(i).Checked = True Then
                     List_Heizkoerper.Items(i).Checked = False
 
@@ -441,7 +439,7 @@ Partial Public Class Form1
 
         Next
 
-        Berechnung_Uebergabe(index)
+        Berechnung_Uebergabe(e.Index)
         Auswertung_Punkte()
 
     End Sub
@@ -451,16 +449,14 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub List_Fussbodenh_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles List_Fussbodenh.ItemCheck
 
-        Dim index As Integer = e.Index
-
         ' Checked is the state before the click, so False means this item is being ticked.
-        If List_Fussbodenh.Items(index).Checked = False Then
+        If List_Fussbodenh.Items(e.Index).Checked = False Then
             Radio_fussbodenh.Checked = True
         End If
 
         For i As Integer = 0 To 2
 
-            If i <> index Then
+            If i <> e.Index Then
                 If List_Fussbodenh.Items(i).Checked = True Then
                     List_Fussbodenh.Items(i).Checked = False
                 End If

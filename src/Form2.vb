@@ -93,10 +93,8 @@ Public Class Form2
         Dim data_ds As New DataSet("sql_execute")
         data_greif.SelectCommand = New SQLiteCommand(daten_sql, Sql_Connection)
         data_greif.SelectCommand.Parameters.AddWithValue("@projekt", projekt_wert)
-        Dim dialog_del As DialogResult
         Try
-            dialog_del = MessageBox.Show("Sind sie sicher, dass sie das ausgewählte Projekt löschen wollen?", "Projekt löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-            If dialog_del = DialogResult.Yes Then
+            If MessageBox.Show("Sind sie sicher, dass sie das ausgewählte Projekt löschen wollen?", "Projekt löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                 ' The UPDATE runs through Fill only after the user answers Yes. The grid is
                 ' reloaded either way.
                 data_greif.Fill(data_ds, "sql_execute")

@@ -86,9 +86,6 @@ Partial Public Class Form1
         g.DrawString("Wohneinheiten", font, fontbrush, 10, 2)
     End Sub
 
-    ''' <summary>
-    ''' Bound to pic_hersttypnr through Handles. The method name refers to a different control.
-    ''' </summary>
     Private Sub pic_hersttypnr_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic_hersttypnr.Paint
 
         Dim g As Graphics = e.Graphics
